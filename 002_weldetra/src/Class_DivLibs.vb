@@ -1,0 +1,5 @@
+Namespace weldetra
+Public Class Class_DivLibs
+
+End Class
+End Namespace
