@@ -259,7 +259,7 @@ Public Class Form1
             Case Windows.Forms.DialogResult.Yes
                 Cursor = Cursors.WaitCursor
                 For Each row In DataGridView1.SelectedRows
-                    DataGridView1.Rows.Remove(row)
+                    BindingSource1.Remove(row.DataBoundItem)
                 Next
                 DataGridView1.EndEdit()
                 Cursor = Cursors.Default
