@@ -11,8 +11,8 @@ Public Class Class_Open
 
         '******************************
         '**** Check if Directory Name given in xml(xs) Else Add Actual PELLERIX DATA Path
-        Dim myPos As Integer = xs.LastIndexOf("\"c)
-        ' A backslash at position 0 does not count as a path. For example, "C:\data\lager.xml"
+        Dim myPos As Integer = xs.LastIndexOfAny({"\"c, "/"c})
+        ' A path separator at position 0 does not count as a path. For example, "C:\data\lager.xml"
         ' sets DataPfad to "C:\data", while "lager.xml" becomes DataPfad & "\lager.xml".
         If myPos > 0 Then
             Form1.DataPfad = xs.Substring(0, myPos)

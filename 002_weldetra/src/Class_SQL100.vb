@@ -17,7 +17,7 @@ Public Class Class_SQL100
             Return 0    'false
         End If
 
-        Dim myFile As String = "SQLConnectionV2.ini"
+        Dim myFile As String = Form1.gbConnectionFileName
 
         'Check .ini file
         If Not System.IO.File.Exists(myFile) Then

@@ -395,7 +395,7 @@ Public Class Class_WorkWithConfigFiles
 
 
         'configure the search buttons
-        ConfigureButton(Form1.DataGridViewX1.Columns.Item("Artnr"), Form1.BT_SearchArtNr)
+        ConfigureButton(Form1.DataGridViewX1.Columns.Item("ArtNr"), Form1.BT_SearchArtNr)
         ConfigureButton(Form1.DataGridViewX1.Columns.Item("ArtText"), Form1.BT_SearchArtText)
         ConfigureButton(Form1.DataGridViewX1.Columns.Item("StorageLocation"), Form1.ButtonItem_Lagerort)
         ConfigureButton(Form1.DataGridViewX1.Columns.Item("MaterialGroup"), Form1.ButtonItem_Warengruppe)

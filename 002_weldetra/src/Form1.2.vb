@@ -17,7 +17,7 @@ Partial Public Class Form1
     Public Shared vbANF As Char = Microsoft.VisualBasic.ChrW(34)
     Public Shared XlsDelimiter As Char = Microsoft.VisualBasic.ChrW(59)    ';
     Public Shared KeyAddon As String = "KEY_ADDON_PLACEHOLDER"
-    Private Shared _AESPassword As String = ""
+    Public Shared _AESPassword As String = ""
 #End Region
 
 
@@ -47,8 +47,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Shared OpenModeXmlFile As Integer = 1
     Public Shared OpenModeSQL As Integer = 2
-    Private Shared _PreferdItemAcessIndex As Boolean = True
-    Private Shared _HistoryType As String = "CSV"
+    Public Shared _PreferdItemAcessIndex As Boolean = True
+    Public Shared _HistoryType As String = "CSV"
 #End Region
 
 #Region "OPERATING FLAGS"
@@ -67,8 +67,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' A semicolon-separated list of the column names kept when printing.
     ''' </summary>
-    Private Shared _PrintingColumns As String = "ArtNr;ArtText;MaterialGroup;StockQty;Location"
-    Private Shared _PrintingHistoryColumns As String = "Datum;User;xArtikel;xArtText;Aktion;Vorgang;Id_Kst"
+    Public Shared _PrintingColumns As String = "ArtNr;ArtText;MaterialGroup;StockQty;Location"
+    Public Shared _PrintingHistoryColumns As String = "Datum;User;xArtikel;xArtText;Aktion;Vorgang;Id_Kst"
     Public Shared gbLockFileOwner As Boolean = False
     Public Shared gbInventurDiff As Boolean = True
     Public Shared gbLagerplatzVerwaltung As Boolean = False
@@ -90,7 +90,7 @@ Partial Public Class Form1
     ''' "n3" shows three decimal places with group separators. "C2" above is the current culture's
     ''' currency with two decimals.
     ''' </summary>
-    Private Shared _Decimal_Qty As String = "n3"
+    Public Shared _Decimal_Qty As String = "n3"
 
 #End Region
 
@@ -102,7 +102,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "ENCODING of FILES -> Flag"
-    Private Shared _EncodingValue As Integer = 1252
+    Public Shared _EncodingValue As Integer = 1252
 #End Region
 
 #Region "Tabellennamen"
@@ -121,9 +121,9 @@ Partial Public Class Form1
 #End Region
 
 #Region "Last Booking"
-    Private Shared _LastBooking_Reporting As Boolean = False
-    Private Shared _LastBooking_FileName As String = "LastBooking.TXT"
-    Private Shared _LastBooking_Headerline As Boolean = True
+    Public Shared _LastBooking_Reporting As Boolean = False
+    Public Shared _LastBooking_FileName As String = "LastBooking.TXT"
+    Public Shared _LastBooking_Headerline As Boolean = True
 #End Region
 
 
@@ -147,8 +147,8 @@ Partial Public Class Form1
 #End Region
 
 #Region "Barcode templates"
-    Private _BCTemplateFileArtItem As String = "BarcodeTemplate1x3in.txt"
-    Private _BCTemplateFileLocation As String = "BarcodeTemplateLocation1x3in.txt"
+    Public _BCTemplateFileArtItem As String = "BarcodeTemplate1x3in.txt"
+    Public _BCTemplateFileLocation As String = "BarcodeTemplateLocation1x3in.txt"
 #End Region
 
     Public Sub New()
@@ -203,7 +203,7 @@ Partial Public Class Form1
     Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         '<<<<<<<<< every thing has to be here, because the form as to be shown befor MessageBox running the Close" event with end() ... >>>>>>>>>>
         'define picture box logo
-        Dim path As String = Application.StartupPath() + "\logo1.jpg"
+        Dim path As String = IO.Path.Combine(Application.StartupPath(), "logo1.jpg")
         Try
             PictureBox_Logo.SizeMode = PictureBoxSizeMode.Zoom
             ' Bitmap.FromFile keeps logo1.jpg open while the image is in use. A missing logo only
@@ -436,7 +436,7 @@ Partial Public Class Form1
 
             ' Read back into BindingSource1.Sort at startup, so it must be a column name of the
             ' artikelsatz table.
-            My.Settings.SortCol = DataGridViewX1.SortedColumn.Name
+            If DataGridViewX1.SortedColumn IsNot Nothing Then My.Settings.SortCol = DataGridViewX1.SortedColumn.Name
             My.Settings.Save()
 
             If (String.IsNullOrEmpty(LabelItem_DataFile.Text)) Then
@@ -590,7 +590,7 @@ Partial Public Class Form1
         SetFilter("(StockQty < MinStockQty)")
     End Sub
 
-    Private Sub DataGridViewLog_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Public Sub DataGridViewLog_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         ' The item number is the text after the first '#'. For example, "X#A100" gives "A100", and
         ' text without '#' is used whole.
         Dim TempArtikel As String = CType(BindingSourceLog.Current, DataRowView)("Artikel")
@@ -605,7 +605,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
         oStringFormat = New StringFormat()
         oStringFormat.Alignment = StringAlignment.Near
         oStringFormat.LineAlignment = StringAlignment.Center

@@ -7,7 +7,7 @@ Namespace weldetra
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         ' Static lists survive between PrintPage calls. They are filled only on page 1 and reused
         ' for every later page, so the column layout is fixed for the whole job.
@@ -218,7 +218,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub LabelRShared_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LabelRShared_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelLanViewer.VisibleChanged
         ' This tests LabelLanViewer whichever control raised the event. Nothing is re-enabled when
         ' it turns invisible.
         If LabelLanViewer.Visible = True Then
@@ -246,7 +246,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LabelLANLock_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LabelLANLock_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelRWExclusive.VisibleChanged
         ' Only these eight controls are restored. The grid stays read-only, and the other controls
         ' locked by the LAN viewer handler remain disabled.
         If LabelRWExclusive.Visible = True Then
@@ -262,7 +262,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LabelDemo_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub LabelDemo_VisibleChanged(sender As Object, e As EventArgs) Handles LabelDemo.VisibleChanged
         LabelItem_Max1.Visible = LabelDemo.Visible
         LabelItem_MaxValue.Text = DEMOMax.ToString
         LabelItem_MaxValue.Visible = LabelDemo.Visible
@@ -290,7 +290,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Label_SpecialVersion_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label_SpecialVersion_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_SpecialVersion.VisibleChanged
         LabelItem_Max1.Visible = Label_SpecialVersion.Visible
         ' LabelItem_MaxValue is shared with the demo handler, so whichever label changed last sets
         ' its text.
@@ -396,33 +396,33 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonAbgang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAbgang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbgang.Click
 
         If BindingSource1.Count > 0 Then
             ' sender.text is late-bound, so the sender must expose a Text property.
             If CheckSelectedItemError(DataGridViewX1, sender.text) Then Exit Sub
-            Dim BuchungForm As New Form_Buchen
+            Dim BuchungForm As New FormBuchen
             BuchungForm.BuchenAbgang()
         End If
     End Sub
 
-    Private Sub ButtonZugang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonZugang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonZugang.Click
         If BindingSource1.Count > 0 Then
             If CheckSelectedItemError(DataGridViewX1, sender.text) Then Exit Sub
-            Dim BuchungForm As New Form_Buchen
+            Dim BuchungForm As New FormBuchen
             BuchungForm.BuchenZugang()
         End If
     End Sub
 
-    Private Sub ButtonInventur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonInventur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInventur.Click
         '16.1.2010
         Dim t As String
-        Dim myBuchungForm As Form_Buchen
+        Dim myBuchungForm As FormBuchen
         Dim myDRV As DataRowView
         If BindingSource1.Count > 0 Then
             If CheckSelectedItemError(DataGridViewX1, sender.text) Then Exit Sub
 
-            myBuchungForm = New Form_Buchen
+            myBuchungForm = New FormBuchen
             myDRV = CType(BindingSource1.Current, DataRowView)
             t = myDRV("StockQty").ToString
             ' The stocktake starts from the current stock quantity.
@@ -431,7 +431,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ButtonUmlagerung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonUmlagerung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUmlagerung.Click
         Start_Umlagerung()
     End Sub
 

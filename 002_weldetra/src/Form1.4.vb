@@ -24,7 +24,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonExterneDaten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonExterneDaten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExterneDaten.Click
         'Free Select 
 
         Dim TEST As New Form_Transfer
@@ -32,7 +32,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonQuickSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonQuickSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQuickSave.Click
         'QuickSave Button 
         Me.Cursor = Cursors.WaitCursor
         Dim NewInstanceOpen = New Class_Open
@@ -42,19 +42,19 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub InfoTextToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InfoTextToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem10.CheckedChanged
         'Info View einblenden
         GroupPanel_ArtItem.Visible = ButtonItem10.Checked
 
     End Sub
 
-    Private Sub StatuszeileToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatuszeileToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem14.CheckedChanged
         'Menü - Toolbar sichtbar machen
         Bar_StatusLine.Visible = ButtonItem14.Checked
 
     End Sub
 
-    Private Sub SchnellwahlToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SchnellwahlToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Schnellwahl.CheckedChanged
         'Button anzeigen 
         BT_Schnellwahl.Visible = ButtonItem_Schnellwahl.Checked
         ' Hiding and showing Bar2 again makes the bar lay out its items after the button's
@@ -63,7 +63,7 @@ Partial Public Class Form1
         Bar2.Visible = True
     End Sub
 
-    Private Sub DetailsToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DetailsToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem13.CheckedChanged
         'Details  anzeigen 
         ButtonX_Details.Visible = ButtonItem13.Checked
     End Sub
@@ -94,7 +94,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         '     'Menüanzeige anpassungen anpassen
         ToolStripMenuItem_Details.Text = "Details öffnen"
         ' Marker entries are enabled only while the Marker1 column is visible.
@@ -103,12 +103,12 @@ Partial Public Class Form1
         TStuecklisteToolStripMenuItem.Enabled = BT_Partlist.Enabled
     End Sub
 
-    Private Sub Details_Click(sender As Object, e As EventArgs)
+    Private Sub Details_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem_Details.Click, BT_DetailsItem.Click
         ButtonX_Details.PerformClick()
     End Sub
 
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         'Context MENU Color
         Dim cdlg As New ColorDialog
 
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         'Context MENU Color Reset
         CType(BindingSource1.Current, System.Data.DataRowView)("Color1") = DBNull.Value
         BindingSource1.EndEdit()
@@ -174,7 +174,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SwitchButton_FilterOFF_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SwitchButton_FilterOFF_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwitchButton_FilterOFF.ValueChanged
         Dim _ArtikelNr As String
         If Not SwitchButton_FilterOFF.Value Then    'We disable the SWITCH
             Me.Cursor = Cursors.WaitCursor
@@ -199,7 +199,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonX_Details_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX_Details_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX_Details.Click
         'DETAILS ANZEIGEN -> ARTIKEL ÖFFNEN
         Dim MyCurrentPosition As Integer = -1
         Try
@@ -236,7 +236,7 @@ Partial Public Class Form1
             MessageBox.Show(ex.Message, "Open Details READ Fail")
         End Try
     End Sub
-    Private Sub TextBoxX_SearchArtNr_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TextBoxX_SearchArtNr_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxX_SearchArtNr.KeyDown
         ' Artikelnummernsuche mit " return " 
         If e.KeyCode = Keys.Enter Then
             ' Marks Enter as handled so the text box does not handle it as well.
@@ -245,19 +245,19 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBoxX_SearchArtNr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxX_SearchArtNr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxX_SearchArtNr.Click
         'Suchtext löschen wenn geklickt
         TextBoxX_SearchArtNr.Text = ""
     End Sub
 
-    Private Sub DataGridViewX1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridViewX1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
         With DataGridViewX1
             Dim dummy As Integer = e.ColumnIndex
 
         End With
     End Sub
 
-    Private Sub DataGridViewX1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridViewX1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellContentClick
 
         Try
             With DataGridViewX1
@@ -273,7 +273,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub DataGridViewX1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
+    Private Sub DataGridViewX1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridViewX1.DataBindingComplete
         'Farbe StockQty 
         Dim Row As DataGridViewRow
         If DataGridViewX1.Rows.Count > 0 Then
@@ -301,7 +301,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DataGridViewX1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGridViewX1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridViewX1.DataError
 
         ' Grid data errors are dropped silently unless debug mode is on.
         If Button_DebugMode.Checked = True Then
@@ -311,14 +311,14 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub DataGridViewX1_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub DataGridViewX1_DoubleClick(sender As Object, e As EventArgs) Handles DataGridViewX1.DoubleClick
         If ButtonX_Details.Visible Then
             ButtonX_Details.PerformClick()
         End If
 
     End Sub
 
-    Private Sub DataGridViewX1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DataGridViewX1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridViewX1.SelectionChanged
         Dim Quelle As String = ""
         Dim dr As DataRowView = CType(BindingSource1.Current, System.Data.DataRowView)
         Quelle = ParseValueDRV(dr, "Picture1")
@@ -340,7 +340,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer_AutoSave_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_AutoSave_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AutoSave.CheckedChanged
+        Timer1.Enabled = CheckBox_AutoSave.Checked
+    End Sub
+
+    Private Sub Timer_AutoSave_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'Automatischer Speicher Vorgang 
 
         If ModulAutoSaveAllowed And LabelRWExclusive.Visible Then
@@ -392,12 +396,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_SearchArtNr.Click
         'Artikelnummer 
         Do_Search_ArtNr(TextBoxX_SearchArtNr.Text)
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_SearchArtText.Click
         'Bezeichnungssuche - Nutzt artikeltext als suchpattern. Mit " and " angehangene Filter eingaben
         If Not String.IsNullOrEmpty(TextBoxX_SearchArtNr.Text) Then
             Dim _NewFilter As String
@@ -411,7 +415,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ButtonX1_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonX1_Click_1(sender As Object, e As EventArgs) Handles BT_SearchMehr.Click
 
         Dim myForm = New Form_SuchMehr
 
@@ -424,12 +428,12 @@ Partial Public Class Form1
         TextBoxX_SearchArtNr.Text = myForm.TextBoxX1.Text
     End Sub
 
-    Private Sub BT_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Save.Click
         Dim NewInstanceOpen = New Class_Open()
         NewInstanceOpen.DoSpeichernFunction(False, LabelItem_DataFile.Text)
     End Sub
 
-    Private Sub BT_SaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_SaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_SaveAs.Click
 
         Dim mydatendatei = LabelItem_DataFile.Text
         ' Save As is offered only when the article table has rows.
@@ -556,32 +560,32 @@ Partial Public Class Form1
         newForm.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem12_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem12_Click(sender As Object, e As EventArgs) Handles ButtonItem12.Click
         Me.Close()
     End Sub
 
 
-    Private Sub BT_TableResize_Click(sender As Object, e As EventArgs)
+    Private Sub BT_TableResize_Click(sender As Object, e As EventArgs) Handles BT_TableResize.Click
         Me.Cursor = Cursors.WaitCursor
         Data_Complete_FirstStart()
         DataGridViewX1.AutoResizeColumns()
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub ButtonItem11_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem11_Click(sender As Object, e As EventArgs) Handles ButtonItem11.Click
 
 
         Data_Complete_FirstStart()
     End Sub
 
-    Private Sub ButtonItem1_PopupOpen(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.PopupOpenEventArgs)
+    Private Sub ButtonItem1_PopupOpen(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem1.PopupOpen
         ' SQL start is possible only while Label_SqlSupport is shown.
         BT_StartSql.Enabled = Label_SqlSupport.Visible
 
 
     End Sub
 
-    Private Sub ButtonItem3_PopupOpen(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.PopupOpenEventArgs)
+    Private Sub ButtonItem3_PopupOpen(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem3.PopupOpen
         ConfigureButton(DataGridViewX1.Columns("MaterialGroup"), BT_ChangeWg)
         ConfigureButton(DataGridViewX1.Columns("StorageLocation"), BT_ChangeLagerort)
 
@@ -599,7 +603,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_PrintTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_PrintTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PrintTable.Click
         'Print One
 
         If BindingSource1.Count > 0 Then
@@ -644,7 +648,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_ShowTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_ShowTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ShowTable.Click
 
 
         If BindingSource1.Count > 0 Then
@@ -673,7 +677,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_XLSExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_XLSExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_XLSExport.Click
         ' BindingSource1.Count counts only the filtered rows, so an empty filter result blocks the
         ' export.
         If BindingSource1.Count > 0 Then

@@ -62,7 +62,7 @@ Partial Public Class Form1
 
 #Region "Artikel ändern"
 
-    Private Sub BT_WebViewer_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_WebViewer_Click(sender As System.Object, e As System.EventArgs) Handles BT_WebViewer.Click
 
         If BindingSource1.Count <= 0 Then Exit Sub
 
@@ -73,7 +73,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_XLSImport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_XLSImport_Click(sender As System.Object, e As System.EventArgs) Handles BT_XLSImport.Click
         Dim f As New Form_XLSImport
         f.Text = BT_XLSImport.Text
         f.ShowDialog()
@@ -82,7 +82,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Changes the material group through Class_ChangeValues.
     ''' </summary>
-    Private Sub BT_ChangeWg_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeWg_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeWg.Click
         If BindingSource1.Count <= 0 Then Exit Sub
 
         Dim s As String = "Ändern " & BT_ChangeWg.Text
@@ -114,7 +114,7 @@ Partial Public Class Form1
     ''' Unlike the other bulk changes, this sets the location of the current row only, not of all
     ''' selected rows.
     ''' </summary>
-    Private Sub BT_ChangeLagerort_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeLagerort_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeLagerort.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         Dim f As New Form_SelectWg
         f.Text = "Edit " & BT_ChangeLagerort.Text
@@ -141,7 +141,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_ChangeF1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeF1_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeF1.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFxTextFields1(BT_ChangeF1, "TextF1")
     End Sub
@@ -171,27 +171,27 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_ChangeF2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeF2_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeF2.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFxTextFields1(BT_ChangeF2, "TextF2")
     End Sub
 
-    Private Sub BT_ChangeF3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeF3_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeF3.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFxTextFields1(BT_ChangeF3, "TextF3")
     End Sub
 
-    Private Sub BT_ChangeF4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeF4_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeF4.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFxTextFields1(BT_ChangeF4, "TextF4")
     End Sub
 
-    Private Sub BT_ChangeF5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeF5_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeF5.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFxTextFields1(BT_ChangeF5, "TextF5")
     End Sub
 
-    Private Sub BT_ChangeDT1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeDT1_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeDT1.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ' sender.text is resolved at run time, so the sender must have a Text property.
         ChangeFx_DTFields("Ändern " & sender.text, "DT1")
@@ -221,13 +221,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_ChangeDT2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeDT2_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeDT2.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFx_DTFields("Ändern " & sender.text, "DT2")
 
     End Sub
 
-    Private Sub BT_ChangeDT3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ChangeDT3_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeDT3.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         ChangeFx_DTFields("Ändern " & sender.text, "DT3")
 
@@ -236,7 +236,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub BT_LagerplatzAnzeige_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_LagerplatzAnzeige_Click(sender As System.Object, e As System.EventArgs) Handles BT_LagerplatzAnzeige.Click
         If BindingSource1.Count <= 0 Then Exit Sub
         Do_Lagerplatzanzeigen()
     End Sub
@@ -254,7 +254,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Prints labels for the marked rows with a template the user chooses.
     ''' </summary>
-    Private Sub BT_PrintBc_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_PrintBc_Click(sender As System.Object, e As System.EventArgs) Handles BT_PrintBc.Click
         Dim myTemplate As String
 
         Try
@@ -280,7 +280,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonItem4_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs)
+    Private Sub ButtonItem4_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem_Listen.PopupOpen
         ConfigureButton(DataGridViewX1.Columns("MaterialGroup"), BT_Warengruppen)
         BT_Warengruppen.Text = " ..." & BT_Warengruppen.Text
 
@@ -295,14 +295,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_Warengruppen_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_Warengruppen_Click(sender As System.Object, e As System.EventArgs) Handles BT_Warengruppen.Click
 
         Dim f5 As New Form_Add_Wg
         f5.FormStartWg(ButtonItem_Warengruppe.Text)
 
     End Sub
 
-    Private Sub BT_Lagerorte_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_Lagerorte_Click(sender As System.Object, e As System.EventArgs) Handles BT_Lagerorte.Click
         Dim f5 As New Form_Add_Wg
         f5.FormStartLagerort(ButtonItem_Lagerort.Text)
     End Sub
@@ -312,21 +312,21 @@ Partial Public Class Form1
         f5.FormStartLieferant(DataGridViewX1.Columns("Supplier").HeaderText)
     End Sub
 
-    Private Sub ButtonItem_Textvorlagen1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem_Textvorlagen1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Textvorlagen1.Click
         Dim f5 As New Form_Add_Wg
         f5.FormStartTextTemplate(ButtonItem_Textvorlagen1.Text)
 
     End Sub
 
 
-    Private Sub ButtonItem_BuchungsVorlagen_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem_BuchungsVorlagen_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_BuchungsVorlagen.Click
 
         Dim f5 As New Form_Add_Wg
         f5.FormStartBuchungsTemplate(ButtonItem_BuchungsVorlagen.Text)
 
     End Sub
 
-    Private Sub BT_History_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_History_Click(sender As System.Object, e As System.EventArgs) Handles BT_History.Click
 
         ' Any filter on the log binding source is removed before the history opens.
         BindingSourceLog.RemoveFilter()
@@ -344,7 +344,7 @@ Partial Public Class Form1
     ''' Copies text, enabled state and visibility from the main booking buttons, so the menu entries
     ''' match them each time the popup opens.
     ''' </summary>
-    Private Sub ButtonItem_Buchen_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs)
+    Private Sub ButtonItem_Buchen_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem_Buchen.PopupOpen
         '===========================================================
         ButtonItem17.Text = ButtonAbgang.Text
         ButtonItem17.Enabled = ButtonAbgang.Enabled
@@ -375,34 +375,34 @@ Partial Public Class Form1
     ''' <summary>
     ''' The menu entries only forward to the main buttons, so the logic stays in one place.
     ''' </summary>
-    Private Sub ButtonItem17_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem17_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonItem17.Click
         ButtonAbgang.PerformClick()
     End Sub
 
-    Private Sub ButtonItem18_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem18_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem18.Click
         ButtonZugang.PerformClick()
     End Sub
 
-    Private Sub ButtonItem19_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem19_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem19.Click
         ButtonInventur.PerformClick()
     End Sub
 
-    Private Sub ButtonItem20_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem20_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonItem20.Click
         ButtonUmlagerung.PerformClick()
     End Sub
 
-    Private Sub ButtonItem21_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem21_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Schnellbuchen.Click
         Button_Schnellbuchen.PerformClick()
     End Sub
 
-    Private Sub ButtonItem22_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem22_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem22.Click
         ButtonExterneDaten.PerformClick()
     End Sub
 
 #End Region
 
 
-    Private Sub ButtonItem15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem15_Click(sender As System.Object, e As System.EventArgs) Handles BT_ShowSumme.Click
         Dim f As New Form_Lagerwert
         f.ShowDialog()
     End Sub
@@ -411,7 +411,7 @@ Partial Public Class Form1
     ''' Recalculates the stock value of every row in the list. CalculateLagerWert takes no row
     ''' argument, so the loop moves Current onto each row before calling it.
     ''' </summary>
-    Private Sub ButtonItem16_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem16_Click(sender As System.Object, e As System.EventArgs) Handles BT_Recalc.Click
         Me.Cursor = Cursors.WaitCursor
 
         Dim i As Integer = 0
@@ -440,13 +440,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_BstCheck_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_BstCheck_Click(sender As System.Object, e As System.EventArgs) Handles BT_BstCheck.Click
 
         DoFilterMindestBestand()
 
     End Sub
 
-    Private Sub ButtonItem7_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs)
+    Private Sub ButtonItem7_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem7.PopupOpen
 
         BT_PrintingTable.Visible = Button_DebugMode.Checked
 
@@ -455,7 +455,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The check state and the visibility of dgv1 are always switched together.
     ''' </summary>
-    Private Sub BT_PrintingTable_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_PrintingTable_Click(sender As System.Object, e As System.EventArgs) Handles BT_PrintingTable.Click
         If BT_PrintingTable.Checked Then
             dgv1.Visible = False
             BT_PrintingTable.Checked = False
@@ -471,7 +471,7 @@ Partial Public Class Form1
     ''' Generates test articles. Numbers are the start text plus the loop index, without padding.
     ''' For example, start "X" and count 12 give "X0" to "X11".
     ''' </summary>
-    Private Sub BT_ArtikelGen_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ArtikelGen_Click(sender As System.Object, e As System.EventArgs) Handles BT_ArtikelGen.Click
         Dim drv As DataRowView = BindingSource1.Current
         Dim I As Integer
         Dim nr As String
@@ -510,7 +510,7 @@ Partial Public Class Form1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub BT_Userverwaltung_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_Userverwaltung_Click(sender As System.Object, e As System.EventArgs) Handles BT_Userverwaltung.Click
 
         If Not ModulUserVerwaltungAllowed Then
             MessageBox.Show("Modul Benutzerverwaltung nicht installiert!", BT_Userverwaltung.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -534,7 +534,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BT_Besitzer_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_Besitzer_Click(sender As System.Object, e As System.EventArgs) Handles BT_Besitzer.Click
         Dim F As New Form_LOCKFile
         ' The lock file is the data file path with ".~" appended.
         F.LockFile = LabelItem_DataFile.Text & ".~"
@@ -614,7 +614,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub BT_UserDataPath_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_UserDataPath_Click(sender As System.Object, e As System.EventArgs) Handles BT_UserDataPath.Click
         MessageBox.Show(Application.UserAppDataPath, "User Data Path:", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -622,7 +622,7 @@ Partial Public Class Form1
     ''' Rebuilds the location, group and supplier lists from the article data. The old lists are
     ''' cleared first, so the scan result replaces them completely.
     ''' </summary>
-    Private Sub BT_ListScanner_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BT_ListScanner_Click(sender As System.Object, e As System.EventArgs) Handles BT_ListScanner.Click
         If MessageBox.Show("Artikel Datei nach verwendeten LAGERORTEN und WARENGRUPPEN scannen und Listen automatisch aufbauen? " & _
                            "Achtung: Ihre bisherigen Listen für Lagerorten und Warengruppen werden dadurch überschrieben!" & vbNewLine _
                            & "Scannvorgang Starten?", "Dyn. List Scanner", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
@@ -699,9 +699,31 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Deletes the marked rows of the article table, each with its history entry; in SQL mode also
+    ''' from the server. Without NoQuestion the user is asked first.
+    ''' </summary>
+    Public Sub Delete_MarkedItems(ByVal NoQuestion As Boolean)
+        If DataGridViewX1.SelectedRows.Count <= 0 Then Exit Sub
+        If Not NoQuestion AndAlso MessageBox.Show("Markierte Artikel Positionen löschen?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
+
+        Cursor = Cursors.WaitCursor
+        Dim myHistory As New Class_History(TextBoxUser.Text, Date.Now)
+        For Each MyRow As DataGridViewRow In DataGridViewX1.SelectedRows
+            Dim myDRV As DataRowView = CType(MyRow.DataBoundItem, DataRowView)
+            myHistory.UpdateHistorie("del", CInt(ParseValueDRV(myDRV, "Idx")), ParseValueDRV(myDRV, "ArtNr"), "", "", "", "", "")
+            If OpenMode = OpenModeSQL Then
+                Dim sdb As New Class_SQL100
+                sdb.SQLDelete_Item(ParseValueDRV(myDRV, "Idx"), SQLTable_Data)
+            End If
+            BindingSource1.Remove(myDRV)
+        Next
+        Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
     ''' Deletes articles with zero stock, but only those inside the current filter.
     ''' </summary>
-    Private Sub ButtonItem_Del0Bestand_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonItem_Del0Bestand_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Del0Bestand.Click
 
         Dim myFilter As String = BindingSource1.Filter
 

@@ -20,15 +20,15 @@ Public Class FormBuchen
 
         ' Show - hide Options
         LayoutControlOnOff("ArtNr", LabelArtNr, TextBoxArtNr)
-        LayoutControlOnOff("Bestand", LabelBestand, TextBoxBestand)
-        LayoutControlOnOff("Lagerort", LabelLagerort, TextBoxLagerort)
+        LayoutControlOnOff("StockQty", LabelBestand, TextBoxBestand)
+        LayoutControlOnOff("StorageLocation", LabelLagerort, TextBoxLagerort)
         LayoutControlOnOff("ArtText", LabelArtikel, TextBoxArtikel)
 
         ' Binding Data to form
         TextBoxArtNr.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "ArtNr"))
         TextBoxArtikel.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "ArtText"))
-        TextBoxLagerort.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "Lagerort"))
-        TextBoxBestand.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "Bestand"))
+        TextBoxLagerort.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "StorageLocation"))
+        TextBoxBestand.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "StockQty"))
         LabelIndex.DataBindings.Add(New Binding("Text", Form1.BindingSource1, "Idx"))
 
         ' Picture
@@ -56,8 +56,8 @@ Public Class FormBuchen
         End If
 
         ' Accounting Addon Input
-        TextBoxX_Vorgang.Enabled = Form1.AccountingAddonInput
-        TextBoxX_IdKst.Enabled = Form1.AccountingAddonInput
+        TextBoxX_Vorgang.Enabled = Form1.AccountingInputField2Used
+        TextBoxX_IdKst.Enabled = Form1.AccountingInputField2Used
 
     End Sub
 
@@ -87,8 +87,8 @@ Public Class FormBuchen
             If Buchung.AbgangBuchen(SelectDrv, TextBoxX_Menge.Text, Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text) Then
 
                 ' Buchung Form Partlist
-                If Form1.ModulPartlistAllowed = True Then
-                    BuchenPartlist(TextBoxX_Menge.Text, "Abgang", Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text)
+                If Form1.BT_Partlist.Enabled = True Then
+                    BuchenPartlist(SelectDrv, TextBoxX_Menge.Text, "Abgang", Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text)
                 End If
 
                 CalculateLagerWert()        ' Anzeige aktualisieren
@@ -122,8 +122,8 @@ Public Class FormBuchen
             Buchung.ZugangBuchen(SelectDrv, TextBoxX_Menge.Text, Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text)
 
             ' Buchung Form Partlist
-            If Form1.ModulPartlistAllowed = True Then
-                BuchenPartlist(TextBoxX_Menge.Text, "Zugang", Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text)
+            If Form1.BT_Partlist.Enabled = True Then
+                BuchenPartlist(SelectDrv, TextBoxX_Menge.Text, "Zugang", Form1.TextBoxUser.Text, Date.Now, TextBoxX_Vorgang.Text, TextBoxX_IdKst.Text)
             End If
 
             CalculateLagerWert()        ' Anzeige aktualisieren
@@ -133,11 +133,10 @@ Public Class FormBuchen
     End Sub
 
     ''' <summary>
-    ''' Books each part-list row of the current article. Typ must be "Abgang" or "Zugang"; any other
+    ''' Books each part-list row of the article tmpDrv. Typ must be "Abgang" or "Zugang"; any other
     ''' value books nothing.
     ''' </summary>
-    Public Sub BuchenPartlist(ByVal HauptMenge As String, ByVal Typ As String, ByVal myUser As String, ByVal DateTime1 As Date, ByVal myVorgang As String, Optional ByVal myIdKst As String = "")
-        Dim tmpDrv As DataRowView = Form1.BindingSource1.Current
+    Public Sub BuchenPartlist(ByVal tmpDrv As DataRowView, ByVal HauptMenge As String, ByVal Typ As String, ByVal myUser As String, ByVal DateTime1 As Date, ByVal myVorgang As String, Optional ByVal myIdKst As String = "")
         Dim tmpFilter As String
         Dim bs1 As BindingSource
         Dim KlasseBuchen As Class_Buchen
@@ -428,10 +427,10 @@ Public Class FormBuchen
         ' minimum or quantity count as 0. Example: stock 10, quantity 4, minimum 8 gives 6 < 8 and
         ' a warning; a result equal to the minimum passes.
         Dim mySelectDrv As DataRowView = Form1.BindingSource1.Current
-        Dim myMinWert As String = ParseValueDRV(mySelectDrv, "Mindestbestand")
+        Dim myMinWert As String = ParseValueDRV(mySelectDrv, "MinStockQty")
         If Not String.IsNullOrEmpty(myMinWert) Then
             Dim mybestand As Decimal
-            Decimal.TryParse(ParseValueDRV(mySelectDrv, "Bestand"), mybestand)
+            Decimal.TryParse(ParseValueDRV(mySelectDrv, "StockQty"), mybestand)
             Dim myWertNew As Decimal
             Dim myMinWert1 As Decimal
             Decimal.TryParse(myMinWert, myMinWert1)
@@ -489,7 +488,7 @@ Public Class FormBuchen
         Dim MyAdd As String
         ' If the user agrees, the template editor opens, and the selection list is shown
         ' afterwards even if it is still empty.
-        If Form1.GBAccountingTemplates.Count <= 0 Then
+        If Form1.GBListAccountingTemplates.Count <= 0 Then
             Dim fres1 As DialogResult = MessageBox.Show("Template list empty! Will you create templates?", "Accounting Templates", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If fres1 = Windows.Forms.DialogResult.Yes Then
                 Dim GB As New Form_Add_Wg
@@ -503,17 +502,17 @@ Public Class FormBuchen
         Dim AWG As New Form_SelectWg
         ' The list is rebuilt on each click, so templates added in the editor appear.
         AWG.Text = "Accounting Templates"
-        AWG.ListBox1.Items.Clear()
-        For Each MyAdd In Form1.GBAccountingTemplates
-            AWG.ListBox1.Items.Add(MyAdd)
+        AWG.ListBoxAdv1.Items.Clear()
+        For Each MyAdd In Form1.GBListAccountingTemplates
+            AWG.ListBoxAdv1.Items.Add(MyAdd)
         Next
 
         ' Show Dialog 
         AWG.ShowDialog()
 
-        If AWG.ListBox1.SelectedIndex >= 0 Then
+        If AWG.ListBoxAdv1.SelectedIndex >= 0 Then
             ' The chosen template is appended to the existing text, not replacing it.
-            TextBoxX_Vorgang.Text &= AWG.ListBox1.SelectedItem
+            TextBoxX_Vorgang.Text &= AWG.ListBoxAdv1.SelectedItem
         End If
     End Sub
 
@@ -523,7 +522,7 @@ Public Class FormBuchen
     Private Sub TextBoxX_IdKst_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxX_IdKst.ButtonCustomClick
         ' Template Select Off
         Dim MyAdd As String
-        If Form1.GBAccountingTemplates.Count <= 0 Then
+        If Form1.GBListAccountingTemplates.Count <= 0 Then
             Dim fres1 As DialogResult = MessageBox.Show("Template list empty! Will you create templates?", "Accounting Templates", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If fres1 = Windows.Forms.DialogResult.Yes Then
                 Dim GB As New Form_Add_Wg
@@ -536,17 +535,17 @@ Public Class FormBuchen
         ' List Values to Select 
         Dim AWG As New Form_SelectWg
         AWG.Text = "Accounting Templates"
-        AWG.ListBox1.Items.Clear()
-        For Each MyAdd In Form1.GBAccountingTemplates
-            AWG.ListBox1.Items.Add(MyAdd)
+        AWG.ListBoxAdv1.Items.Clear()
+        For Each MyAdd In Form1.GBListAccountingTemplates
+            AWG.ListBoxAdv1.Items.Add(MyAdd)
         Next
 
         ' Show Dialog 
         AWG.ShowDialog()
 
-        If AWG.ListBox1.SelectedIndex >= 0 Then
+        If AWG.ListBoxAdv1.SelectedIndex >= 0 Then
             ' Appends, as for Vorgang.
-            TextBoxX_IdKst.Text &= AWG.ListBox1.SelectedItem
+            TextBoxX_IdKst.Text &= AWG.ListBoxAdv1.SelectedItem
         End If
     End Sub
 End Class

@@ -23,12 +23,12 @@ Public Class Form_Change_Warengruppe
 
         Try
             ' With no current row or a non-text group value this throws, and the box stays empty.
-            TextBox1.Text = drv("Warengruppe")
+            TextBox1.Text = drv("MaterialGroup")
         Catch ex As Exception
             'nix zu tun
         End Try
 
-        For Each warengruppe As String In Form1.ListBoxWarengruppen.Items
+        For Each warengruppe As String In Form1.GBListWaregroups
             ComboBox1.Items.Add(warengruppe)
             ComboBox1.AutoCompleteCustomSource.Add(warengruppe)
         Next
@@ -40,7 +40,7 @@ Public Class Form_Change_Warengruppe
 
         Dim drv As DataRowView = Form1.BindingSource1.Current
         Try
-            drv("Warengruppe") = ComboBox1.Text
+            drv("MaterialGroup") = ComboBox1.Text
             ' EndEdit commits the value to the bound row; any failure is ignored and the dialog
             ' closes anyway.
             Form1.BindingSource1.EndEdit()

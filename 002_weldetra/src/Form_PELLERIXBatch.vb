@@ -34,7 +34,7 @@ Public Class Form_PELLERIXBatch
         Catch ex As Exception
 
             ' The exe path is shown so a wrong SoftwarePfad can be spotted.
-            MessageBox.Show(ex.Message & vbNewLine & wwsbatch, Form1.ButtonItem21.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message & vbNewLine & wwsbatch, Form1.ButtonItem_Schnellbuchen.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

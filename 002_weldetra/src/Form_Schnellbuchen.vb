@@ -97,14 +97,14 @@ Public Class Form_Schnellbuchen
                 If Form1.BT_Partlist.Enabled Then
                     ' The parts list is posted only while Form1.BT_Partlist is enabled, and never
                     ' for an inventory count.
-                    Dim f As New Form_Buchen
+                    Dim f As New FormBuchen
                     f.BuchenPartlist(drv, TB_Menge.Text, "Abgang", TB_User.Text, DateTime.Now, TB_Vorgang.Text, "")
                 End If
             Case "zugang"
                 ClsBuchen.ZugangBuchen(drv, TB_Menge.Text, TB_User.Text, DateTime.Now, TB_Vorgang.Text, "")
                 'partlist buchen?
                 If Form1.BT_Partlist.Enabled Then
-                    Dim f As New Form_Buchen
+                    Dim f As New FormBuchen
                     f.BuchenPartlist(drv, TB_Menge.Text, "Zugang", TB_User.Text, DateTime.Now, TB_Vorgang.Text, "")
                 End If
             Case "inventur"

@@ -337,7 +337,7 @@ Partial Public Class Form_Transfer
                             ' Part lists are booked only after the main booking returned True, and
                             ' only when the part list module is enabled.
                             If Form1.BT_Partlist.Enabled = True Then
-                                Dim xBuchen_Form As New Form_Buchen
+                                Dim xBuchen_Form As New FormBuchen
                                 xBuchen_Form.BuchenPartlist(advArtDave, artMenge, "Abgang", UserName, _DateTime1, LagerOrt, "")
                             End If
                         End If
@@ -347,7 +347,7 @@ Partial Public Class Form_Transfer
                         If BuchenKlasse.ZugangBuchen(advArtDave, artMenge, UserName, _DateTime1, LagerOrt, "") Then
                             boolBuchfehler = True
                             If Form1.BT_Partlist.Enabled = True Then
-                                Dim xBuchen_Form As New Form_Buchen
+                                Dim xBuchen_Form As New FormBuchen
                                 xBuchen_Form.BuchenPartlist(advArtDave, artMenge, "Zugang", UserName, _DateTime1, LagerOrt, "")
                             End If
                         End If

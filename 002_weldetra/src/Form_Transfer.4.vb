@@ -49,10 +49,10 @@ Partial Public Class Form_Transfer
     End Sub
 
     Private Sub ButtonItem_Konfigurator_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_Konfigurator.Click
-        Dim f As Form_ExterneDatenWizzard
-        f = New Form_ExterneDatenWizzard
+        Dim f As FormExterneDatenWizzard
+        f = New FormExterneDatenWizzard
         ' The wizard is given the data-source binding source before it is opened modally.
-        Form_ExterneDatenWizzard.BS1 = Me.BindingSourceDataQuellen
+        FormExterneDatenWizzard.BS1 = Me.BindingSourceDataQuellen
         f.ShowDialog()
     End Sub
 
@@ -239,7 +239,7 @@ Partial Public Class Form_Transfer
                 Me.DataGridViewX1.ReadOnly = False
 
                 Dim HistoryID As New Class_History(Form1.TextBoxUser.Text, DateTime.Now)
-                HistoryID.UpdateHistorie("externaldata11")
+                HistoryID.UpdateHistorie("externaldata11", 0, "", "", "", "", "")
                 MessageBox.Show("Löschen Externe Daten freigegeben!", "Externe Daten bearbeiten", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Case False
@@ -252,7 +252,7 @@ Partial Public Class Form_Transfer
     Private Sub BT_Transfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Transfer.Click
         Dim HistoryID As New Class_History(Form1.TextBoxUser.Text, DateTime.Now)
         ' The history entry is written before the transfer, whatever the transfer's outcome.
-        HistoryID.UpdateHistorie("externaldata1")
+        HistoryID.UpdateHistorie("externaldata1", 0, "", "", "", "", "")
         Do_Transfer()
     End Sub
 
@@ -264,7 +264,7 @@ Partial Public Class Form_Transfer
         Dim newBackupFileName As String = Me.FileBuchungsError & datestring & ".BAK"
         Dim HistoryID As New Class_History(Form1.TextBoxUser.Text, DateTime.Now)
         ' Only the file name goes into the history, not the folder.
-        HistoryID.UpdateHistorie("externaldata2", 0, "", System.IO.Path.GetFileName(newBackupFileName))
+        HistoryID.UpdateHistorie("externaldata2", 0, "", System.IO.Path.GetFileName(newBackupFileName), "", "", "")
         ' If the backup cannot be written, the user is warned but posting still goes ahead.
         Try
             Dim WM As New weldetra.RFCWriter()

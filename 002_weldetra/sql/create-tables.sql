@@ -1,0 +1,58 @@
+-- Tables of weldetra's SQL mode (Class_SQL100: Form1.SQLTable_Data, SQLTable_Log, SQLUSR_List).
+-- Plain SQL that SQL Server and SQLite (the stand-in in stubs/SqlServer) both accept.
+-- Idx is written by the program (the article's Idx from the XML data), not an IDENTITY column.
+
+CREATE TABLE ARTLIST100 (
+    Idx BIGINT NOT NULL,
+    ArtNr NVARCHAR(255) NULL,
+    ArtText NVARCHAR(1000) NULL,
+    MaterialGroup NVARCHAR(255) NULL,
+    StockQty DECIMAL(18,4) NULL,
+    MinStockQty DECIMAL(18,4) NULL,
+    PR1 DECIMAL(18,4) NULL,
+    SumPR1 DECIMAL(18,4) NULL,
+    PR2 DECIMAL(18,4) NULL,
+    SumPR2 DECIMAL(18,4) NULL,
+    ScaleUnit NVARCHAR(255) NULL,
+    StorageLocation NVARCHAR(255) NULL,
+    Supplier NVARCHAR(255) NULL,
+    Note NVARCHAR(4000) NULL,
+    TextF1 NVARCHAR(1000) NULL,
+    TextF2 NVARCHAR(1000) NULL,
+    TextF3 NVARCHAR(1000) NULL,
+    TextF4 NVARCHAR(1000) NULL,
+    TextF5 NVARCHAR(1000) NULL,
+    TextF6 NVARCHAR(1000) NULL,
+    DT1 DATETIME NULL,
+    DT2 DATETIME NULL,
+    DT3 DATETIME NULL,
+    NUM1 DECIMAL(18,4) NULL,
+    NUM2 DECIMAL(18,4) NULL,
+    NUM3 DECIMAL(18,4) NULL,
+    CheckF1 BIT NULL,
+    CheckF2 BIT NULL,
+    CheckF3 BIT NULL,
+    ListF1 NVARCHAR(255) NULL,
+    ListF2 NVARCHAR(255) NULL,
+    ListF3 NVARCHAR(255) NULL,
+    Picture1 NVARCHAR(1000) NULL,
+    Partlist NVARCHAR(4000) NULL,
+    HomeDir NVARCHAR(1000) NULL,
+    Color1 NVARCHAR(255) NULL,
+    LockState NVARCHAR(255) NULL
+);
+
+CREATE TABLE LOGLIST100 (
+    Datum DATETIME NULL,
+    AppUser NVARCHAR(255) NULL,
+    Idx BIGINT NULL,
+    Artikel NVARCHAR(255) NULL,
+    Hist_ArtText NVARCHAR(1000) NULL,
+    Aktion NVARCHAR(1000) NULL,
+    Vorgang NVARCHAR(4000) NULL,
+    Id_Kst NVARCHAR(255) NULL
+);
+
+CREATE TABLE PELLERIX100USR (
+    SessionID NVARCHAR(255) NOT NULL
+);

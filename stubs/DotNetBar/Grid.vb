@@ -1,0 +1,27 @@
+' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
+' uses (002_weldetra/src). Grid: the DataGridViewX grid and its column types are the Windows Forms
+' DataGridView ones.
+
+Namespace DevComponents.DotNetBar.Controls
+
+    Public Class DataGridViewX
+        Inherits DataGridView
+    End Class
+
+    Public Class DataGridViewLabelXColumn
+        Inherits DataGridViewTextBoxColumn
+    End Class
+
+    Public Class DataGridViewButtonXColumn
+        Inherits DataGridViewButtonColumn
+    End Class
+
+    Public Class DataGridViewCheckBoxXColumn
+        Inherits DataGridViewCheckBoxColumn
+
+        Public Property Checked As Boolean
+        Public Property CheckState As CheckState
+        Public Property CheckValue As Object
+    End Class
+
+End Namespace
