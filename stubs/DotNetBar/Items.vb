@@ -198,6 +198,9 @@ Namespace DevComponents.DotNetBar
         Public Property PasswordChar As Char
         Public Property WatermarkColor As Color = SystemColors.GrayText
 
+        ''' <summary>As in a text box, the alignment is a HorizontalAlignment.</summary>
+        Public Shadows Property TextAlign As HorizontalAlignment
+
         Public Property TextBoxWidth As Integer
             Get
                 Return _textBoxWidth
@@ -226,8 +229,8 @@ Namespace DevComponents.DotNetBar
             Dim shown As String = Text
             If PasswordChar <> ControlChars.NullChar Then shown = New String(PasswordChar, Text.Length)
             Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis
-            If TextAlign = ContentAlignment.MiddleCenter Then flags = flags Or TextFormatFlags.HorizontalCenter
-            If TextAlign = ContentAlignment.MiddleRight Then flags = flags Or TextFormatFlags.Right
+            If TextAlign = HorizontalAlignment.Center Then flags = flags Or TextFormatFlags.HorizontalCenter
+            If TextAlign = HorizontalAlignment.Right Then flags = flags Or TextFormatFlags.Right
             TextRenderer.DrawText(e.Graphics, shown, Font, box, SystemColors.WindowText, flags)
             DrawGroupLine(e.Graphics)
         End Sub
@@ -236,7 +239,7 @@ Namespace DevComponents.DotNetBar
             Dim at As Point = Cursor.Position
             If Owner IsNot Nothing Then at = Owner.PointToScreen(Bounds.Location)
             MyBase.OnClick(e)
-            Dim box As New TextBox With {.Text = Text, .Width = Math.Max(Width, 80)}
+            Dim box As New TextBox With {.Text = Text, .Width = Math.Max(Width, 80), .TextAlign = TextAlign}
             If PasswordChar <> ControlChars.NullChar Then box.PasswordChar = PasswordChar
             Dim popup As New ToolStripDropDown With {.Padding = Padding.Empty}
             popup.Items.Add(New ToolStripControlHost(box) With {.AutoSize = False, .Size = box.Size})
