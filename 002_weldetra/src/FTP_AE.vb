@@ -14,7 +14,7 @@ Public Class FTP_AE
 
     Public Function FTPDownloadFile2007(filename As String, myIP As String, myUser As String, myPW As String, myName As String) As Boolean
         Dim request As Net.FtpWebRequest = Net.WebRequest.Create("ftp://" & myIP & "/" & filename)
-        request.Credentials = New Net.NetworkCredential(UserName, Password)
+        request.Credentials = New Net.NetworkCredential(myUser, myPW)
         request.KeepAlive = False
         request.UseBinary = True
         request.Proxy = Nothing

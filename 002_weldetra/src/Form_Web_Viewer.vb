@@ -92,7 +92,7 @@ Public Class Form_Web_Viewer
 
         Dim shortName As String = XMLinfo
 
-        Dim slashPosition As Integer = XMLinfo.LastIndexOf("\"c)        ' 11.03.2016
+        Dim slashPosition As Integer = XMLinfo.LastIndexOfAny({"\"c, "/"c})        ' 11.03.2016
         If slashPosition > 0 Then
             shortName = XMLinfo.Substring(slashPosition + 1)          '
         End If

@@ -27,6 +27,15 @@ Namespace My
 #End If
 #End Region
         
+        ' Mono saves a setting that still holds its default value as an empty value, which reads
+        ' back as an empty colour: each setting is given its value again so all are written.
+        Public Overrides Sub Save()
+            For Each p As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
                 
