@@ -38,6 +38,11 @@ Public Class Dialogs
         Return Me
     End Function
 
+    '''<summary>Drops the answers a failed test left queued.</summary>
+    Public Sub DropPending()
+        steps.Clear()
+    End Sub
+
     Public ReadOnly Property Pending As Integer
         Get
             Return steps.Count
@@ -55,10 +60,21 @@ Public Class Dialogs
         For i = Application.OpenForms.Count - 1 To 0 Step -1
             Dim f = Application.OpenForms(i)
             If Not f.Visible OrElse Not f.Modal Then Continue For
-            If steps.Count > 0 AndAlso steps.Peek()(f) Then
-                steps.Dequeue()
-                idleTicks = 0
-                Return
+            If steps.Count > 0 Then
+                Dim done As Boolean
+                Try
+                    done = steps.Peek()(f)
+                Catch ex As Exception
+                    ' A step that fails would run again on every tick: record it and close the dialog.
+                    Messages.Add("step failed: " & ex.Message)
+                    f.DialogResult = DialogResult.Cancel
+                    done = True
+                End Try
+                If done Then
+                    steps.Dequeue()
+                    idleTicks = 0
+                    Return
+                End If
             End If
             ' A dialog that no step accepts would hang the test: record it and close it,
             ' a message box at once, any other dialog after five seconds.

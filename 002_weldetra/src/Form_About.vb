@@ -17,7 +17,12 @@ Public Class Form_About
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("http://www.vendor.example/pellerix-lite-win.htm")
+        Try
+            Process.Start("http://www.vendor.example/pellerix-lite-win.htm")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6 finds xdg-open for a URL but does not run it, so it is started here.
+            Process.Start("xdg-open", "http://www.vendor.example/pellerix-lite-win.htm")
+        End Try
     End Sub
 
 End Class

@@ -176,9 +176,15 @@ Partial Public Class Form_Einstellungen
         Form1.Kennzeichen_Abgang = TB_Abgang.Text
         Form1.Kennzeichen_Zugang = TB_Zugang.Text
         Form1.Kennzeichen_Inventur = TB_Inv.Text
-        ' Currency and quantity formats are copied as plain text without a check.
+        ' Currency and quantity formats are copied as plain text without a check, and the grid
+        ' columns take them at once, as KonfigurationLaden sets them.
         Form1.Decimal_Currency = ComboBox_Currency.Text
         Form1._Decimal_Qty = TB_DecimalQty.Text
+        For Each c As String In {"PR1", "PR2", "SumPR1"}
+            Form1.DataGridViewX1.Columns(c).DefaultCellStyle.Format = Form1.Decimal_Currency
+        Next
+        Form1.DataGridViewX1.Columns("StockQty").DefaultCellStyle.Format = Form1._Decimal_Qty
+        Form1.DataGridViewX1.Columns("MinStockQty").DefaultCellStyle.Format = Form1._Decimal_Qty
 
         'Flag Warning Bestand in Outlook > kein Link aktivieren
         Form1.FlagWarningNegativeBestand = CheckBoxWarningBestand.Checked
@@ -296,7 +302,7 @@ Partial Public Class Form_Einstellungen
         End If
     End Sub
 
-    Private Sub ButtonDefault1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDefault1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault1.Click
         'Standardtexte Fenstertitle hinzufügen
 
         TBButtonAbgang.Text = "Abgang"
@@ -326,23 +332,23 @@ Partial Public Class Form_Einstellungen
         TbLagerplatzDelimiter.Text = "@"
     End Sub
 
-    Private Sub CheckBoxX_Abgang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxX_Abgang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX_Abgang.CheckedChanged
         TBButtonAbgang.Enabled = CheckBoxX_Abgang.Checked
     End Sub
 
-    Private Sub CheckBoxX_Zugang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxX_Zugang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX_Zugang.CheckedChanged
         TBButtonZugang.Enabled = CheckBoxX_Zugang.Checked
     End Sub
 
-    Private Sub CheckBoxX_Inventur_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxX_Inventur_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX_Inventur.CheckedChanged
         TBButtonInventur.Enabled = CheckBoxX_Inventur.Checked
     End Sub
 
-    Private Sub CheckBoxX_Umlag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxX_Umlag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX_Umlag.CheckedChanged
         TBButtonUmlagerung.Enabled = CheckBoxX_Umlag.Checked
     End Sub
 
-    Private Sub TB_TemplateArt_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB_TemplateArt_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_TemplateArt.ButtonCustomClick
 
         Dim myOD As New OpenFileDialog
         myOD.Title = "Öffnen..."
@@ -358,7 +364,7 @@ Partial Public Class Form_Einstellungen
         End If
     End Sub
 
-    Private Sub TB_TemplateLoc_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB_TemplateLoc_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_TemplateLoc.ButtonCustomClick
 
         Dim myOD As New OpenFileDialog
         myOD.Title = "Öffnen..."
@@ -372,16 +378,16 @@ Partial Public Class Form_Einstellungen
         End If
     End Sub
 
-    Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
         Dim myform As New Form_Legende
         myform.Show()
     End Sub
 
-    Private Sub CheckBoxX_LastBookingReport_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxX_LastBookingReport_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxX_LastBookingReport.CheckedChanged
         GroupPanel_LastBooking.Enabled = CheckBoxX_LastBookingReport.Checked
     End Sub
 
-    Private Sub ButtonX3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         Dim ofd As New OpenFileDialog
         ofd.Filter = "EXE Format (*.exe)|*.exe|All Files (*.*)|*.*"
         ofd.DefaultExt = "EXE"

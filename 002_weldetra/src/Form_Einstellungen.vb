@@ -6,9 +6,14 @@ Partial Public Class Form_Einstellungen
     ''' Every value is read from the main form or My.Settings each time the window loads, so the
     ''' window never shows stale values from an earlier opening.
     ''' </summary>
-    Private Sub Form_Einstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_Einstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim dc As System.Windows.Forms.DataGridViewColumn
+
+        ' Mono disables the main window while this dialog opens, and its controls then read as
+        ' disabled; it is enabled while the values are read (on Windows it already is).
+        Dim mainEnabled As Boolean = Form1.Enabled
+        Form1.Enabled = True
 
         ' The title reuses the main form's button caption, so both always read the same.
         Me.Text = Form1.BT_Config.Text
@@ -254,6 +259,9 @@ Partial Public Class Form_Einstellungen
         Me.TB_SQLLog.Text = Form1.SQLTable_Log
         Me.TB_SQLUser.Text = Form1.SQLUSR_List
         Me.TB_SQLUpdate.Text = Form1.SQLUpdateString1
+        ' OK writes the configuration to this file: the .ini of the open data file.
+        Me.LB_INIFile.Text = Form1.gb_FileNameINI
+        Form1.Enabled = mainEnabled
 
 
     End Sub

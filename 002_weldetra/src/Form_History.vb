@@ -222,8 +222,9 @@ Public Class Form_History
 #Region "Print"
 
     ''' <summary>
-    ''' Copies the grid's rows into DGV_Print and keeps the columns named in
-    ''' Form1._PrintingHistoryColumns (set by Form_HistorySettings). False when no column is left.
+    ''' Copies the grid's rows into DGV_Print, keeps the columns named in
+    ''' Form1._PrintingHistoryColumns (set by Form_HistorySettings) and makes DGV_Print the source
+    ''' of Form1's print document. False when no column is left.
     ''' </summary>
     Friend Function PreparePrintHistory() As Boolean
         DGV_Print.Columns.Clear()
@@ -242,7 +243,16 @@ Public Class Form_History
                 DGV_Print.Columns.Remove(column.Name)
             End If
         Next
-        Return DGV_Print.Columns.Count > 0
+        If DGV_Print.Columns.Count = 0 Then Return False
+
+        ' Form1's print document reads its source grid, header and user from these fields.
+        Form1.DruckQuelleDGV = DGV_Print
+        Form1.DruckHeader = "PELLERIX-Lite2 " & Class1.t_History_Details
+        If Not String.IsNullOrEmpty(Form1.BindingSourceLog.Filter) Then
+            Form1.DruckHeader = Form1.DruckHeader & "     Filter: " & Form1.BindingSourceLog.Filter
+        End If
+        Form1.DruckUserName = Form1.TextBoxUser.Text
+        Return True
     End Function
 
     Private Sub BT_Drucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Drucken.Click
@@ -252,14 +262,6 @@ Public Class Form_History
             MessageBox.Show(Class1.t_DruckspaltenDefinieren & "?", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
-
-        ' Form1's print document reads its source grid, header and user from these fields.
-        Form1.DruckQuelleDGV = DGV_Print
-        Form1.DruckHeader = "PELLERIX-Lite2 " & Class1.t_History_Details
-        If Not String.IsNullOrEmpty(Form1.BindingSourceLog.Filter) Then
-            Form1.DruckHeader = Form1.DruckHeader & "     Filter: " & Form1.BindingSourceLog.Filter
-        End If
-        Form1.DruckUserName = Form1.TextBoxUser.Text
 
         Dim pd As New PrintDialog
         pd.AllowSelection = False

@@ -8,6 +8,7 @@ Friend Module App
     Private uiThread As Thread
     Private window As Form1
     Friend Dialogs As Dialogs
+    Friend StartMessages As String()
     Friend ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "weldetra_tests_" & Guid.NewGuid().ToString("N"))
 
     ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
@@ -28,6 +29,7 @@ Friend Module App
         Using done As New ManualResetEventSlim
             work.Add(Sub()
                          Try
+                             If Dialogs IsNot Nothing Then Dialogs.DropPending()
                              body()
                          Catch ex As Exception
                              err = ex
@@ -66,6 +68,7 @@ Friend Module App
         If Not WaitFor(Function() Not String.IsNullOrEmpty(window.LabelItem_DataFile.Text) AndAlso Dialogs.Pending = 0 AndAlso Not AnyModal()) Then
             Throw New TimeoutException("weldetra did not start: " & String.Join(" / ", Dialogs.Messages))
         End If
+        StartMessages = Dialogs.Messages.ToArray()
         Return window
     End Function
 
@@ -92,6 +95,7 @@ Friend Module App
             table.Rows.Add(row)
         Next
         table.WriteXml(file)
+        IO.File.Delete(file & ".~")
         Form1.DT_Artikel.Clear()
         Form1.DT_LogFile.Clear()
         Dim opener As New Form_Open

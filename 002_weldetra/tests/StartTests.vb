@@ -7,7 +7,7 @@ Public Class StartTests
                     Dim f = App.Main()
                     Assert.True(f.LabelDemo.Visible)
                     Assert.Equal(Environment.UserName, f.TextBoxUser.Text)
-                    Assert.Contains(App.Dialogs.Messages, Function(m) m.Contains("Lizenz Infos REGLICENSE.DAT nicht gefunden"))
+                    Assert.Contains(App.StartMessages, Function(m) m.Contains("Lizenz Infos REGLICENSE.DAT nicht gefunden"))
 
                     Dim file = App.Open("start.xml", {"A100", "Schraube", 5D}, {"A200", "Mutter", 7D})
                     Assert.Equal(file, f.LabelItem_DataFile.Text)
