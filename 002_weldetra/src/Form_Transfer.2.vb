@@ -55,6 +55,10 @@ Partial Public Class Form_Transfer
             DS1.Tables("Datenquellen").Clear()
             DS1.Tables("Datenquellen").ReadXml(datei)
         End If
+        ' Do_Transfer reads the sources from this grid's rows; under Mono the grid on the hidden tab
+        ' gives its cells no values until it is bound again to the now filled source.
+        Me.DGVDataQuellen.DataSource = Nothing
+        Me.DGVDataQuellen.DataSource = Me.BindingSourceDataQuellen
 
         ' Clear runs before ReadXml, so a missing or unreadable error file leaves the table empty,
         ' not holding old rows. The failure is only reported in debug mode.
@@ -139,6 +143,9 @@ Partial Public Class Form_Transfer
                 row("Vorgang") = fields(7)
                 ' The ninth field, the article text, is optional. Further fields are ignored.
                 If fields.Length >= 9 Then row("ArtText") = fields(8)
+                ' Under Mono the last added row is not committed by the binding source's EndEdit
+                ' and is lost at the first booking.
+                row.EndEdit()
 
             Catch ex As Exception
                 If Form1.Button_DebugMode.Checked Then MessageBox.Show(ex.Message, "ReadCSSVFile")

@@ -59,7 +59,7 @@ Public Class Form_Web_Viewer
 
         ping = myFTP                    ' Extract Host Adress
 
-        Dim shPosition As Integer = ping.IndexOf("/"c)        '11.03.2016
+        Dim shPosition As Integer = ping.IndexOfAny({"/"c, ":"c})        '11.03.2016 (a ":port" is no part of the host)
         If shPosition > 0 Then
             ping = ping.Substring(0, shPosition)                   '
         End If
@@ -147,7 +147,12 @@ Public Class Form_Web_Viewer
                 DRV = BS_WebViewer.Current
                 spx = ParseValueDRV(DRV, "FTP_WebServer")                      ' AnsiString
                 Try
-                    System.Diagnostics.Process.Start(spx)                 'Web Adresse (as AnsiString)
+                    ' Mono 6.8 no longer hands a URL to xdg-open by itself (mono/mono#19836).
+                    If Environment.OSVersion.Platform = PlatformID.Unix Then
+                        System.Diagnostics.Process.Start("xdg-open", """" & spx & """")
+                    Else
+                        System.Diagnostics.Process.Start(spx)                 'Web Adresse (as AnsiString)
+                    End If
                 Catch ex As Exception
                     MessageBox.Show(ex.Message & " #160914.1209 ERROR", "Web Viewer Browser Call", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try

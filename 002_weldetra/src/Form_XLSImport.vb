@@ -352,7 +352,7 @@ Public Class Form_XLSImport
 
         xxx = True
 
-        For Each line As String In System.IO.File.ReadAllLines(myFile, System.Text.Encoding.Default)
+        For Each line As String In System.IO.File.ReadAllLines(myFile, System.Text.Encoding.GetEncoding(1252))
             pathArray = line.Split(xDelimiter)
 
             ' The first line fixes the column count. For example, a 5-field header gives columns 0
