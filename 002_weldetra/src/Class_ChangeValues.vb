@@ -29,6 +29,10 @@ Public Class Class_ChangeValues
                 drv.Item(myField) = DBNull.Value
             End If
             drv.EndEdit()
+            If Form1.OpenMode = Form1.OpenModeSQL Then
+                Dim mySQL As New Class_SQL100
+                mySQL.SQLUpdateItem_Fieldx(myIDX, myField, myValue)
+            End If
         Next
         Form1.Cursor = Cursors.Default
     End Sub

@@ -43,6 +43,7 @@ Public Class Form_History
     Private Sub Form_History_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         DataGridViewLog.DataSource = Nothing
         Form1.BindingSourceLog.RemoveFilter()
+        ReadWholeSqlLog()
     End Sub
 
     Private Sub ShowFilterState()
@@ -116,6 +117,15 @@ Public Class Form_History
     Friend Sub RemoveHistoryFilter()
         FilterTextInput = ""
         ApplyFilter("", "")
+        ReadWholeSqlLog()
+    End Sub
+
+    ''' <summary>In SQL mode the whole log is read again after a period read only part of it.</summary>
+    Private Shared Sub ReadWholeSqlLog()
+        If Form1.OpenMode = Form1.OpenModeSQL Then
+            Dim mySQL As New Class_SQL100
+            mySQL.SQLReadTable(Form1.SQLTable_Log, Form1.DT_LogFile)
+        End If
     End Sub
 
     Friend Shared Function BuildTextFilter(ByVal myInput As String) As String
@@ -177,6 +187,11 @@ Public Class Form_History
         Dim f As New Form_HistoryZeitraum
         f.Text = Class1.t_Zeitraum
         If f.ShowDialog() = DialogResult.OK AndAlso Not String.IsNullOrEmpty(f.xFilterDate) Then
+            ' In SQL mode the log of the period is read from the server first.
+            If Form1.OpenMode = Form1.OpenModeSQL Then
+                Dim mySQL As New Class_SQL100
+                mySQL.SQLReadTableZeitraum(Form1.SQLTable_Log, Form1.DT_LogFile, f.xFilterDate)
+            End If
             SetZeitraumFilter(f.xFilterDate)
         End If
         f.Dispose()

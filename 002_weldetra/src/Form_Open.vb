@@ -110,6 +110,7 @@ Public Class Form_Open
         ' article table.
         Form1.LabelItem_DataFile.Text = IO.Path.Combine(Form1.DataPfad, Form1.SQLTable_Data)
         If IO.File.Exists(Form1.LabelItem_DataFile.Text & ".conf") Then ReadConfFile(Form1.LabelItem_DataFile.Text & ".conf")
+        Form1.PanelEx_Sql.Visible = True
         LoadConfiguration()
         Return True
     End Function
@@ -131,6 +132,7 @@ Public Class Form_Open
         Form1.DataPfad = myDataPfad
         Form1.LabelItem_DataFile.Text = ""
         Form1.LabelLanViewer.Visible = False
+        Form1.PanelEx_Sql.Visible = False
         Form1.DT_Artikel.Clear()
         Form1.DT_LogFile.Clear()
     End Sub

@@ -1,0 +1,298 @@
+' SQL mode (issue 16): the SQL jobs of weldetra against the SQL Server stand-in (stubs/SqlServer),
+' which each test starts on a free loopback port with the schema of 002_weldetra/sql/create-tables.sql
+' and the connection file the program reads (Form1.gbConnectionFileName).
+Imports System.Data.SqlClient
+Imports System.Runtime.CompilerServices
+
+Public Class SqlTests
+
+    <Fact>
+    Public Sub TransferWritesArticlesAndLogOnceAndNeedsTheConnectionFile()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    App.Open("transfer.xml", {"A100", "Schraube", 5D}, {"A200", "Mutter", 7.5D}, {"A300", "Scheibe", 0D})
+                    Dim history As New Class_History(f.TextBoxUser.Text, New Date(2024, 3, 1, 10, 30, 0))
+                    history.UpdateHistorie("zugang", 2, "A200", "Mutter", "2", "7.5", "Lieferung")
+                    Dim seen = App.Dialogs.Messages.Count
+                    IO.File.Delete(Form1.gbConnectionFileName)
+                    App.Dialogs.Answer(DialogResult.OK)
+                    f.ButtonItem24.PerformClick()
+                    Assert.Equal(Form1.OpenModeXmlFile, Form1.OpenMode)
+
+                    Using server As New SqlStandIn
+                        ' Both question boxes are answered, then the closing of the main window that
+                        ' the program asks for (a restart in SQL mode) is refused by the test.
+                        App.Dialogs.Answer(DialogResult.OK).Answer(DialogResult.Yes).Answer(DialogResult.OK)
+                        SqlStandIn.KeepMainOpen(Sub() f.ButtonItem24.PerformClick())
+                        Assert.Equal(Form1.OpenModeSQL, Form1.OpenMode)
+                        Assert.Equal({"A100|Schraube|5", "A200|Mutter|7.5", "A300|Scheibe|0"},
+                                     server.Rows("SELECT ArtNr, ArtText, StockQty FROM ARTLIST100 ORDER BY Idx"))
+                        Dim log = server.Rows("SELECT Datum, AppUser, Idx, Artikel, Aktion, Vorgang FROM LOGLIST100")
+                        Assert.Equal(Form1.DT_LogFile.Rows.Count, log.Count)
+                        Assert.Contains(String.Join("|", {"2024-03-01 10:30:00", f.TextBoxUser.Text, "2", "A200", Form1.Kennzeichen_Zugang & "2 (7.5)", "Lieferung"}), log)
+
+                        ' Opened as an XML file again: the table with rows refuses a second transfer.
+                        Form1.OpenMode = Form1.OpenModeXmlFile
+                        App.Dialogs.Answer(DialogResult.OK).Answer(DialogResult.Yes).Answer(DialogResult.OK).Answer(DialogResult.OK)
+                        SqlStandIn.KeepMainOpen(Sub() f.ButtonItem24.PerformClick())
+                        Assert.Equal(3, server.Rows("SELECT Idx FROM ARTLIST100").Count)
+                        Assert.Equal(log.Count, server.Rows("SELECT Idx FROM LOGLIST100").Count)
+                    End Using
+                    Assert.Equal({"#1610100901 ERROR. SQL INI Datei nicht vorhanden!" & vbNewLine & vbNewLine & Form1.gbConnectionFileName,
+                                  "Artikel- und Logdateien nach SQL übertragen?", "Sind Sie sicher?", "Transfer vollzogen! Bitte Anwendung neu mit SQL Anmeldung starten!",
+                                  "Artikel- und Logdateien nach SQL übertragen?", "Sind Sie sicher?",
+                                  "#1610100947 ERROR. SQL Tabelle enthält bereits Daten! Vorgang wird abbgebrochen." & vbNewLine & vbNewLine & Form1.SQLTable_Data, "User Aborting!"},
+                                 App.Dialogs.Messages.Skip(seen).Select(Function(m) m.Split({vbNewLine & vbNewLine & "Achung"}, StringSplitOptions.None)(0)))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SessionsAreListedAndDeletedOneOrAll()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    App.Open("sessions.xml", {"A100", "Schraube", 5D})
+                    Using server As New SqlStandIn
+                        For Each s In {"01.03.2024 08:00:00|anna|PC1", "01.03.2024 09:00:00|bert|PC2", "01.03.2024 10:00:00|carl|PC3"}
+                            server.Execute("INSERT INTO PELLERIX100USR (SessionID) VALUES (@p0)", s)
+                        Next
+                        Dim seen = App.Dialogs.Messages.Count
+                        App.Dialogs.Answer(DialogResult.OK)
+                        f.ButtonItem25.PerformClick()
+
+                        server.EnterSqlMode()
+                        Dim listed, afterOne As New List(Of String)
+                        ' The clicks run after the dialog's step, so their questions are the next steps.
+                        App.Dialogs.Expect(Of Form_SQLUserAdministration)(
+                            Sub(d)
+                                listed.AddRange(d.BindingSourceUser.Cast(Of DataRowView).Select(Function(r) CStr(r("SessionID"))))
+                                d.BeginInvoke(Sub()
+                                                  d.BindingNavigatorDeleteItem.PerformClick()
+                                                  afterOne.AddRange(d.BindingSourceUser.Cast(Of DataRowView).Select(Function(r) CStr(r("SessionID"))))
+                                                  d.BT_KillUser.PerformClick()
+                                              End Sub)
+                            End Sub).Answer(DialogResult.Yes).Answer(DialogResult.Yes).Answer(DialogResult.OK)
+                        f.ButtonItem25.PerformClick()
+                        Assert.Equal({"01.03.2024 08:00:00|anna|PC1", "01.03.2024 09:00:00|bert|PC2", "01.03.2024 10:00:00|carl|PC3"}, listed)
+                        Assert.Equal({"01.03.2024 09:00:00|bert|PC2", "01.03.2024 10:00:00|carl|PC3"}, afterOne)
+                        Assert.Empty(server.Rows("SELECT SessionID FROM PELLERIX100USR"))
+                        Assert.Equal({"SQL Mode only!", "Wirklich löeschen? Sind Sie sicher?", "Wirklich löeschen? Sind Sie sicher?", "Alle aktiven Benutzereinträge zurückgesetzt. Bitte Anwendung schliessen und neu starten!"},
+                                     App.Dialogs.Messages.Skip(seen))
+                    End Using
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsDeleteTheSqlTablesRowsOnlyForTheLoggedInUser()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    App.Open("sqldelete.xml", {"A100", "Schraube", 5D})
+                    Using server As New SqlStandIn
+                        server.Execute("INSERT INTO ARTLIST100 (Idx, ArtNr, StockQty) VALUES (@p0, @p1, @p2)", 1L, "A100", 5D)
+                        server.Execute("INSERT INTO LOGLIST100 (Datum, AppUser, Idx, Artikel) VALUES (@p0, @p1, @p2, @p3)", Date.Now, "anna", 1L, "A100")
+                        server.Execute("INSERT INTO PELLERIX100USR (SessionID) VALUES (@p0)", "anna")
+                        server.EnterSqlMode()
+                        Dim counts As New List(Of Integer)
+                        Dim reachable As Boolean
+                        Dim count = Sub() counts.Add(server.Rows("SELECT Idx FROM ARTLIST100 UNION ALL SELECT Idx FROM LOGLIST100 UNION ALL SELECT 0 FROM PELLERIX100USR").Count)
+                        Dim seen = App.Dialogs.Messages.Count
+                        App.Dialogs.Expect(Of Form_Einstellungen)(
+                            Sub(d)
+                                ' The SQL page, enabled by the main window's SQL panel.
+                                d.SuperTabControl1.SelectedTabIndex = d.SuperTabControl1.Tabs.IndexOf(d.SuperTabItem10)
+                                reachable = d.ButtonX4.CanSelect
+                                d.BeginInvoke(Sub()
+                                                  d.ButtonX4.PerformClick()
+                                                  count()
+                                                  d.ButtonX4.PerformClick()
+                                                  count()
+                                                  d.DialogResult = DialogResult.Cancel
+                                              End Sub)
+                            End Sub).
+                            Answer(DialogResult.Yes).Expect(Of Form)(Sub(b) TypeUser(b, "someone else")).Answer(DialogResult.OK).
+                            Answer(DialogResult.Yes).Expect(Of Form)(Sub(b) TypeUser(b, f.TextBoxUser.Text))
+                        f.BT_Config.PerformClick()
+                        Assert.True(reachable)
+                        Assert.Equal({"Wirklich löeschen? Sind Sie sicher?", "User falsch. Löschen verweigert!", "Wirklich löeschen? Sind Sie sicher?"}, App.Dialogs.Messages.Skip(seen))
+                        Assert.Equal({3, 0}, counts)
+                    End Using
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BulkChangeOfMarkedRowsReachesTheServer()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    App.Open("sqlchange.xml", {"A100", "Schraube", 5D}, {"A200", "Mutter", 2D}, {"A300", "Scheibe", 1D})
+                    Using server As New SqlStandIn
+                        server.EnterSqlMode()
+                        Dim sql As New Class_SQL100
+                        For Each r As DataRowView In f.BindingSource1
+                            sql.Write2SQL_Data(r)
+                        Next
+                        f.DataGridViewX1.ClearSelection()
+                        f.DataGridViewX1.Rows(0).Selected = True
+                        f.DataGridViewX1.Rows(2).Selected = True
+                        Dim marked = {f.DataGridViewX1.Rows(0).Cells("ArtNr").Value.ToString, f.DataGridViewX1.Rows(2).Cells("ArtNr").Value.ToString}
+
+                        App.Dialogs.Expect(Of Form_Input_Box)(Sub(d)
+                                                                  d.TextBoxX1.Text = "rot"
+                                                                  d.BT_OK.PerformClick()
+                                                              End Sub).Answer(DialogResult.Yes)
+                        f.BT_ChangeF3.PerformClick()
+                        Dim expected = {"A100", "A200", "A300"}.Select(Function(a) a & If(marked.Contains(a), "|rot", "|"))
+                        Assert.Equal(expected, server.Rows("SELECT ArtNr, TextF3 FROM ARTLIST100 ORDER BY ArtNr"))
+
+                        ' A date goes as the date the row holds, whatever the culture's display text.
+                        f.DataGridViewX1.ClearSelection()
+                        f.DataGridViewX1.Rows(1).Selected = True
+                        App.Dialogs.Expect(Of Form_Datum)(Sub(d)
+                                                              d.DateTimeInput1.Value = New Date(2024, 3, 15)
+                                                              d.Button_OK.PerformClick()
+                                                          End Sub).Answer(DialogResult.Yes)
+                        f.BT_ChangeDT2.PerformClick()
+                        Dim changed = f.DataGridViewX1.Rows(1).Cells("ArtNr").Value.ToString
+                        Assert.Equal({changed & "|2024-03-15 00:00:00"}, server.Rows("SELECT ArtNr, DT2 FROM ARTLIST100 WHERE DT2 IS NOT NULL"))
+                        Assert.Equal(0, App.Dialogs.Pending)
+                    End Using
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HistoryPeriodReadsTheLogRowsOfThePeriodOnly()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    App.Open("sqlperiod.xml", {"A100", "Schraube", 5D})
+                    Using server As New SqlStandIn
+                        server.EnterSqlMode()
+                        ' In SQL mode each history row is written to the server as it is made.
+                        Dim thisYear = New Date(Date.Today.Year, 1, 1, 9, 0, 0)
+                        Call New Class_History("anna", thisYear.AddYears(-1).AddMonths(11)).UpdateHistorie("zugang", 1, "A100", "Schraube", "1", "1", "alt")
+                        Call New Class_History("anna", thisYear).UpdateHistorie("zugang", 1, "A100", "Schraube", "2", "3", "neu")
+                        Call New Class_History("anna", thisYear.AddYears(1)).UpdateHistorie("zugang", 1, "A100", "Schraube", "3", "6", "zukunft")
+                        Assert.Equal(3, server.Rows("SELECT Idx FROM LOGLIST100").Count)
+
+                        Dim period As New Form_HistoryZeitraum
+                        period.CheckBoxX_Year.Checked = True
+                        Assert.True(New Class_SQL100().SQLReadTableZeitraum(Form1.SQLTable_Log, Form1.DT_LogFile, period.xFilterDate))
+                        period.Dispose()
+                        Assert.Equal({"neu"}, Form1.DT_LogFile.Rows.Cast(Of DataRow).Select(Function(r) r("Vorgang")))
+                    End Using
+                End Sub)
+    End Sub
+
+    ''' <summary>The input box of Microsoft.VisualBasic is a plain form with one text box.</summary>
+    Private Shared Sub TypeUser(box As Form, user As String)
+        box.Controls.OfType(Of TextBox)().First().Text = user
+        box.DialogResult = DialogResult.OK
+    End Sub
+End Class
+
+''' <summary>
+''' The SQL Server stand-in on a free loopback port with a fresh database holding the schema, and the
+''' connection file pointing at it. Dispose stops it, removes the file and puts back the SQL state of
+''' Form1 (open mode, connection string, data folder, abort flag) as it was.
+''' </summary>
+Friend Class SqlStandIn
+    Implements IDisposable
+
+    Private ReadOnly server As Process
+    Friend ReadOnly ConnectionString As String
+    Private ReadOnly oldMode As Integer = Form1.OpenMode
+    Private ReadOnly oldConnection As String = Form1.SQLConnectionstringNeu
+    Private ReadOnly oldDataPfad As String = Form1.DataPfad
+
+    Friend Sub New(<CallerFilePath> Optional source As String = "")
+        ' CodeBase names the built file (the test runner may run a shadow copy).
+        Dim here = New DirectoryInfo(Path.GetDirectoryName(New Uri(GetType(SqlStandIn).Assembly.CodeBase).LocalPath))
+        ' The solution's own output (stubs/SqlServer/bin/Debug/net48, as tests/bin/Debug/net48) or an
+        ' --artifacts-path build (<artifacts>/bin/SqlServer/debug, as bin/weldetra.Tests/debug).
+        Dim exe = FindUp(here.FullName, Path.Combine("stubs", "SqlServer", "bin", here.Parent.Name, here.Name, "SqlServer.exe"))
+        If exe Is Nothing Then exe = FindUp(here.FullName, Path.Combine("SqlServer", here.Name, "SqlServer.exe"))
+        If exe Is Nothing Then Throw New FileNotFoundException("SqlServer.exe not built (stubs/SqlServer)")
+        Dim schema = Path.Combine("002_weldetra", "sql", "create-tables.sql")
+        schema = If(FindUp(here.FullName, schema), FindUp(Path.GetDirectoryName(source), schema))
+
+        Dim db = Path.Combine(App.Folder, "sql_" & Guid.NewGuid().ToString("N") & ".db")
+        server = Process.Start(New ProcessStartInfo(exe, "0 """ & db & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            ' "SqlServer stand-in listening on <host>,<port> with database ..."
+            Dim address = server.StandardOutput.ReadLine().Split(" "c)(4)
+            ConnectionString = "Data Source=" & address & ";Initial Catalog=weldetra;Integrated Security=False;User ID=sa;Password=x"
+            Execute(File.ReadAllText(schema))
+        Catch
+            server.Kill()
+            Throw
+        End Try
+        File.WriteAllLines(Form1.gbConnectionFileName, {"SQL_Connection: " & ConnectionString, "SQL_SharedFolder: " & App.Folder})
+    End Sub
+
+    Private Shared Function FindUp(start As String, relative As String) As String
+        Dim d = New DirectoryInfo(start)
+        Do While d IsNot Nothing
+            If File.Exists(Path.Combine(d.FullName, relative)) Then Return Path.Combine(d.FullName, relative)
+            d = d.Parent
+        Loop
+        Return Nothing
+    End Function
+
+    Friend Sub Execute(sql As String, ParamArray values As Object())
+        Using c As New SqlConnection(ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a SELECT, each as its values joined with "|".</summary>
+    Friend Function Rows(sql As String) As List(Of String)
+        Dim t As New DataTable
+        Using a As New SqlDataAdapter(sql, ConnectionString)
+            a.Fill(t)
+        End Using
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray.Select(AddressOf Text))).ToList()
+    End Function
+
+    ''' <summary>A value as the tests compare it: dates as yyyy-MM-dd HH:mm:ss, numbers invariant.</summary>
+    Friend Shared Function Text(v As Object) As String
+        If TypeOf v Is Date Then Return CDate(v).ToString("yyyy-MM-dd HH:mm:ss")
+        If TypeOf v Is Decimal Then Return CDec(v).ToString("0.####", Globalization.CultureInfo.InvariantCulture)
+        Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' The state the SQL start leaves with a licence for more users: connection file read, open mode
+    ''' SQL, the main window's SQL panel shown (the settings' SQL page is enabled only with it).
+    ''' </summary>
+    Friend Sub EnterSqlMode()
+        Assert.True(New Class_SQL100().ReadSQLIni(Form1.gbConnectionFileName))
+        Form1.OpenMode = Form1.OpenModeSQL
+        Global.My.MyProject.Forms.Form1.PanelEx_Sql.Visible = True
+    End Sub
+
+    ''' <summary>Runs a job that closes the main window (to restart it) and refuses the close.</summary>
+    Friend Shared Sub KeepMainOpen(job As Action)
+        Dim refuse As FormClosingEventHandler = Sub(s, e) e.Cancel = True
+        AddHandler Global.My.MyProject.Forms.Form1.FormClosing, refuse
+        Try
+            job()
+        Finally
+            RemoveHandler Global.My.MyProject.Forms.Form1.FormClosing, refuse
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(Form1.gbConnectionFileName)
+        Form1.OpenMode = oldMode
+        Form1.SQLConnectionstringNeu = oldConnection
+        Form1.DataPfad = oldDataPfad
+        Form1._ErrorHandlerFileOpen = False
+        Global.My.MyProject.Forms.Form1.PanelEx_Sql.Visible = False
+        SqlConnection.ClearAllPools()
+        If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
+        server.Dispose()
+    End Sub
+End Class
