@@ -224,6 +224,7 @@ Public Class Form_UserAdministration
 
                 myDRV.EndEdit()
                 Me.BS_UserList.EndEdit()
+                Me.BS_UserList.ResetBindings(False)
             End If
         End If
     End Sub
@@ -239,7 +240,7 @@ Public Class Form_UserAdministration
                 Dim dgvRow As DataGridViewRow
 
                 For Each dgvRow In Me.DataGridViewX1.SelectedRows
-                    Me.DataGridViewX1.Rows.Remove(dgvRow)
+                    Me.BS_UserList.Remove(dgvRow.DataBoundItem)
                 Next
                 Me.DataGridViewX1.EndEdit()
                 Cursor = Cursors.Default
