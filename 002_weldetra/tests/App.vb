@@ -102,4 +102,22 @@ Friend Module App
         If Not opener.OpenXmlFile(file) Then Throw New InvalidOperationException("open failed: " & String.Join(" / ", Dialogs.Messages))
         Return file
     End Function
+
+    ''' <summary>Mono's file dialog is a Form: type the full name into its file name box and press
+    ''' its accept button (Open, Save).</summary>
+    Friend Sub PickFile(d As Form, file As String)
+        Dim box = FindCombo(d)
+        Assert.NotNull(box)
+        box.Text = file
+        DirectCast(d.AcceptButton, Button).PerformClick()
+    End Sub
+
+    Private Function FindCombo(c As Control) As ComboBox
+        For Each child As Control In c.Controls
+            If TypeOf child Is ComboBox AndAlso DirectCast(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Return DirectCast(child, ComboBox)
+            Dim inner = FindCombo(child)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
 End Module

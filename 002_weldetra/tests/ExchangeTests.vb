@@ -19,7 +19,7 @@ Public Class ExchangeTests
                                                               x.RadioButton1.Checked = True
                                                               x.BeginInvoke(New Action(AddressOf x.BT_ExportSelected.PerformClick))
                                                           End Sub)
-                    App.Dialogs.Expect(Of Form)(Sub(d) PickFile(d, csv))
+                    App.Dialogs.Expect(Of Form)(Sub(d) App.PickFile(d, csv))
                     App.Dialogs.Answer(DialogResult.OK)
                     App.Dialogs.Expect(Of Form_XLSExport)(Sub(x) x.Close())
                     f.BT_XLSExport.PerformClick()
@@ -36,7 +36,7 @@ Public Class ExchangeTests
                                                               x.CB_AutoExit1.Checked = True
                                                               x.BeginInvoke(New Action(AddressOf x.ButtonX1.PerformClick))
                                                           End Sub)
-                    App.Dialogs.Expect(Of Form)(Sub(d) PickFile(d, csv))
+                    App.Dialogs.Expect(Of Form)(Sub(d) App.PickFile(d, csv))
                     App.Dialogs.Answer(DialogResult.OK)
                     App.Dialogs.Expect(Of Form_XLSImport)(Sub(x) x.BeginInvoke(New Action(AddressOf x.ButtonX_Import.PerformClick)))
                     App.Dialogs.Answer(DialogResult.Yes)
@@ -61,7 +61,7 @@ Public Class ExchangeTests
                     f.BindingSource1.Filter = "ArtNr <> 'X2'"
                     Dim xml = Path.Combine(App.Folder, "export.xml")
 
-                    App.Dialogs.Expect(Of Form)(Sub(d) PickFile(d, xml))
+                    App.Dialogs.Expect(Of Form)(Sub(d) App.PickFile(d, xml))
                     f.ButtonItem27.PerformClick()
 
                     Dim back As New DataSet
@@ -268,21 +268,4 @@ Public Class ExchangeTests
         End Sub
     End Class
 
-    ''' <summary>Mono's file dialog is a Form: type the full name into its file name box and press
-    ''' its accept button.</summary>
-    Private Shared Sub PickFile(d As Form, file As String)
-        Dim box = FindCombo(d)
-        Assert.NotNull(box)
-        box.Text = file
-        DirectCast(d.AcceptButton, Button).PerformClick()
-    End Sub
-
-    Private Shared Function FindCombo(c As Control) As ComboBox
-        For Each child As Control In c.Controls
-            If TypeOf child Is ComboBox AndAlso DirectCast(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Return DirectCast(child, ComboBox)
-            Dim inner = FindCombo(child)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
-    End Function
 End Class
