@@ -97,6 +97,7 @@ Public Class Class_Buchen
         Dim myActivityLog As New Class_History(user, DateTime1)
         myActivityLog.UpdateHistorie("abgang", CInt(CurrentAdv.Item("Idx").ToString), CStr(CurrentAdv.Item("ArtNr")), _
 ParseValueDRV(CurrentAdv, "ArtText"), Value1.ToString, CStr(CurrentAdv.Item("StockQty")), Vorgang, myIdKst)
+        SaveLastBooking("abgang", user, DateTime1, CurrentAdv, Value1.ToString, Vorgang, myIdKst)
 
         Return True
 
@@ -155,6 +156,7 @@ ParseValueDRV(CurrentAdv, "ArtText"), Value1.ToString, CStr(CurrentAdv.Item("Sto
         Dim myActivityLog As New Class_History(user, DateTime1)
         myActivityLog.UpdateHistorie("zugang", CInt(CurrentAdv.Item("Idx").ToString), CStr(CurrentAdv.Item("ArtNr")), _
 ParseValueDRV(CurrentAdv, "ArtText"), Value1.ToString, CStr(CurrentAdv.Item("StockQty")), Vorgang, myIdKst)
+        SaveLastBooking("zugang", user, DateTime1, CurrentAdv, Value1.ToString, Vorgang, myIdKst)
 
         Return True
     End Function
@@ -248,8 +250,23 @@ ParseValueDRV(CurrentAdv, "ArtText"), Value1.ToString, CStr(CurrentAdv.Item("Sto
         Dim myActivityLog As New Class_History(user, DateTime1)
         myActivityLog.UpdateHistorie("inventur", CInt(CurrentAdv.Item("Idx").ToString), CStr(CurrentAdv.Item("ArtNr")), _
         ParseValueDRV(CurrentAdv, "ArtText"), xwert, BestandString, TextInventur, TextDiffValue)
+        SaveLastBooking("inventur", user, DateTime1, CurrentAdv, xwert, Vorgang, "")
         Return True
 
     End Function
+
+    ''' <summary>
+    ''' With the setting LastBookingReporting on, each booking overwrites the last booking file
+    ''' (Class_LastBooking) with the booked article, the quantity and the two input fields.
+    ''' </summary>
+    Private Sub SaveLastBooking(ByVal typ As String, ByVal user As String, ByVal DateTime1 As Date, ByVal CurrentAdv As DataRowView, ByVal menge As String, ByVal input1 As String, ByVal input2 As String)
+        If Not Form1._LastBooking_Reporting Then Exit Sub
+        Try
+            Dim LastBooking As New Class_LastBooking
+            LastBooking.SaveLastBookingFile(Form1._LastBooking_FileName, typ, user, DateTime1, CurrentAdv, menge, input1, input2)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Last Booking File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
 End Class
 End Namespace

@@ -155,8 +155,9 @@ Public Class Class_History
 
         End Select
 
-        ' Commits the added row to the log table before it is passed to the SQL writer.
-        Form1.BindingSourceLog.EndEdit()
+        ' Commits the added row to the log table before it is passed to the SQL writer (the row
+        ' itself: under Mono the BindingSource's EndEdit ends the current row, not the new one).
+        row.EndEdit()
 
         ' Only SQL mode writes each row immediately. In file mode the table is saved with the .log
         ' file in DoSpeichernFunction.
@@ -184,7 +185,7 @@ Public Class Class_History
         row("Aktion") = F_Aktion
         row("Vorgang") = F_Vorgang
 
-        Form1.BindingSourceLog.EndEdit()
+        row.EndEdit()
 
         If Form1.OpenMode = Form1.OpenModeSQL Then
             Dim mySQL As New Class_SQL100

@@ -200,6 +200,7 @@ Public Class Form_Schnellbuchen
                     ' or more.
                     If Form1.LabelDemo.Visible And Form1.BindingSource1.Count >= Form1.DEMOMax Then
                         MessageBox.Show("Demoversion speichert maximal " & Form1.DEMOMax.ToString & " Datensätze" & vbCrLf & "Bitte führen Sie einen Upgrade auf die Vollversion durch!", "FREE Demo Version LIMIT", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        Clear_InputFields()
                         Exit Sub
                     End If
                     TB_AText.Text = InputBox(Label_ArtText.Text)

@@ -15,6 +15,19 @@ Namespace DevComponents.DotNetBar
         Inherits ToolStripMenuItem
 
         Private _beginGroup As Boolean
+        Private _enabled As Boolean = True
+
+        ''' <summary>The item's own flag, as a DotNetBar item keeps it: a ToolStripItem reports False
+        ''' while its owner is disabled, as Mono's main window is while a dialog is open.</summary>
+        Public Overrides Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                MyBase.Enabled = value
+            End Set
+        End Property
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property SubItems As ToolStripItemCollection
