@@ -21,6 +21,18 @@ Partial Public Class Form1
 
         Dim myGridColumn As System.Windows.Forms.DataGridViewColumn
 
+        ' Under Mono a column's InheritedStyle is its own style alone, without font and colour: the
+        ' headers then take the grid's default style.
+        Dim HeaderStyle = Function(c As DataGridViewColumn) If(c.InheritedStyle.Font Is Nothing, DruckQuelleDGV.DefaultCellStyle, c.InheritedStyle)
+
+        ' Mono's printer page (not its preview) places and sizes text in points where its unit is
+        ' 1/100 inch, so text lands too large and too far out, or clipped away in its cell. Points
+        ' scaled by 0.72 are 1/100 inch for lines and text alike.
+        If Not PrintDocument1.PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        End If
+
         PointY = CShort(e.MarginBounds.Top)
         PointX = CShort(e.MarginBounds.Left)
 
@@ -41,7 +53,7 @@ Partial Public Class Form1
                 ' Each pass overwrites the height, so the last column's header, wrapped to that
                 ' column's width, sets the height of the header band and of every data row. The
                 ' +11 is padding.
-                arrColumnHeight = CShort(e.Graphics.MeasureString(myGridColumn.HeaderText, myGridColumn.InheritedStyle.Font, PointWidth).Height + 11)
+                arrColumnHeight = CShort(e.Graphics.MeasureString(myGridColumn.HeaderText, HeaderStyle(myGridColumn).Font, PointWidth).Height + 11)
 
                 arrColumnLefts.Add(PointX)
                 arrColumnWidths.Add(PointWidth)
@@ -87,7 +99,7 @@ Partial Public Class Form1
 
                         e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.LightGray), New Rectangle(arrColumnLefts(myColIndex), PointY, arrColumnWidths(myColIndex), arrColumnHeight))
                         e.Graphics.DrawRectangle(System.Drawing.Pens.Black, New Rectangle(arrColumnLefts(myColIndex), PointY, arrColumnWidths(myColIndex), arrColumnHeight))
-                        e.Graphics.DrawString(myGridColumn.HeaderText, myGridColumn.InheritedStyle.Font, New SolidBrush(myGridColumn.InheritedStyle.ForeColor), New RectangleF(arrColumnLefts(myColIndex), PointY, arrColumnWidths(myColIndex), arrColumnHeight), oStringFormat)
+                        e.Graphics.DrawString(myGridColumn.HeaderText, HeaderStyle(myGridColumn).Font, New SolidBrush(HeaderStyle(myGridColumn).ForeColor), New RectangleF(arrColumnLefts(myColIndex), PointY, arrColumnWidths(myColIndex), arrColumnHeight), oStringFormat)
                         myColIndex += 1S
 
                     Next
@@ -184,6 +196,10 @@ Partial Public Class Form1
         ' The HasMorePages property sets to false,then the PageOnPrint event will not be caused.
         e.HasMorePages = False
 
+        ' Mono hands the orientation to CUPS only when the job ends. The pages are landscape
+        ' already: CUPS turning them once more would cut off the right of every page after the first.
+        If Not PrintDocument1.PrintController.IsPreview Then PrintDocument1.DefaultPageSettings.Landscape = False
+
     End Sub
 
     Private Sub DrawFooter(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal RowsPerPage As Integer, ByVal LastPage As Boolean)
@@ -191,11 +207,11 @@ Partial Public Class Form1
         'Draw the footer.
         Dim sPageNo As String
         If LastPage Then
-            sPageNo = nPageNo.ToString
+            ' The last page's number is the page count.
+            sPageNo = nPageNo.ToString & " of " & nPageNo.ToString
         Else
-            ' nCounter only counts rows printed on this page, so the total is estimated from one
-            ' full page. For example, 95 rows at 40 per page gives "1 of 3". The last page prints
-            ' only its own number, since its count may be short.
+            ' nCounter only counts rows printed on this page, so the total is reckoned from one
+            ' full page. For example, 95 rows at 40 per page gives "1 of 3".
             sPageNo = nPageNo.ToString & " of " & Math.Ceiling(DruckQuelleDGV.Rows.Count / RowsPerPage).ToString
         End If
 
@@ -426,7 +442,7 @@ Partial Public Class Form1
             myDRV = CType(BindingSource1.Current, DataRowView)
             t = myDRV("StockQty").ToString
             ' The stocktake starts from the current stock quantity.
-            myBuchungForm.TextBoxX_Vorgang.Text = t
+            myBuchungForm.TextBoxX_Menge.Text = t
             myBuchungForm.BuchenInventur()
         End If
     End Sub

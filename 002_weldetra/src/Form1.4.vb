@@ -612,9 +612,9 @@ Partial Public Class Form1
 
 
             DruckQuelleDGV = dgv1
-            ' Keeps the text after the last backslash; with no backslash LastIndexOf gives -1, so
-            ' the whole text is used.
-            DruckHeader = "PELLERIX-Lite2 EXT Version     File: " + LabelItem_DataFile.Text.Substring(LabelItem_DataFile.Text.LastIndexOf("\") + 1)
+            ' Keeps the text after the last backslash or slash; with neither, LastIndexOfAny gives
+            ' -1, so the whole text is used.
+            DruckHeader = "PELLERIX-Lite2 EXT Version     File: " + LabelItem_DataFile.Text.Substring(LabelItem_DataFile.Text.LastIndexOfAny({"\"c, "/"c}) + 1)
             DruckUserName = TextBoxUser.Text
 
             If BT_Lagerwert.Visible Then
@@ -657,7 +657,7 @@ Partial Public Class Form1
 
             DruckQuelleDGV = dgv1
 
-            DruckHeader = "PELLERIX-Lite2 EXT Version     File: " + LabelItem_DataFile.Text.Substring(LabelItem_DataFile.Text.LastIndexOf("\") + 1)
+            DruckHeader = "PELLERIX-Lite2 EXT Version     File: " + LabelItem_DataFile.Text.Substring(LabelItem_DataFile.Text.LastIndexOfAny({"\"c, "/"c}) + 1)
             DruckUserName = TextBoxUser.Text
 
             If BT_Lagerwert.Visible Then
@@ -665,7 +665,17 @@ Partial Public Class Form1
                 DruckHeader = DruckHeader + "     Lagerwerte:" + DruckLagerwert.ToString(Decimal_Currency)
 
             End If
-            PrintDocument1.DefaultPageSettings.Landscape = True
+            ' Mono's preview sizes its page images by the paper alone, not turned for landscape, so
+            ' it would cut off the right of the pages: the preview gets the paper turned instead.
+            ' Mono's print dialog wraps the document's controller in one with a status dialog, which
+            ' the preview takes for its own, printing to the printer and showing no page: the preview
+            ' starts from a plain controller. It leaves its own on the document, and later prints
+            ' would not reach the printer: paper and controller are put back when it closes.
+            Dim myPaper = PrintDocument1.DefaultPageSettings.PaperSize
+            Dim myController = PrintDocument1.PrintController
+            PrintDocument1.DefaultPageSettings.Landscape = False
+            PrintDocument1.DefaultPageSettings.PaperSize = New Printing.PaperSize(myPaper.PaperName, myPaper.Height, myPaper.Width)
+            PrintDocument1.PrintController = New Printing.StandardPrintController
 
             Dim printPreviewDialog1 = New PrintPreviewDialog()
             ' A zoom of 1 shows the preview at 100 percent.
@@ -673,6 +683,8 @@ Partial Public Class Form1
             printPreviewDialog1.Document = PrintDocument1
             printPreviewDialog1.WindowState = FormWindowState.Maximized 'NEU Maximirt anzeige
             printPreviewDialog1.ShowDialog()
+            PrintDocument1.DefaultPageSettings.PaperSize = myPaper
+            PrintDocument1.PrintController = myController
         End If
 
     End Sub
