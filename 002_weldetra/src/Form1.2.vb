@@ -67,8 +67,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' A semicolon-separated list of the column names kept when printing.
     ''' </summary>
-    Public Shared _PrintingColumns As String = "ArtNr;ArtText;MaterialGroup;StockQty;Location"
-    Public Shared _PrintingHistoryColumns As String = "Datum;User;xArtikel;xArtText;Aktion;Vorgang;Id_Kst"
+    Public Shared _PrintingColumns As String = "ArtNr;ArtText;MaterialGroup;StockQty;StorageLocation"
+    Public Shared _PrintingHistoryColumns As String = "Datum;AppUser;Artikel;Hist_ArtText;Aktion;Vorgang;Id_Kst"
     Public Shared gbLockFileOwner As Boolean = False
     Public Shared gbInventurDiff As Boolean = True
     Public Shared gbLagerplatzVerwaltung As Boolean = False
@@ -166,6 +166,7 @@ Partial Public Class Form1
         BT_Datensatz.Text = "Datensatz"
         BT_Markieren.Text = "Auswählen"
         BT_MarkAll.Text = "Alle Auswählen"
+        BT_DelItem.Text = "Löschen"
         ButtonItem5.Text = "Suchen"
         ButtonNeuerArtikel.Text = "Datensatz anlegen"
         ButtonAbgang.Text = "Abgang"
@@ -300,7 +301,6 @@ Partial Public Class Form1
         ButtonItem13.Checked = My.Settings.ShowDetails
         ButtonX_Details.Visible = My.Settings.ShowDetails
 
-        DataGridViewX1.DataSource = BindingSource1
         DataGridViewX1.ReadOnly = True
 
         DataGridViewX1.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 7.8)
@@ -327,6 +327,9 @@ Partial Public Class Form1
             .RaiseListChangedEvents = True
             .Sort = My.Settings.SortCol                        'save and read last sort column
         End With
+        ' Bound only now that BindingSource1 has its table: Mono's grid maps its columns to the
+        ' table's fields when it is bound, and its cells would otherwise stay empty.
+        DataGridViewX1.DataSource = BindingSource1
 
         With BindingSourceLog
             .DataSource = DS1.Tables("logfile")
@@ -343,14 +346,15 @@ Partial Public Class Form1
         Try
             ' When no file is passed on the command line, this index throws, and the Catch below
             ' then shows the open dialog instead. Any exception from opening the file or loading
-            ' its configuration leads to the same dialog.
+            ' its configuration leads to the same dialog, and so does an existing file that does not open
+            ' (a refused login), so its empty table is never saved over it; a new name opens empty.
             userCommand = Environment.GetCommandLineArgs()(1)
 
 
             ' User clicked context menu command "open with xxx"
             ' get the name of the file to open
             Dim OpenObj As New Class_Open
-            OpenObj.OpenDateiAction(userCommand)
+            If Not OpenObj.OpenDateiAction(userCommand) AndAlso IO.File.Exists(LabelItem_DataFile.Text) Then Throw New IO.IOException(userCommand)
             OpenMode = OpenModeXmlFile
             ' The configuration file is named after the data file with ".ini" appended. For
             ' example, lager.xml gives lager.xml.ini. This relies on LabelItem_DataFile.Text
@@ -475,7 +479,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PreparePrintArtikel()
+        dgv1.AllowUserToAddRows = True
         CloneDGV(DataGridViewX1, dgv1)
+        ' Drops the empty new row that CloneDGV leaves at the end, so it is not printed.
+        dgv1.AllowUserToAddRows = False
         ' Widths are set before unlisted columns are removed below. Removing a column that does
         ' not exist is caught and ignored.
         dgv1.Columns("Idx").Width = 30

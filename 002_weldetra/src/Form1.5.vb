@@ -215,8 +215,9 @@ Partial Public Class Form1
         If f.DialogResult <> DialogResult.OK Then Exit Sub
 
         Dim n2 As New Class_ChangeValues
-        ' The date is passed as the control's display text, not as a DateTime value.
-        n2.ChangeFx2(f.Text, myField, f.DateTimeInput1.Text)
+        ' The date is passed as text; it is taken from Value because under Mono the picker's Text is
+        ' empty once the dialog has closed.
+        n2.ChangeFx2(f.Text, myField, f.DateTimeInput1.Value.ToShortDateString)
 
 
     End Sub
@@ -305,6 +306,33 @@ Partial Public Class Form1
     Private Sub BT_Lagerorte_Click(sender As System.Object, e As System.EventArgs) Handles BT_Lagerorte.Click
         Dim f5 As New Form_Add_Wg
         f5.FormStartLagerort(ButtonItem_Lagerort.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Bar2's "Warengruppen" / "Lagerorte": shows only the articles of a material group or location
+    ''' chosen from the program's lists.
+    ''' </summary>
+    Private Sub ButtonItem_Warengruppe_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Warengruppe.Click
+        FilterFromList(ButtonItem_Warengruppe.Text, GBListWaregroups, "MaterialGroup = '{0}'")
+    End Sub
+
+    Private Sub ButtonItem_Lagerort_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Lagerort.Click
+        ' A location field may hold several comma-separated names, so the name is looked for inside it.
+        FilterFromList(ButtonItem_Lagerort.Text, GBListLocations, "StorageLocation like '%{0}%'")
+    End Sub
+
+    Private Sub FilterFromList(ByVal myHeader As String, ByVal myList As System.Collections.Specialized.StringCollection, ByVal myFilter As String)
+        Dim f As New Form_SelectWg
+        f.Text = myHeader
+        f.ListBoxAdv1.Items.Clear()
+        For Each s As String In myList
+            f.ListBoxAdv1.Items.Add(s)
+        Next
+        f.ShowDialog()
+
+        If f.DialogResult = DialogResult.OK AndAlso f.ListBoxAdv1.SelectedIndex >= 0 Then
+            SetFilter("(" & String.Format(myFilter, CStr(f.ListBoxAdv1.SelectedItem).Replace("'", "''")) & ")")
+        End If
     End Sub
 
     Private Sub BT_Lieferanten_Click(sender As System.Object, e As System.EventArgs) Handles BT_Lieferanten.Click
@@ -440,10 +468,71 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' "Calc" under the table: recalculates the stock values of the listed rows and shows their sums.
+    ''' </summary>
+    Private Sub ButtonX2_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonX2.Click
+        ButtonItem16_Click(sender, e)
+        ButtonItem15_Click(sender, e)
+    End Sub
+
     Private Sub BT_BstCheck_Click(sender As System.Object, e As System.EventArgs) Handles BT_BstCheck.Click
 
         DoFilterMindestBestand()
 
+    End Sub
+
+    ''' <summary>
+    ''' The column items of Bar2's filter drop-down: each item's name ends with the grid column it
+    ''' filters ("BTx1_Wg" filters MaterialGroup).
+    ''' </summary>
+    Private Function FilterColumn(ByVal myItem As BaseItem) As String
+        Dim ColName As String = myItem.Name.Substring(5)
+        Select Case ColName
+            Case "Wg" : ColName = "MaterialGroup"
+            Case "Lagerort" : ColName = "StorageLocation"
+            Case "Lieferant" : ColName = "Supplier"
+            Case "Notiz" : ColName = "Note"
+            Case "Bestand" : ColName = "StockQty"
+            Case "MBest" : ColName = "MinStockQty"
+            Case "Preis1", "Preis2" : ColName = "PR" & ColName.Substring(5)
+            Case "F1", "F2", "F3", "F4", "F5", "F6" : ColName = "Text" & ColName
+        End Select
+        Return ColName
+    End Function
+
+    Private Sub ButtonItem16_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem16.PopupOpen
+        For Each myItem As BaseItem In ButtonItem16.SubItems
+            If myItem IsNot ButtonItem4 Then ConfigureButton(DataGridViewX1.Columns(FilterColumn(myItem)), CType(myItem, ButtonItem))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The value is typed in Form_Input_Box, with % as wildcard at the start or end, and narrows the
+    ''' current filter like the other searches.
+    ''' </summary>
+    Private Sub BTx1_Click(sender As System.Object, e As System.EventArgs) Handles BTx1_ArtNr.Click, BTx1_ArtText.Click, BTx1_Wg.Click, BTx1_Lagerort.Click, BTx1_Lieferant.Click, BTx1_Notiz.Click, BTx1_Bestand.Click, BTx1_MBest.Click, BTx1_Preis1.Click, BTx1_Preis2.Click, BTx1_F1.Click, BTx1_F2.Click, BTx1_F3.Click, BTx1_F4.Click, BTx1_F5.Click, BTx1_F6.Click, BTx1_Num1.Click, BTx1_Num2.Click, BTx1_Num3.Click
+        Dim ColName As String = FilterColumn(CType(sender, BaseItem))
+
+        Dim f As New Form_Input_Box
+        Dim cv As String = f.start("Filter: " & DataGridViewX1.Columns(ColName).HeaderText, "")
+        If f.DialogResult <> DialogResult.OK OrElse String.IsNullOrEmpty(cv) Then Exit Sub
+
+        ' Convert lets LIKE compare the number columns as text as well.
+        Dim _NewFilter As String = "(Convert(" & ColName & ", 'System.String') like '" & cv.Replace("'", "''") & "')"
+        If Not String.IsNullOrEmpty(BindingSource1.Filter) Then
+            _NewFilter = BindingSource1.Filter & " and " & _NewFilter
+        End If
+        SetFilter(_NewFilter)
+    End Sub
+
+    ''' <summary>
+    ''' "Variable Filter...": the whole filter expression is edited; SetFilter reports one it rejects.
+    ''' </summary>
+    Private Sub ButtonItem4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem4.Click
+        Dim f As New Form_Input_Box
+        Dim myFilter As String = f.start(ButtonItem4.Text, BindingSource1.Filter)
+        If f.DialogResult = DialogResult.OK Then SetFilter(myFilter)
     End Sub
 
     Private Sub ButtonItem7_PopupOpen(sender As System.Object, e As DevComponents.DotNetBar.PopupOpenEventArgs) Handles ButtonItem7.PopupOpen
@@ -560,13 +649,11 @@ Partial Public Class Form1
         If MessageBox.Show("Security Verschlüsselung aktivieren für: " & vbNewLine & vbNewLine & LabelItem_DataFile.Text, sender.text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
 
         Dim myPW As String = InputBox("Bitte Security Password für diese Datei eingeben:", LabelItem_DataFile.Text, "")
-        ' The marker file and the password are only set when a password was entered. A cancelled
-        ' InputBox returns an empty string.
-        If Not String.IsNullOrEmpty(myPW) Then
-            'neue SecurityList-Datei anlegen:
-            IO.File.WriteAllText(LabelItem_DataFile.Text & ".AES", Date.Now.ToString & vbTab & TextBoxUser.Text & vbTab & Environment.MachineName.ToString)
-            _AESPassword = myPW
-        End If
+        ' A cancelled InputBox returns an empty string: nothing is switched on.
+        If String.IsNullOrEmpty(myPW) Then Exit Sub
+        'neue SecurityList-Datei anlegen:
+        IO.File.WriteAllText(LabelItem_DataFile.Text & ".AES", Date.Now.ToString & vbTab & TextBoxUser.Text & vbTab & Environment.MachineName.ToString)
+        _AESPassword = myPW
 
         ' In XML mode the data, log and config files are all rewritten after the switch. For an
         ' SQL connection only the config file is rewritten.
@@ -680,7 +767,8 @@ Partial Public Class Form1
             Try
                 mySupplier = ParseValueDRV(drw, "Supplier")
 
-                If Not GBListSupplier.Contains(mySupplier) Then GBListSupplier.Add(mySupplier)
+                ' ParseValueDRV gives "" for an empty field, which is no supplier.
+                If mySupplier <> "" AndAlso Not GBListSupplier.Contains(mySupplier) Then GBListSupplier.Add(mySupplier)
             Catch ex As Exception
 
             End Try
@@ -720,6 +808,25 @@ Partial Public Class Form1
         Cursor = Cursors.Default
     End Sub
 
+    Private Sub BT_Markieren_Click(sender As System.Object, e As System.EventArgs) Handles BT_Markieren.Click
+        CheckSelectedItemError(DataGridViewX1, BT_Markieren.Text)
+    End Sub
+
+    Private Sub BT_MarkAll_Click(sender As System.Object, e As System.EventArgs) Handles BT_MarkAll.Click
+        ' Each row is marked itself: Mono's SelectAll marks only the cells in the grid's
+        ' RowHeaderSelect mode, which leaves SelectedRows empty.
+        For Each dgvr As DataGridViewRow In DataGridViewX1.Rows
+            dgvr.Selected = True
+        Next
+    End Sub
+
+    Private Sub BT_DelItem_Click(sender As System.Object, e As System.EventArgs) Handles BT_DelItem.Click
+        If BindingSource1.Count <= 0 Then Exit Sub
+        ' With no row marked, the current row is the one deleted.
+        If DataGridViewX1.SelectedRows.Count <= 0 Then DataGridViewX1.CurrentRow.Selected = True
+        Delete_MarkedItems(False)
+    End Sub
+
     ''' <summary>
     ''' Deletes articles with zero stock, but only those inside the current filter.
     ''' </summary>
@@ -740,7 +847,7 @@ Partial Public Class Form1
         If BindingSource1.Count > 0 Then
             ' Marks all rows that are now visible, so only the zero-stock rows are marked for
             ' deletion.
-            DataGridViewX1.SelectAll()
+            BT_MarkAll_Click(sender, e)
             ' Button2 makes "No" the default answer for this destructive step.
             If MessageBox.Show("Angezeigte Artikel Positionen löschen?", sender.ToString, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Delete_MarkedItems(True)
@@ -769,6 +876,39 @@ Partial Public Class Form1
         SetFilter("LockState like '%LOCKED%'")
         ' BT_LockEnable becomes available only after the locked items are shown.
         BT_LockEnable.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Counterpart of BT_LockShow: clears LockState on every locked article (in SQL mode on the
+    ''' server too) and shows the whole list again.
+    ''' </summary>
+    Private Sub BT_LockEnable_Click(sender As System.Object, e As System.EventArgs) Handles BT_LockEnable.Click
+        If MessageBox.Show(BT_LockEnable.Text & "?", sender.text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
+
+        Dim sdb As New Class_SQL100
+        If OpenMode = OpenModeSQL Then sdb.SQLReadTable(SQLTable_Data, DT_Artikel)
+
+        ' A row leaves this view as soon as its lock is cleared.
+        Dim myLocked As New DataView(DT_Artikel, "LockState like '%LOCKED%'", "", DataViewRowState.CurrentRows)
+        While myLocked.Count > 0
+            Dim myDRV As DataRowView = myLocked(0)
+            myDRV("LockState") = DBNull.Value
+            If OpenMode = OpenModeSQL Then sdb.SQLUpdate_DataDRV(myDRV)
+            myDRV.EndEdit()
+        End While
+
+        SetFilter("")
+        BT_LockEnable.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Reads the data and log tables from the SQL server again.
+    ''' </summary>
+    Private Sub ButtonX_SqlRefresh_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX_SqlRefresh.Click
+        If OpenMode <> OpenModeSQL Then Exit Sub
+        Dim sdb As New Class_SQL100
+        sdb.SQLReadTable(SQLTable_Data, DT_Artikel)
+        sdb.SQLReadTable(SQLTable_Log, DT_LogFile)
     End Sub
 
 #End Region

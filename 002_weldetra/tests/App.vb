@@ -62,6 +62,8 @@ Friend Module App
         If window IsNot Nothing Then Return window
         Directory.CreateDirectory(Folder)
         File.WriteAllText(Class1.File_NoUserMarker, "")
+        ' Shown writes the configuration of that new name beside the test host: start from none.
+        File.Delete(Path.Combine(Application.StartupPath, Environment.GetCommandLineArgs()(1) & ".ini"))
         Dialogs = New Dialogs
         window = Global.My.MyProject.Forms.Form1
         window.Show()
