@@ -813,11 +813,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BT_MarkAll_Click(sender As System.Object, e As System.EventArgs) Handles BT_MarkAll.Click
-        ' Each row is marked itself: Mono's SelectAll marks only the cells in the grid's
-        ' RowHeaderSelect mode, which leaves SelectedRows empty.
-        For Each dgvr As DataGridViewRow In DataGridViewX1.Rows
-            dgvr.Selected = True
-        Next
+        DataGridViewX1.SelectAll()
     End Sub
 
     Private Sub BT_DelItem_Click(sender As System.Object, e As System.EventArgs) Handles BT_DelItem.Click
@@ -847,7 +843,7 @@ Partial Public Class Form1
         If BindingSource1.Count > 0 Then
             ' Marks all rows that are now visible, so only the zero-stock rows are marked for
             ' deletion.
-            BT_MarkAll_Click(sender, e)
+            DataGridViewX1.SelectAll()
             ' Button2 makes "No" the default answer for this destructive step.
             If MessageBox.Show("Angezeigte Artikel Positionen löschen?", sender.ToString, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Delete_MarkedItems(True)

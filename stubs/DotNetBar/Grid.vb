@@ -6,6 +6,18 @@ Namespace DevComponents.DotNetBar.Controls
 
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ''' <summary>In the row-selecting modes every row is marked, as in .NET: Mono's SelectAll marks
+        ''' only the cells there, which leaves SelectedRows empty.</summary>
+        Public Shadows Sub SelectAll()
+            If SelectionMode = DataGridViewSelectionMode.RowHeaderSelect OrElse SelectionMode = DataGridViewSelectionMode.FullRowSelect Then
+                For Each row As DataGridViewRow In Rows
+                    row.Selected = True
+                Next
+            Else
+                MyBase.SelectAll()
+            End If
+        End Sub
     End Class
 
     Public Class DataGridViewLabelXColumn
