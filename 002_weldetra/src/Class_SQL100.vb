@@ -542,20 +542,14 @@ Public Class Class_SQL100
     Public Function SQLReadTableZeitraum(ByVal mySQLTable As String, ByVal myDT1 As DataTable, ByVal myTime As String) As Boolean
         If Form1.OpenMode <> Form1.OpenModeSQL Then Return False
 
+        Dim SqlQuery As String
+
         myDT1.Clear()
 
-        ' myTime is the whole condition after WHERE, a period of Form_HistoryZeitraum such as
-        ' "(Datum >= '01.03.2024 00:00' AND ...)". Its quoted dates go as DateTime parameters
-        ' (@D0, @D1, ...), so neither the server's date format nor a text comparison decides; the
-        ' rest is inserted as written. An empty string leaves "where " on its own, so Fill fails
-        ' and False is returned.
-        Dim SQLda As New SqlDataAdapter("", Form1.SQLConnectionstringNeu)
-        SQLda.SelectCommand.CommandText = "Select * from " & mySQLTable & " where " & System.Text.RegularExpressions.Regex.Replace(Form_History.ToInvariantDates(myTime), "#([^#]*)#",
-            Function(m)
-                Dim myName As String = "@D" & SQLda.SelectCommand.Parameters.Count
-                SQLda.SelectCommand.Parameters.AddWithValue(myName, Date.ParseExact(m.Groups(1).Value, "MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture))
-                Return myName
-            End Function)
+        ' myTime is the whole condition after WHERE and is inserted as written. An empty string
+        ' leaves "where " on its own, so Fill fails and False is returned.
+        SqlQuery = "Select * from " & mySQLTable & " where " & myTime
+        Dim SQLda As New SqlDataAdapter(SqlQuery, Form1.SQLConnectionstringNeu)
         Try
             SQLda.Fill(myDT1)
 

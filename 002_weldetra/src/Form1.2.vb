@@ -68,7 +68,7 @@ Partial Public Class Form1
     ''' A semicolon-separated list of the column names kept when printing.
     ''' </summary>
     Public Shared _PrintingColumns As String = "ArtNr;ArtText;MaterialGroup;StockQty;StorageLocation"
-    Public Shared _PrintingHistoryColumns As String = "Datum;AppUser;Artikel;Hist_ArtText;Aktion;Vorgang;Id_Kst"
+    Public Shared _PrintingHistoryColumns As String = "Datum;User;xArtikel;xArtText;Aktion;Vorgang;Id_Kst"
     Public Shared gbLockFileOwner As Boolean = False
     Public Shared gbInventurDiff As Boolean = True
     Public Shared gbLagerplatzVerwaltung As Boolean = False

@@ -207,11 +207,11 @@ Partial Public Class Form1
         'Draw the footer.
         Dim sPageNo As String
         If LastPage Then
-            ' The last page's number is the page count.
-            sPageNo = nPageNo.ToString & " of " & nPageNo.ToString
+            sPageNo = nPageNo.ToString
         Else
-            ' nCounter only counts rows printed on this page, so the total is reckoned from one
-            ' full page. For example, 95 rows at 40 per page gives "1 of 3".
+            ' nCounter only counts rows printed on this page, so the total is estimated from one
+            ' full page. For example, 95 rows at 40 per page gives "1 of 3". The last page prints
+            ' only its own number, since its count may be short.
             sPageNo = nPageNo.ToString & " of " & Math.Ceiling(DruckQuelleDGV.Rows.Count / RowsPerPage).ToString
         End If
 

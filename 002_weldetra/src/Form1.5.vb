@@ -215,9 +215,8 @@ Partial Public Class Form1
         If f.DialogResult <> DialogResult.OK Then Exit Sub
 
         Dim n2 As New Class_ChangeValues
-        ' The date is passed as text; it is taken from Value because under Mono the picker's Text is
-        ' empty once the dialog has closed.
-        n2.ChangeFx2(f.Text, myField, f.DateTimeInput1.Value.ToShortDateString)
+        ' The date is passed as the control's display text, not as a DateTime value.
+        n2.ChangeFx2(f.Text, myField, f.DateTimeInput1.Text)
 
 
     End Sub

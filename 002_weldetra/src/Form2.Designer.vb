@@ -1,5 +1,3 @@
-' Written anew for this project: Form2, the article input and details dialog, was missing from the
-' sources (see Form2.vb).
 Namespace weldetra
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form2

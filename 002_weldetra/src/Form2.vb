@@ -1,5 +1,3 @@
-' Written anew for this project: Form1 calls Form2 (Do_NewItem, ButtonX_Details_Click), but the
-' sources did not contain it. Form2 shows and edits the article row Form1.BindingSource1.Current.
 Namespace weldetra
 Public Class Form2
 

@@ -1,5 +1,3 @@
-' Written anew for this project: Form_Change_Lagerort, the relocation dialog, was missing from the
-' sources (see Form_Change_Lagerort.vb).
 Namespace weldetra
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form_Change_Lagerort

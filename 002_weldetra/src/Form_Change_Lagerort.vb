@@ -1,6 +1,3 @@
-' Written anew for this project: Form1 calls Form_Change_Lagerort (Start_Umlagerung,
-' Umlagerung_Multi), but the sources did not contain it. It asks for the new storage location;
-' the caller books the relocation after OK.
 Namespace weldetra
 Public Class Form_Change_Lagerort
 
@@ -58,15 +55,6 @@ Public Class Form_Change_Lagerort
 
     Private Sub Button_OKExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OKExit.Click
         TB_Lagerort1.Text = TB_Lagerort1.Text.Trim
-        ' An empty location is booked as "no location" (Class_Buchen.UmlagerungBuchen, Form1.Umlagerung_Multi),
-        ' so it is asked for once.
-        If String.IsNullOrEmpty(TB_Lagerort1.Text) Then
-            If MessageBox.Show("Kein Lagerort angegeben: der Lagerort wird gelöscht. Fortfahren?" & vbCrLf & "No location given: the location is cleared. Continue?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
-                TB_Lagerort1.Focus()
-                Exit Sub
-            End If
-        End If
-
         ' The caller books after ShowDialog returns, based on this result.
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

@@ -176,15 +176,9 @@ Partial Public Class Form_Einstellungen
         Form1.Kennzeichen_Abgang = TB_Abgang.Text
         Form1.Kennzeichen_Zugang = TB_Zugang.Text
         Form1.Kennzeichen_Inventur = TB_Inv.Text
-        ' Currency and quantity formats are copied as plain text without a check, and the grid
-        ' columns take them at once, as KonfigurationLaden sets them.
+        ' Currency and quantity formats are copied as plain text without a check.
         Form1.Decimal_Currency = ComboBox_Currency.Text
         Form1._Decimal_Qty = TB_DecimalQty.Text
-        For Each c As String In {"PR1", "PR2", "SumPR1"}
-            Form1.DataGridViewX1.Columns(c).DefaultCellStyle.Format = Form1.Decimal_Currency
-        Next
-        Form1.DataGridViewX1.Columns("StockQty").DefaultCellStyle.Format = Form1._Decimal_Qty
-        Form1.DataGridViewX1.Columns("MinStockQty").DefaultCellStyle.Format = Form1._Decimal_Qty
 
         'Flag Warning Bestand in Outlook > kein Link aktivieren
         Form1.FlagWarningNegativeBestand = CheckBoxWarningBestand.Checked

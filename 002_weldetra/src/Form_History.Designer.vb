@@ -170,7 +170,7 @@ Partial Class Form_History
         '
         Me.User.DataPropertyName = "AppUser"
         Me.User.HeaderText = "User"
-        Me.User.Name = "AppUser"
+        Me.User.Name = "User"
         Me.User.ReadOnly = True
         Me.User.Width = 90
         '
@@ -186,7 +186,7 @@ Partial Class Form_History
         '
         Me.xArtikel.DataPropertyName = "Artikel"
         Me.xArtikel.HeaderText = "Artikel"
-        Me.xArtikel.Name = "Artikel"
+        Me.xArtikel.Name = "xArtikel"
         Me.xArtikel.ReadOnly = True
         Me.xArtikel.Width = 120
         '
@@ -194,7 +194,7 @@ Partial Class Form_History
         '
         Me.xArtText.DataPropertyName = "Hist_ArtText"
         Me.xArtText.HeaderText = "Artikeltext"
-        Me.xArtText.Name = "Hist_ArtText"
+        Me.xArtText.Name = "xArtText"
         Me.xArtText.ReadOnly = True
         Me.xArtText.Width = 220
         '

@@ -147,12 +147,10 @@ Public Class Form_Web_Viewer
                 DRV = BS_WebViewer.Current
                 spx = ParseValueDRV(DRV, "FTP_WebServer")                      ' AnsiString
                 Try
-                    ' Mono 6.8 no longer hands a URL to xdg-open by itself (mono/mono#19836).
-                    If Environment.OSVersion.Platform = PlatformID.Unix Then
-                        System.Diagnostics.Process.Start("xdg-open", """" & spx & """")
-                    Else
-                        System.Diagnostics.Process.Start(spx)                 'Web Adresse (as AnsiString)
-                    End If
+                    System.Diagnostics.Process.Start(spx)                 'Web Adresse (as AnsiString)
+                Catch ex As System.ComponentModel.Win32Exception
+                    ' Mono 6 finds xdg-open for a URL but does not run it, so it is started here.
+                    System.Diagnostics.Process.Start("xdg-open", spx)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message & " #160914.1209 ERROR", "Web Viewer Browser Call", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try

@@ -1,3 +1,4 @@
+' Stand-in for the Windows spooler's raw printing: it hands the file to CUPS with "lp -o raw".
 Namespace weldetra
     ''' <summary>
     ''' Sends raw printer data (label code such as ZPL) unchanged to a printer. Printers here are

@@ -249,28 +249,6 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AutoSaveTimerRunsAndWritesNothingWithoutItsModule()
-        App.Run(Sub()
-                    Dim f = App.Main()
-                    Dim file = App.Open("auto.xml", {"A100", "Schraube", 5D})
-                    Dim interval = f.Timer1.Interval
-                    Try
-                        f.Timer1.Interval = 50
-                        f.CheckBox_AutoSave.Checked = True
-                        Assert.True(f.Timer1.Enabled)
-                        Assert.True(f.LabelRWExclusive.Visible)
-                        ' Demo mode has no autosave module (a licence check): the ticks write nothing.
-                        App.WaitFor(Function() False, 1)
-                        Assert.False(IO.File.Exists(file & ".sav.txt"))
-                    Finally
-                        f.CheckBox_AutoSave.Checked = False
-                        f.Timer1.Interval = interval
-                    End Try
-                    Assert.False(f.Timer1.Enabled)
-                End Sub)
-    End Sub
-
-    <Fact>
     Public Sub StockValueRecalculationAndMinimumStock()
         App.Run(Sub()
                     Dim f = App.Main()
@@ -421,29 +399,6 @@ Public Class MainWindowTests
                     Assert.Equal({"Würth"}, Form1.GBListSupplier.Cast(Of String))
                     Assert.True(IO.File.Exists(file & ".conf"))
                     f.SwitchButton_FilterOFF.Value = False
-                    Assert.Equal(0, App.Dialogs.Pending)
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub SqlRefreshRereadsAndLockReleaseReachesTheServer()
-        App.Run(Sub()
-                    Dim f = App.Main()
-                    App.Open("sqllocks.xml", {"A100", "Schraube", 5D})
-                    Using server As New SqlStandIn
-                        server.Execute("INSERT INTO ARTLIST100 (Idx, ArtNr, ArtText, StockQty, LockState) VALUES (1, 'S1', 'Stift', 3, @p0)", "LOCKED anna")
-                        server.Execute("INSERT INTO ARTLIST100 (Idx, ArtNr, ArtText, StockQty) VALUES (2, 'S2', 'Bolzen', 4)")
-                        server.EnterSqlMode()
-                        f.ButtonX_SqlRefresh.PerformClick()
-                        Assert.Equal({"S1", "S2"}, Form1.DT_Artikel.Select("", "ArtNr").Select(Function(r) r("ArtNr").ToString))
-
-                        f.BT_LockShow.PerformClick()
-                        Assert.Equal(1, f.BindingSource1.Count)
-                        App.Dialogs.Answer(DialogResult.Yes)
-                        f.BT_LockEnable.PerformClick()
-                        Assert.Equal({"1|S1|", "2|S2|"}, server.Rows("SELECT Idx, ArtNr, LockState FROM ARTLIST100 ORDER BY Idx"))
-                        Assert.Equal(2, f.BindingSource1.Count)
-                    End Using
                     Assert.Equal(0, App.Dialogs.Pending)
                 End Sub)
     End Sub

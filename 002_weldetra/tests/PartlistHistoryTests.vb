@@ -173,7 +173,7 @@ Public Class PartlistHistoryTests
                     App.Dialogs.Expect(Of Form_History)(Sub(h)
                                                             counts.Add(h.DataGridViewLog.Rows.Count)
                                                             ' Clicking an entry selects its article in the main grid.
-                                                            Dim col = h.DataGridViewLog.Columns("Artikel").Index
+                                                            Dim col = h.DataGridViewLog.Columns("xArtikel").Index
                                                             h.DataGridViewLog.CurrentCell = h.DataGridViewLog.Rows(0).Cells(col)
                                                             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
                                                                 Invoke(h.DataGridViewLog, {New DataGridViewCellEventArgs(col, 0)})
@@ -204,8 +204,11 @@ Public Class PartlistHistoryTests
                                                                End Sub)
                     App.Dialogs.Expect(Of Form_History)(Sub(h) ClickLater(h.BT_Druckspalten))
                     App.Dialogs.Expect(Of Form_HistorySettings)(Sub(s)
+                                                                    For Each c In s.CheckedListBox1.CheckedItems
+                                                                        printed.Add(CStr(c))
+                                                                    Next
                                                                     For i = 0 To s.CheckedListBox1.Items.Count - 1
-                                                                        s.CheckedListBox1.SetItemChecked(i, {"Datum", "Artikel", "Aktion"}.Contains(CStr(s.CheckedListBox1.Items(i))))
+                                                                        s.CheckedListBox1.SetItemChecked(i, {"Datum", "xArtikel", "Aktion"}.Contains(CStr(s.CheckedListBox1.Items(i))))
                                                                     Next
                                                                     s.ButtonX3.PerformClick()
                                                                 End Sub)
@@ -230,7 +233,7 @@ Public Class PartlistHistoryTests
                     End Try
                     Assert.Equal("", Unexpected(since))
                     Assert.Equal({"A100 +0 -3", "A200 +5 -1"}, stats.OrderBy(Function(s) s))
-                    Assert.Equal({"Datum", "Artikel", "Aktion", "4"}, printed)
+                    Assert.Equal({"Datum", "User", "xArtikel", "xArtText", "Aktion", "Vorgang", "Id_Kst", "Datum", "xArtikel", "Aktion", "4"}, printed)
                 End Sub)
     End Sub
 End Class

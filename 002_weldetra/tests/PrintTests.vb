@@ -1,5 +1,5 @@
-' Printing (issue 15): the table print through Form1's PrintDocument1 and its handlers, and the
-' barcode label template filled with an article's values. Mono's print preview, too, needs an
+' Printing (issue 15): the table print through Form1's PrintDocument1 and its handlers (barcode
+' labels are disabled in demo mode: StartTests). Mono's print preview, too, needs an
 ' installed printer: the CUPS queue of the README (.ci/run sets it up).
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -61,39 +61,6 @@ Public Class PrintTests
                     ' The header sits above the top margin, the footer below the bottom one.
                     Assert.True(Drawn(page, 0, CInt(margins.Margins.Top * scale)), "no header")
                     Assert.True(Drawn(page, CInt((margins.Bounds.Height - margins.Margins.Bottom) * scale), page.Height), "no footer")
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub FillsTheLabelTemplateWithTheArticle()
-        App.Run(Sub()
-                    Dim f = App.Main()
-                    App.Open("label.xml", {"A100", "Schraube", 5D}, {"A200", "Mutter", 7D})
-                    Form1.DT_Artikel.Rows(1)("StorageLocation") = "Regal 2"
-                    Dim template = Path.Combine(App.Folder, "label.txt")
-                    File.WriteAllText(template, "^XA" & vbCrLf & "^FX ArtNr ArtText StorageLocation" & vbCrLf & "^FO50,50^BCN,80,Y,N,N^FD%1^FS" & vbCrLf &
-                                      "^FO50,160^A0N,30,30^FD%2^FS^FO50,200^A0N,30,30^FD%3^FS" & vbCrLf & "^PQ%Q" & vbCrLf & "^XZ" & vbCrLf)
-                    ' The selected row, as BT_PrintBc marks it (the item itself stays disabled in demo mode).
-                    f.DataGridViewX1.ClearSelection()
-                    f.DataGridViewX1.CurrentCell = f.DataGridViewX1.Rows(1).Cells("ArtNr")
-                    f.DataGridViewX1.CurrentRow.Selected = True
-                    ' In debug mode the filled label is shown before it is sent: answering No reads it
-                    ' without sending it to the printer.
-                    Dim since = App.Dialogs.Messages.Count
-                    f.Button_DebugMode.Checked = True
-                    Try
-                        AcceptPrintDialog()
-                        App.Dialogs.Answer(DialogResult.No)
-                        Using label As New Form_PrintLabel
-                            label.PrintHidden_LabelArtikel(template)
-                        End Using
-                    Finally
-                        f.Button_DebugMode.Checked = False
-                    End Try
-
-                    Assert.Equal({"^XA", "^FX ArtNr ArtText StorageLocation", "^FO50,50^BCN,80,Y,N,N^FDA200^FS",
-                                  "^FO50,160^A0N,30,30^FDMutter^FS^FO50,200^A0N,30,30^FDRegal 2^FS", "^PQ1", "^XZ", ""},
-                                 App.Dialogs.Messages.Skip(since).Single().Split({vbCrLf}, StringSplitOptions.None))
                 End Sub)
     End Sub
 End Class

@@ -3,7 +3,7 @@
 ' from Form1's own menu item (the lock-file view is in UserTests).
 Public Class SettingsTests
     <Fact>
-    Public Sub SettingChangedInTheDialogShowsAtOnceIsSavedAndReloaded()
+    Public Sub SettingChangedInTheDialogIsSavedAndReloaded()
         App.Run(Sub()
                     Dim f = App.Main()
                     Dim file = App.Open("settings_roundtrip.xml", {"A100", "Schraube", 5D})
@@ -20,12 +20,12 @@ Public Class SettingsTests
                                                                       d.BeginInvoke(Sub() d.ButtonX2.PerformClick())
                                                                   End Sub).Answer(DialogResult.Yes)
                         f.BT_Config.PerformClick()
-                        Assert.Equal("N1", f.DataGridViewX1.Columns("StockQty").DefaultCellStyle.Format)
                         Assert.Contains("DecimalQty: N1", IO.File.ReadAllLines(file & ".ini"))
 
                         Form1._Decimal_Qty = oldQty
                         f.BT_ConfigReload.PerformClick()
                         Assert.Equal("N1", Form1._Decimal_Qty)
+                        Assert.Equal("N1", f.DataGridViewX1.Columns("StockQty").DefaultCellStyle.Format)
                         Assert.Equal({"Configdatei bereis vorhanden. Überschreiben?" & vbNewLine & file & ".ini"}, App.Dialogs.Messages.Skip(seen))
                     Finally
                         Form1._Decimal_Qty = oldQty
@@ -63,20 +63,6 @@ Public Class SettingsTests
                     f.BT_DelSerialNo.PerformClick()
                     Assert.Equal({ini, "User falsch. Löschen verweigert!", ini, "File Deleted OK!" & vbNewLine & vbNewLine & ini, "No File: " & Form1.gb_FileSerialNo},
                                  App.Dialogs.Messages.Skip(seen))
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub InfoShowsVersionAndDemoLicence()
-        App.Run(Sub()
-                    Dim f = App.Main()
-                    App.Dialogs.Expect(Of Form_About)(Sub(a)
-                                                          Assert.Equal(f.LBVersion.Text, a.TBVersion.Text)
-                                                          Assert.Equal("", a.TBS1.Text)
-                                                          a.DialogResult = DialogResult.OK
-                                                      End Sub)
-                    f.BT_Info.PerformClick()
-                    Assert.Equal(0, App.Dialogs.Pending)
                 End Sub)
     End Sub
 

@@ -6,6 +6,7 @@ Public Class StartTests
         App.Run(Sub()
                     Dim f = App.Main()
                     Assert.True(f.LabelDemo.Visible)
+                    Assert.False(f.BT_PrintBc.Enabled)
                     Assert.Equal(Environment.UserName, f.TextBoxUser.Text)
                     Assert.Contains(App.StartMessages, Function(m) m.Contains("Lizenz Infos REGLICENSE.DAT nicht gefunden"))
 

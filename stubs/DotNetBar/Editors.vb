@@ -93,6 +93,16 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Set
         End Property
 
+        ' The value in the control's format, as it shows it (Mono's picker loses its text once closed).
+        Public Overrides Property Text As String
+            Get
+                Return Value.ToString(If(_format = eDateTimePickerFormat.Long, "D", "d"))
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnValueChanged(eventargs As EventArgs)
             MyBase.OnValueChanged(eventargs)
             MonthCalendar.OnDateSelected(New DateRangeEventArgs(Value.Date, Value.Date))
