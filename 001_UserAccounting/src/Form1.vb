@@ -32,8 +32,8 @@ Public Class Form1
         Catch ex As Exception
             ' No File, Dummy 
         End Try
-        If String.IsNullOrEmpty(ToolStripStatusLabelFile.Text) Then
-            ' Non given , Open File
+        If String.IsNullOrEmpty(ToolStripStatusLabelFile.Text) AndAlso Not IsDisposed Then
+            ' Non given , Open File (not after a refused log-in has closed the window)
             Open_File()
         End If
     End Sub
@@ -161,6 +161,7 @@ Public Class Form1
                     row2("User") = split(1)
                     row2("Password") = split(2)
             End Select
+            row2.EndEdit()
         End While
         BindingSource1.EndEdit()
 
@@ -241,6 +242,7 @@ Public Class Form1
 
             row.EndEdit()
             BindingSource1.EndEdit()
+            BindingSource1.ResetBindings(False)
         End If
 
     End Sub

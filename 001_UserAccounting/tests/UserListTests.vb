@@ -86,7 +86,7 @@ Public Class UserListTests
 
     <Fact>
     Public Sub LoginLetsTheRightUserInAndShowsOthersOnlyTheirOwnRow()
-        WriteList("Read Write" & vbTab & "superuser" & vbTab & "s1", "Read Only" & vbTab & "anna" & vbTab & "a1")
+        WriteList("Read Write" & vbTab & "superuser" & vbTab & "s1", "Read Only" & vbTab & "anna" & vbTab & "a1", "Read Only" & vbTab & "bernd" & vbTab & "b1")
         Dim f = OpenAs("anna", "a1")
         Assert.Equal(dataFile, f.ToolStripStatusLabelFile.Text)
         Assert.Equal({"Read Only|anna|a1"}, Users(f))
@@ -95,17 +95,31 @@ Public Class UserListTests
         f.Dispose()
 
         f = OpenAs("superuser", "s1")
-        Assert.Equal(2, Users(f).Count)
+        Assert.Equal(3, Users(f).Count)
         Assert.True(f.ToolStripButtonNew.Enabled)
         f.Dispose()
     End Sub
 
     <Fact>
     Public Sub WrongPasswordEndsTheSession()
-        WriteList("Read Write" & vbTab & "superuser" & vbTab & "s1")
-        Dim f = OpenAs("superuser", "nope", DialogResult.OK)
-        Assert.Equal("", f.ToolStripStatusLabelFile.Text)
-        Assert.Contains("User / PW stimmen nicht. Exit!", dialogs.Messages)
+        ' Shown opens the data file of the command line: here the test host's first argument.
+        Dim hostFile = Environment.GetCommandLineArgs()(1)
+        Dim list As New Class_Userlist
+        list.CurrentUserList.Add("Read Write" & vbTab & "superuser" & vbTab & "s1")
+        list.UserList_Save(hostFile)
+        Try
+            Dim f = NewWindow()
+            dialogs.Expect(Of Form_Password)(Sub(p)
+                                                 p.TextBoxUser.Text = "superuser"
+                                                 p.TextBoxPw1.Text = "nope"
+                                                 p.ButtonOk.PerformClick()
+                                             End Sub).Answer(DialogResult.OK)
+            Run(f, "Form1_Shown", f, EventArgs.Empty)
+            Assert.True(f.IsDisposed)
+            Assert.Equal({"User / PW stimmen nicht. Exit!"}, dialogs.Messages)
+        Finally
+            File.Delete(hostFile & ".usr")
+        End Try
     End Sub
 
     <Fact>

@@ -393,6 +393,7 @@ Partial Public Class Form1
         myDRV("ArtNr") = myArtNr
         myDRV("StockQty") = mybestand
         myDRV.EndEdit()
+        BindingSource1.ResetBindings(False)
         mynewIdx = CType(myDRV("Idx"), Integer)
 
         ' Übertrage in SQL-Server

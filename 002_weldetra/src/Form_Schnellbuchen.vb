@@ -76,6 +76,7 @@ Public Class Form_Schnellbuchen
         newRow("xArtText") = TB_AText.Text
         newRow.EndEdit()
         BindingSourceData.EndEdit()
+        BindingSourceData.ResetBindings(False)
         ' LabelX_Idx holds the key of the article row in Form1.BindingSource1, set by
         ' ShowArtValues or by creating a new article.
         Dim xIdx As Integer = Form1.BindingSource1.Find("Idx", LabelX_Idx.Text)
@@ -214,6 +215,7 @@ Public Class Form_Schnellbuchen
                     newRow("StockQty") = 0D
                     newRow("StorageLocation") = TB_Lagerort.Text
                     newRow.EndEdit()
+                    Form1.BindingSource1.ResetBindings(False)
                     ' The key is kept so BT_OK_Click can find the new row again.
                     LabelX_Idx.Text = newRow("Idx").ToString
                     Dim Cls As New Class_SQL100

@@ -54,6 +54,7 @@ Partial Public Class Form_Transfer
         ' The wizard is given the data-source binding source before it is opened modally.
         FormExterneDatenWizzard.BS1 = Me.BindingSourceDataQuellen
         f.ShowDialog()
+        Me.BindingSourceDataQuellen.ResetBindings(False)
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
@@ -178,6 +179,7 @@ Partial Public Class Form_Transfer
                             RowView("StockQty") = SourceRowView("Menge")
                             RowView("StorageLocation") = SourceRowView("StorageLocation")
                             RowView.EndEdit()
+                            Form1.BindingSource1.ResetBindings(False)
 
                             Dim DatumText As String = SourceRowView.Item("Datum")
                             Dim Zeit As String = SourceRowView.Item("Zeit")

@@ -136,6 +136,7 @@ Public Class Form_UserAdministration
                     myDRV("User") = myArray(1)
                     myDRV("Password") = myArray(2)
             End Select
+            myDRV.EndEdit()
         Next
 
         ' Daten übernehmen

@@ -690,7 +690,7 @@ Module Module1
                 drv1.Item("Vorgang") = ParseValueString(str1, 5)
                 drv1.Item("Id_Kst") = ParseValueString(str1, 6)
                 drv1.Item("Hist_ArtText") = ParseValueString(str1, 7)
-
+                drv1.EndEdit()
             Loop
         Catch ex As Exception
             MessageBox.Show("Diese Version kann Ihre Historie LOG File nicht lesen: Datei zerstört oder fehlerhafte Daten! " & vbNewLine & ex.Message, Form1.Text & " LOG File Data Error 17363", MessageBoxButtons.OK, MessageBoxIcon.Error)

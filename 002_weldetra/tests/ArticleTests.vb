@@ -33,6 +33,7 @@ Public Class ArticleTests
                     f.ButtonNeuerArtikel.PerformClick()
                     Assert.Equal(0, App.Dialogs.Pending)
                     Assert.Equal(2, f.BindingSource1.Count)
+                    Assert.Equal(2, f.DataGridViewX1.Rows.Count)
                     Dim cells = f.DataGridViewX1.CurrentRow.Cells
                     Assert.Equal("B200", cells("ArtNr").Value)
                     Assert.Equal("Winkel", cells("ArtText").Value)

@@ -188,6 +188,23 @@ Public Class PartlistHistoryTests
     End Sub
 
     <Fact>
+    Public Sub HistoryReadBackHoldsEveryBookingAndFiltersThem()
+        App.Run(Sub()
+                    Dim f = App.Main()
+                    IO.File.WriteAllLines(Path.Combine(App.Folder, "hist_reopen.xml.log"), {"RE-1", "LS-2", "RE-3", "LS-4", "LS-8"}.Select(
+                        Function(v, i) String.Join(vbTab, {New Date(2026, i + 1, 1).ToString(), "anna", "1", "A100", "-1", v, "", "Schraube", ""})))
+                    App.Open("hist_reopen.xml", {"A100", "Schraube", 5D})
+                    Dim counts As New List(Of Integer) From {Form1.DT_LogFile.Rows.Count}
+                    Using h As New Form_History
+                        h.SetTextFilter("RE")
+                        counts.Add(f.BindingSourceLog.Count)
+                        h.RemoveHistoryFilter()
+                    End Using
+                    Assert.Equal({5, 2}, counts)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HistoryShowsStatisticsAndPrintsTheChosenColumns()
         App.Run(Sub()
                     Dim f = App.Main()

@@ -148,7 +148,8 @@ Public Class UserTests
                     back.UserList_Read(file & ".usr")
                     Assert.Equal({"Read Write" & vbTab & "superuser" & vbTab & "superuser", "Read Write" & vbTab & UserName & vbTab & "a2"}, back.CurrentUserList.Cast(Of String)())
 
-                    ' Another user logs in and sees only the own row.
+                    ' Another user logs in and sees only the own row, also when it is not the list's last.
+                    WriteUsers("admin.xml", "Read Write" & vbTab & "superuser" & vbTab & "superuser", "Read Write" & vbTab & UserName & vbTab & "a2", "Read Only" & vbTab & "bernd" & vbTab & "b1")
                     PasswordForm(Nothing, "a2")
                     App.Dialogs.Expect(Of Form_UserAdministration)(
                         Sub(u) u.BeginInvoke(New Action(
