@@ -431,10 +431,10 @@ Partial Public Class Form1
         ' files.
         If _ErrorHandlerFileOpen = False Then
 
-            My.Settings.ShowPanelInfoText = GroupPanel_ArtItem.Visible
-            My.Settings.ShowSchnellwahl = BT_Schnellwahl.Visible
-            My.Settings.ShowStatusZeile = Bar_StatusLine.Visible
-            My.Settings.ShowDetails = ButtonX_Details.Visible
+            My.Settings.ShowPanelInfoText = ButtonItem10.Checked
+            My.Settings.ShowSchnellwahl = ButtonItem_Schnellwahl.Checked
+            My.Settings.ShowStatusZeile = ButtonItem14.Checked
+            My.Settings.ShowDetails = ButtonItem13.Checked
 
             My.Settings.UserWindowState = Me.WindowState
 

@@ -440,7 +440,8 @@ Partial Public Class Form1
         If DS1.Tables("artikelsatz").Rows.Count > 0 Then
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The label takes the new name before saving, so both the save and the lock file
-                ' use the new path; on Cancel the old name stays.
+                ' use the new path; on Cancel the old name stays. The owner's old lock file goes.
+                If gbLockFileOwner Then DeleteLockFile(mydatendatei & ".~")
                 LabelItem_DataFile.Text = SaveFileDialog1.FileName
                 Dim NewInstanceOpen = New Class_Open
                 NewInstanceOpen.DoSpeichernFunction(True, LabelItem_DataFile.Text)

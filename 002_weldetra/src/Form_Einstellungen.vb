@@ -10,10 +10,6 @@ Partial Public Class Form_Einstellungen
         Dim i As Integer
         Dim dc As System.Windows.Forms.DataGridViewColumn
 
-        ' Mono disables the main window while this dialog opens, and its controls then read as
-        ' disabled; it is enabled while the values are read (on Windows it already is).
-        Dim mainEnabled As Boolean = Form1.Enabled
-        Form1.Enabled = True
 
         ' The title reuses the main form's button caption, so both always read the same.
         Me.Text = Form1.BT_Config.Text
@@ -261,7 +257,6 @@ Partial Public Class Form_Einstellungen
         Me.TB_SQLUpdate.Text = Form1.SQLUpdateString1
         ' OK writes the configuration to this file: the .ini of the open data file.
         Me.LB_INIFile.Text = Form1.gb_FileNameINI
-        Form1.Enabled = mainEnabled
 
 
     End Sub

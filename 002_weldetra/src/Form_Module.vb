@@ -10,10 +10,6 @@ Public Class Form_Module
     ''' </summary>
     Private Sub Form_Module_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Installierte Module"
-        ' Mono disables the main window while this dialog opens, and its controls then read as
-        ' disabled; it is enabled while the module states are read (on Windows it already is).
-        Dim mainEnabled As Boolean = Form1.Enabled
-        Form1.Enabled = True
 
         ' Each check box mirrors whether the matching main-form button is enabled. AutoCheck is
         ' False in the designer, so the user cannot toggle them here.
@@ -84,7 +80,6 @@ Public Class Form_Module
         ' The config path is the data file name with ".conf" appended, for example "lager.dat"
         ' becomes "lager.dat.conf".
         Me.TB_Conf.Text = Form1.LabelItem_DataFile.Text & ".conf"
-        Form1.Enabled = mainEnabled
 
 
     End Sub

@@ -51,6 +51,26 @@ Public Class MainWindowTests
                     Assert.Equal("A300", Current())
                     Assert.Equal("Regal%", f.TextBoxX_SearchArtNr.Text)
                     f.SwitchButton_FilterOFF.Value = False
+
+                    ' The index jump opens the details of the article it finds (SearchAutoDetails).
+                    Dim details As String = Nothing
+                    App.Dialogs.Expect(Of Form_SuchMehr)(Sub(d)
+                                                             d.TextBoxX1.Text = Row("A200")("Idx").ToString
+                                                             d.BeginInvoke(Sub()
+                                                                               d.BT_Index.PerformClick()
+                                                                               d.Close()
+                                                                           End Sub)
+                                                         End Sub).Expect(Of Form2)(Sub(d)
+                                                                                       details = d.TextBoxArtNr.Text
+                                                                                       d.Button_Cancel.PerformClick()
+                                                                                   End Sub)
+                    Form1.SearchAutoDetails = True
+                    Try
+                        f.BT_SearchMehr.PerformClick()
+                    Finally
+                        Form1.SearchAutoDetails = autoDetails
+                    End Try
+                    Assert.Equal("A200", details)
                 End Sub)
     End Sub
 
@@ -199,6 +219,12 @@ Public Class MainWindowTests
                         Assert.Equal(Not pairs(0).Item3, settings.ShowPanelInfoText)
                         Assert.Equal(Not pairs(1).Item3, settings.ShowStatusZeile)
                         Assert.Equal(Not pairs(2).Item3, settings.ShowDetails)
+
+                        ' InfoText off keeps Details on, though its button sits in the InfoText panel.
+                        If f.ButtonItem10.Checked Then f.ButtonItem10.PerformClick()
+                        If Not f.ButtonItem13.Checked Then f.ButtonItem13.PerformClick()
+                        RaiseFormClosing(f)
+                        Assert.True(settings.ShowDetails)
                     Finally
                         For Each p In pairs
                             If p.Item1.Checked <> p.Item3 Then p.Item1.PerformClick()
@@ -244,6 +270,7 @@ Public Class MainWindowTests
                     Assert.Equal(copy, f.LabelItem_DataFile.Text)
                     Assert.Equal(3, count(copy))
                     Assert.True(IO.File.Exists(copy & ".~"))
+                    Assert.False(IO.File.Exists(file & ".~"))
                     Assert.Equal(0, App.Dialogs.Pending)
                 End Sub)
     End Sub

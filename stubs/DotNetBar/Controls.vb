@@ -8,6 +8,24 @@ Namespace DevComponents.DotNetBar
         Inherits Button
 
         Private _checked As Boolean
+        Private _enabled As Boolean = True
+
+        ''' <summary>The button's own flag, as for BaseItem: a control reports False while its form is
+        ''' disabled, as Mono's main window is while a dialog is open.</summary>
+        Public Shadows Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                MyBase.Enabled = value
+            End Set
+        End Property
+
+        ''' <summary>Clicks an enabled, visible button, also while a dialog is open over its form.</summary>
+        Public Shadows Sub PerformClick()
+            If _enabled AndAlso Visible Then OnClick(EventArgs.Empty)
+        End Sub
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
