@@ -29,7 +29,8 @@ Partial Public Class Form_Transfer
                 Dim ReturnValue As String = ""
                 Try
                     ' A host that cannot be resolved throws instead of returning False. The catch
-                    ' shows that error text.
+                    ' shows that error text. A ":port" is no part of the host, as in FTP_AE.Ping_Check.
+                    If HostIP.Contains(":") Then HostIP = HostIP.Substring(0, HostIP.LastIndexOf(":"c))
                     If My.Computer.Network.Ping(HostIP) Then
                         ReturnValue = "Status Ping OK"
                     Else

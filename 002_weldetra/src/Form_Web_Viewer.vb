@@ -41,6 +41,10 @@ Public Class Form_Web_Viewer
             DataSetx.Clear()
             DataSetx.ReadXml(WebViewerIni)
         End If
+        ' The designer bound the grid before the table had its columns; under Mono the grid maps
+        ' its cells to the fields only when it is bound again (as in Form_Transfer).
+        DataGridViewX1.DataSource = Nothing
+        DataGridViewX1.DataSource = BS_WebViewer
     End Sub
 
     Private Sub Web_Viewer_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

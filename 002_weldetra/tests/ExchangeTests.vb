@@ -164,14 +164,13 @@ Public Class ExchangeTests
                             Dim web = "http://" & server.Address & "/lager"
                             Dim seen = App.Dialogs.Messages.Count
 
-                            ' The row edited to the test's server, its upload cell, the question, its browser cell.
+                            ' The grid's row typed to the test's server, its upload cell, the question, its browser cell.
                             App.Dialogs.Expect(Of Form_Web_Viewer)(Sub(w)
-                                                                       Dim row As DataRowView = w.BS_WebViewer.Current
-                                                                       row("FTP_Server") = server.Address
-                                                                       row("FTP_User") = FtpServer.User
-                                                                       row("FTP_Pw") = FtpServer.Password
-                                                                       row("FTP_WebServer") = web
-                                                                       row.EndEdit()
+                                                                       Dim cells = w.DataGridViewX1.Rows(0).Cells
+                                                                       cells("Column1").Value = server.Address
+                                                                       cells("FTP_User").Value = FtpServer.User
+                                                                       cells("FTP_Pw").Value = FtpServer.Password
+                                                                       cells("Column4").Value = web
                                                                        w.BeginInvoke(New Action(Sub() ClickCell(w.DataGridViewX1, 4)))
                                                                    End Sub)
                             App.Dialogs.Answer(DialogResult.Yes)
