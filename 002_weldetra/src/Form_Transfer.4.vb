@@ -180,7 +180,6 @@ Partial Public Class Form_Transfer
                             RowView("StockQty") = SourceRowView("Menge")
                             RowView("StorageLocation") = SourceRowView("StorageLocation")
                             RowView.EndEdit()
-                            Form1.BindingSource1.ResetBindings(False)
 
                             Dim DatumText As String = SourceRowView.Item("Datum")
                             Dim Zeit As String = SourceRowView.Item("Zeit")
@@ -206,6 +205,7 @@ Partial Public Class Form_Transfer
                         idx += 1
                     End Try
                 Loop
+                Form1.BindingSource1.ResetBindings(False)
 
             End If
         End If
