@@ -186,7 +186,7 @@ Module AE_Secure
                 End If
 
                 nBytes = oCryptoStream.Read(buffer, 0, BufferSize)
-                oTargetFile.Write(buffer, 0, BufferSize)
+                oTargetFile.Write(buffer, 0, nBytes)
                 nCounter = nCounter + nBytes
             Loop
 
