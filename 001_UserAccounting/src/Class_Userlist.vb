@@ -42,6 +42,10 @@ Public Class Class_Userlist
             MsgBox(encr)
         End If
 
+        If encr = False Then
+            MessageBox.Show(ListFile, "Write ERROR User List", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
         ' temporäre Datei löschen
         Try
             File.Delete(TempFile)
@@ -130,7 +134,7 @@ Public Class Class_Userlist
             Select Case fields.Length
                 Case 1
                     ' No fields, completely empty line
-                    Return False
+                    Continue For
 
                 Case 2
                     ' model Line has user without password, check of empty password box 

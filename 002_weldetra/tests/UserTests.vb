@@ -63,7 +63,7 @@ Public Class UserTests
                     Assert.False(f.LabelLanViewer.Visible)
                     Assert.True(IO.File.Exists(file & ".~"))
 
-                    ' Read Only opens in viewer mode; a list whose first line is a role alone lets nobody in.
+                    ' Read Only opens in viewer mode; a line with a role alone is passed over.
                     WriteUsers("readonly.xml", "Read Only" & vbTab & UserName & vbTab & "r1")
                     Password("r1")
                     App.Dialogs.Answer(DialogResult.OK)
@@ -78,8 +78,8 @@ Public Class UserTests
                     WriteUsers("onefield.xml", "Read Write", "Read Write" & vbTab & UserName & vbTab & "x")
                     Password("x")
                     App.Dialogs.Answer(DialogResult.OK)
-                    Assert.Throws(Of InvalidOperationException)(Sub() App.Open("onefield.xml", {"A100", "Schraube", 5D}))
-                    Assert.StartsWith("User hat keine Berechtigung", App.Dialogs.Messages.Last())
+                    App.Open("onefield.xml", {"A100", "Schraube", 5D})
+                    Assert.False(f.LabelLanViewer.Visible)
                 End Sub)
     End Sub
 
