@@ -138,12 +138,17 @@ Public Class Class_Open
                 Form1.DS1.Tables("artikelsatz").BeginLoadData()
                 Form1.DS1.Tables("artikelsatz").ReadXml(myDatei)
                 Form1.DS1.Tables("artikelsatz").EndLoadData()
-                Form1.DataGridViewX1.ResumeLayout()
 
             Catch ex As Exception
                 MessageBox.Show("XML Artikeldatei enthält fehlerhafte Daten oder ist nicht lesbar:" & vbNewLine & Form1.LabelItem_DataFile.Text & vbNewLine & vbNewLine & ex.Message, "XML File ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Return False
+            Finally
+                Try
+                    Form1.DS1.Tables("artikelsatz").EndLoadData()
+                Catch
+                End Try
+                Form1.DataGridViewX1.ResumeLayout()
             End Try
 
         Else
