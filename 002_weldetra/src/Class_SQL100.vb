@@ -246,7 +246,7 @@ Public Class Class_SQL100
 
     Public Sub SQLInsert_DataDRV(ByVal myAdv As DataRowView)
         'InsertLogData
-        Dim mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
+        Using mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
         mySQLConnection.Open()
 
         Dim SQLda As New SqlDataAdapter
@@ -259,12 +259,13 @@ Public Class Class_SQL100
         SQLCommand.ExecuteNonQuery()
 
         mySQLConnection.Close()
+        End Using
 
     End Sub
 
     Public Sub SQLInsert_DataDRVExtended(ByVal myAdv As DataRowView)
         'InsertLogData
-        Dim mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
+        Using mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
         mySQLConnection.Open()
 
         Dim SQLda As New SqlDataAdapter
@@ -277,6 +278,7 @@ Public Class Class_SQL100
         SQLCommand.ExecuteNonQuery()
 
         mySQLConnection.Close()
+        End Using
 
     End Sub
 
@@ -345,7 +347,7 @@ Public Class Class_SQL100
     ''' one read wins. Unlike most methods here, this one does not check OpenMode.
     ''' </summary>
     Public Sub SQLReadItem_BestanduLagerort(ByVal mySQLTable As String, ByVal myId As String)
-        Dim mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
+        Using mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
         Dim SQLCommand As SqlCommand
         Dim SQLDataReader As SqlDataReader
 
@@ -383,6 +385,7 @@ Public Class Class_SQL100
             End If
 
         End If
+        End Using
 
     End Sub
 
@@ -571,7 +574,7 @@ Public Class Class_SQL100
 
             'Write single data record to SQL server
 
-            Dim mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
+            Using mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
             mySQLConnection.Open()
 
             Dim SQLda As New SqlDataAdapter
@@ -627,6 +630,7 @@ Public Class Class_SQL100
             SQLCommand.ExecuteNonQuery()
 
             mySQLConnection.Close()
+            End Using
 
         End If
 
@@ -639,7 +643,7 @@ Public Class Class_SQL100
         If Form1.OpenMode = Form1.OpenModeSQL Then
 
 
-            Dim mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
+            Using mySQLConnection As New SqlConnection(Form1.SQLConnectionstringNeu)
             mySQLConnection.Open()
 
             Dim SQLda As New SqlDataAdapter
@@ -657,6 +661,7 @@ Public Class Class_SQL100
             SQLCommand.ExecuteNonQuery()
 
             mySQLConnection.Close()
+            End Using
 
         End If
 
