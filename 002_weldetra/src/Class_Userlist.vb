@@ -24,6 +24,7 @@ Public Class Class_Userlist
         mySW.Close()
         Dim myRes As Boolean = AE_Secure.EncryptFile(myUSRFileUnPacked, myTmp, UserSuperKey, 4096)
         If DebugMode Then MsgBox(myRes)
+        If myRes = False Then MessageBox.Show(myTmp, "Write ERROR User List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Try
             File.Delete(myUSRFileUnPacked)
         Catch ex As Exception
@@ -74,7 +75,7 @@ Public Class Class_Userlist
             Dim mystrParts() As String = xline.Split(Chr(9))
             Select Case mystrParts.Length
                 Case 1  'only a role
-                    Return False
+                    Continue For
                 Case 2
                     If mystrParts(1) = xUser And String.IsNullOrEmpty(xPw) Then
                         Return True
@@ -98,7 +99,7 @@ Public Class Class_Userlist
             Dim mystrParts() As String = xline.Split(Chr(9))
             Select Case mystrParts.Length
                 Case 1  'only a role
-                    Return Nothing
+                    Continue For
                 Case 2
                     If mystrParts(1) = xUser And String.IsNullOrEmpty(xPw) Then
                         Return mystrParts(0)
