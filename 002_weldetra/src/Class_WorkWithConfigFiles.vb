@@ -159,6 +159,7 @@ Public Class Class_WorkWithConfigFiles
         Dim Flag As Short
         Dim strArray() As String
 
+        Try
         Do While IniInFile.Peek > -1
 
 
@@ -391,7 +392,9 @@ Public Class Class_WorkWithConfigFiles
 
         Loop
 
-        IniInFile.Close()
+        Finally
+            IniInFile.Close()
+        End Try
 
 
         'configure the search buttons
