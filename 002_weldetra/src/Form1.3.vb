@@ -137,6 +137,7 @@ Partial Public Class Form1
                         Dim oBitmap As New Bitmap(oButton.Width, oButton.Height)
                         oButton.DrawToBitmap(oBitmap, New Rectangle(0, 0, oBitmap.Width, oBitmap.Height))
                         e.Graphics.DrawImage(oBitmap, New Point(arrColumnLefts(myColIndex), PointY))
+                        oBitmap.Dispose()
 
                     ElseIf arrGridColumnType(myColIndex) Is GetType(DataGridViewCheckBoxColumn) Then
 
@@ -151,6 +152,8 @@ Partial Public Class Form1
                         oCheckbox.DrawToBitmap(oBitmap, New Rectangle(CInt((oBitmap.Width - oCheckbox.Width) / 2), CInt((oBitmap.Height - oCheckbox.Height) / 2), oCheckbox.Width, oCheckbox.Height))
 
                         e.Graphics.DrawImage(oBitmap, New Point(arrColumnLefts(myColIndex), PointY))
+                        oTempGraphics.Dispose()
+                        oBitmap.Dispose()
 
                     ElseIf arrGridColumnType(myColIndex) Is GetType(DataGridViewComboBoxColumn) Then
 
@@ -158,11 +161,12 @@ Partial Public Class Form1
                         Dim oBitmap As New Bitmap(oComboBox.Width, oComboBox.Height)
                         oComboBox.DrawToBitmap(oBitmap, New Rectangle(0, 0, oBitmap.Width, oBitmap.Height))
                         e.Graphics.DrawImage(oBitmap, New Point(arrColumnLefts(myColIndex), PointY))
+                        oBitmap.Dispose()
                         ' The text is inset 1 and its box made 16 narrower so it stays clear of
                         ' the drop-down arrow at the right.
-                        e.Graphics.DrawString(myGridCell.Value.ToString, myGridCell.InheritedStyle.Font, New SolidBrush(myGridCell.InheritedStyle.ForeColor), New RectangleF(arrColumnLefts(myColIndex) + 1, PointY, arrColumnWidths(myColIndex) - 16, arrColumnHeight), oStringFormatComboBox)
+                        e.Graphics.DrawString(Convert.ToString(myGridCell.Value), myGridCell.InheritedStyle.Font, New SolidBrush(myGridCell.InheritedStyle.ForeColor), New RectangleF(arrColumnLefts(myColIndex) + 1, PointY, arrColumnWidths(myColIndex) - 16, arrColumnHeight), oStringFormatComboBox)
 
-                    ElseIf arrGridColumnType(myColIndex) Is GetType(DataGridViewImageColumn) Then
+                    ElseIf arrGridColumnType(myColIndex) Is GetType(DataGridViewImageColumn) AndAlso TypeOf myGridCell.Value Is Image Then
 
                         Dim myRectangle As Rectangle = New Rectangle(arrColumnLefts(myColIndex), PointY, arrColumnWidths(myColIndex), arrColumnHeight)
                         Dim myImageSize As Size = New Size
@@ -215,7 +219,7 @@ Partial Public Class Form1
             sPageNo = nPageNo.ToString & " of " & Math.Ceiling(DruckQuelleDGV.Rows.Count / RowsPerPage).ToString
         End If
 
-        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(sPageNo, DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
+        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(DruckUserName, DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
 
         e.Graphics.DrawString(Now.ToLongDateString() & " " & Now.ToShortTimeString(), DruckQuelleDGV.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + e.MarginBounds.Height + 25)
         ' The page number is centred on the margin. For example, a 600 wide margin and 40 wide
@@ -350,13 +354,18 @@ Partial Public Class Form1
         If My.Settings.PellerixLiteAutoArtNr Then newArtNr = CStr(BindingSource1.Count + 1)
 
         Dim InputOne As New Form_InputBoxStandard
+        InputOne.TextBoxX1.Text = newArtNr
         InputOne.Form_Start("PELLERIX-Lite: Neuen Datensatz eingeben", DataGridViewX1.Columns("ArtNr").HeaderText, False)
         newArtNr = CStr(InputOne.TextBoxX1.Text)
 
-        If String.IsNullOrEmpty(newArtNr) Then Exit Sub
+        If String.IsNullOrEmpty(newArtNr) Then
+            If Not String.IsNullOrEmpty(PriorFilter) Then BindingSource1.Filter = PriorFilter
+            Exit Sub
+        End If
         ' Duplicate article numbers are refused unless FlagDoubleArtNo is set.
         If Not FlagDoubleArtNo And SuchenArtikelNummer(newArtNr) Then
             MessageBox.Show("Diesen Artikel kann ich nicht zufügen. Artikelnummer bereits vorhanden!", newArtNr, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            If Not String.IsNullOrEmpty(PriorFilter) Then BindingSource1.Filter = PriorFilter
             Exit Sub
         End If
 
@@ -568,6 +577,7 @@ Partial Public Class Form1
         mySCHNELLBUCHEN.TB_User.Text = TextBoxUser.Text & " (QL)"
 
         mySCHNELLBUCHEN.ShowDialog()
+        mySCHNELLBUCHEN.Dispose()
 
     End Sub
 

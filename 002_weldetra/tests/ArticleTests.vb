@@ -52,7 +52,9 @@ Public Class ArticleTests
                     Assert.Equal(12D, CDec(Val(saved("StockQty"))))
                     Assert.Equal(2.5D, CDec(Val(saved("PR1"))))
 
-                    ' The same number again: the program's own check refuses it before Form2.
+                    ' The same number again, under a filter: the program's own check refuses it before
+                    ' Form2, and the filter comes back.
+                    f.BindingSource1.Filter = "ArtText = 'Winkel'"
                     App.Dialogs.Expect(Of Form_InputBoxStandard)(Sub(d)
                                                                     d.TextBoxX1.Text = "A100"
                                                                     d.ButtonX1.PerformClick()
@@ -61,7 +63,22 @@ Public Class ArticleTests
                     f.ButtonNeuerArtikel.PerformClick()
                     Assert.Equal(0, App.Dialogs.Pending)
                     Assert.Contains("Artikelnummer bereits vorhanden", App.Dialogs.Messages.Last())
+                    Assert.Equal("ArtText = 'Winkel'", f.BindingSource1.Filter)
+                    f.BindingSource1.RemoveFilter()
                     Assert.Equal(2, f.BindingSource1.Count)
+
+                    ' With automatic numbers the next number is offered.
+                    Dim settings = Global.My.MySettingsProperty.Settings
+                    settings.PellerixLiteAutoArtNr = True
+                    Dim offered As String = Nothing
+                    App.Dialogs.Expect(Of Form_InputBoxStandard)(Sub(d)
+                                                                    offered = d.TextBoxX1.Text
+                                                                    d.TextBoxX1.Text = ""
+                                                                    d.ButtonX1.PerformClick()
+                                                                End Sub)
+                    f.ButtonNeuerArtikel.PerformClick()
+                    settings.PellerixLiteAutoArtNr = False
+                    Assert.Equal("3", offered)
                 End Sub)
     End Sub
 
