@@ -227,10 +227,10 @@ Partial Public Class Form1
                 NewSQLClass.SQLReadTable(SQLTable_Data, DT_Artikel)
                 NewSQLClass.SQLReadTable(SQLTable_Log, DT_LogFile)
                 BindingSource1.Position = BindingSource1.Find("Idx", _IDX)
+            Else
+                ' Goes back to the row index saved before the details were opened.
+                BindingSource1.Position = MyCurrentPosition
             End If
-
-            ' Goes back to the row index saved before the details were opened.
-            BindingSource1.Position = MyCurrentPosition
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Open Details READ Fail")
@@ -328,10 +328,14 @@ Partial Public Class Form1
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
             ' Pictures are looked up under DataPfad\Bilder; a missing or empty name throws and the
             ' picture box is cleared and disabled.
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = System.Drawing.Image.FromFile(DataPfad + "\Bilder\" + Quelle)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             PictureBox1.Enabled = True
         Catch ex As Exception
+            Dim oldPicture As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldPicture IsNot Nothing Then oldPicture.Dispose()
             PictureBox1.Enabled = False
         End Try
 
