@@ -94,7 +94,7 @@ Partial Public Class Form1
         End If
         Dim n As Int32 = DataGridViewX1.SelectedRows.Count
 
-        Dim f As New Form_SelectWg
+        Using f As New Form_SelectWg
         f.Text = "Neue Warengruppe auswählen:"
 
         f.ListBoxAdv1.Items.Clear()
@@ -104,10 +104,11 @@ Partial Public Class Form1
         Next
         f.ShowDialog()
 
-        ' If the dialog closes with no entry selected, nothing is changed.
-        If f.ListBoxAdv1.SelectedIndex < 0 Then Exit Sub
+        ' If the dialog is not closed with OK or no entry is selected, nothing is changed.
+        If f.DialogResult <> DialogResult.OK OrElse f.ListBoxAdv1.SelectedIndex < 0 Then Exit Sub
         Dim n2 As New Class_ChangeValues
         n2.ChangeFx2(f.Text, "MaterialGroup", f.ListBoxAdv1.SelectedItem)
+        End Using
     End Sub
 
     ''' <summary>
@@ -116,7 +117,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BT_ChangeLagerort_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeLagerort.Click
         If BindingSource1.Count <= 0 Then Exit Sub
-        Dim f As New Form_SelectWg
+        Using f As New Form_SelectWg
         f.Text = "Edit " & BT_ChangeLagerort.Text
         f.ListBoxAdv1.Items.Clear()
 
@@ -138,6 +139,7 @@ Partial Public Class Form1
             ' EndEdit commits the change to the underlying row.
             drw.EndEdit()
         End If
+        End Using
 
     End Sub
 
@@ -832,9 +834,9 @@ Partial Public Class Form1
         Dim filterDef As String = "(StockQty = 0)"
 
         ' The zero-stock condition is ANDed onto the existing filter. For example, "MaterialGroup
-        ' = 'X'" becomes "MaterialGroup = 'X' and (StockQty = 0)".
+        ' = 'X'" becomes "(MaterialGroup = 'X') and (StockQty = 0)".
         If Not String.IsNullOrEmpty(BindingSource1.Filter) Then
-            BindingSource1.Filter = BindingSource1.Filter & " and " & filterDef
+            BindingSource1.Filter = "(" & BindingSource1.Filter & ") and " & filterDef
         Else
             BindingSource1.Filter = filterDef
         End If

@@ -354,6 +354,13 @@ Public Class MainWindowTests
 
                     f.BT_MarkAll.PerformClick()
                     Assert.Equal(2, f.DataGridViewX1.SelectedRows.Count)
+
+                    ' A filter with OR stays one condition: A400, which has stock, is kept.
+                    f.BindingSource1.Filter = "ArtNr = 'A400' OR ArtNr = 'A300'"
+                    App.Dialogs.Answer(DialogResult.Yes)
+                    f.ButtonItem_Del0Bestand.PerformClick()
+                    f.BindingSource1.RemoveFilter()
+                    Assert.Equal({"A400"}, Form1.DT_Artikel.Select("", "ArtNr").Select(Function(r) r("ArtNr").ToString))
                     Assert.Equal(0, App.Dialogs.Pending)
                 End Sub)
     End Sub
