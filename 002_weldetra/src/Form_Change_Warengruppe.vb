@@ -41,11 +41,13 @@ Public Class Form_Change_Warengruppe
         Dim drv As DataRowView = Form1.BindingSource1.Current
         Try
             drv("MaterialGroup") = ComboBox1.Text
-            ' EndEdit commits the value to the bound row; any failure is ignored and the dialog
-            ' closes anyway.
+            ' EndEdit commits the value to the bound row; on failure the edit is cancelled and the
+            ' dialog stays open.
             Form1.BindingSource1.EndEdit()
         Catch ex As Exception
-
+            Form1.BindingSource1.CancelEdit()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         Me.Close()
 
