@@ -112,14 +112,15 @@ Partial Public Class Form_Einstellungen
             ' as after a trailing semicolon, are skipped.
             For Each s As String In Form1._PrintingColumns.Split(";"c)
                 If Not String.IsNullOrEmpty(s) Then
-                    ' FindItemWithText matches by prefix and returns the first item whose text
-                    ' starts with s. If nothing matches it returns Nothing, IndexOf gives -1, and
-                    ' the indexer throws into the empty Catch. That ends the loop, so later names
-                    ' stay unchecked.
-                    i = Me.ListViewEx_Printing.Items.IndexOf(Me.ListViewEx_Printing.FindItemWithText(s))
+                    ' FindItemWithText without prefix search returns the first item whose text
+                    ' equals s. If nothing matches it returns Nothing and IndexOf gives -1, so
+                    ' that name is skipped and later names are still checked.
+                    i = Me.ListViewEx_Printing.Items.IndexOf(Me.ListViewEx_Printing.FindItemWithText(s, False, 0, False))
                     ' Under VB conversion rules, 1 becomes True here, and 0 becomes False in the
                     ' other assignments in this method.
-                    Me.ListViewEx_Printing.Items(i).Checked = 1
+                    If i >= 0 Then
+                        Me.ListViewEx_Printing.Items(i).Checked = 1
+                    End If
                 End If
             Next
         Catch ex As Exception
