@@ -29,10 +29,10 @@ Public Class Form_HistorySettings
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         Form1._PrintingHistoryColumns = ""
         For Each liste As String In CheckedListBox1.CheckedItems
-            ' Each name gets a semicolon after it, so ticking A and B stores "A;B;".
+            ' Each name gets a semicolon after it; the last one is trimmed below, so ticking A and B stores "A;B".
             Form1._PrintingHistoryColumns = Form1._PrintingHistoryColumns & liste & ";"
         Next
-        Form1._PrintingHistoryColumns.TrimEnd(";")
+        Form1._PrintingHistoryColumns = Form1._PrintingHistoryColumns.TrimEnd(";"c)
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
