@@ -208,11 +208,10 @@ Public Class Form_HistoryZeitraum
 
 
         Dim yyyy As String = Date.Today.Year.ToString
-        ' A Date joined to a string uses the current culture's short date format, unlike the fixed
-        ' dd.MM.yyyy text of the month options, and only a midnight value turns into a date with
-        ' no time part.
-        Dim d1 As String = Me.DateTimeInput1.Value & " " & "00:00"
-        Dim d2 As String = Me.DateTimeInput1.Value & " " & "23:59"
+        ' The picked day is written in the same fixed dd.MM.yyyy text as the month options,
+        ' without its own time of day.
+        Dim d1 As String = Me.DateTimeInput1.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture) & " " & "00:00"
+        Dim d2 As String = Me.DateTimeInput1.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture) & " " & "23:59"
         Me.xFilterDate = "(Datum" & " >= " & "'" & d1 & "'" & " AND " & "Datum" & " <= " & "'" & d2 & "')"
 
 
