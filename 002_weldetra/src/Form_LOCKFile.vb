@@ -34,7 +34,7 @@ Public Class Form_LOCKFile
             IO.File.Delete(LockFile)
             MessageBox.Show("OK! Please restart software NOW!", sender.text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR Deleting LOCK File", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
         ' The dialog closes whether or not the delete succeeded.
         Me.Close()
