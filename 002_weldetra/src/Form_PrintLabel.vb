@@ -48,7 +48,11 @@ Public Class Form_PrintLabel
 
         ' The template's second line holds the field names, separated by single spaces. Token 0 is
         ' skipped, and tokens 1 to 5 fill placeholders %1 to %5.
-        myTemplateFields = allLines(1).Split(" ")
+        If allLines.Length > 1 Then
+            myTemplateFields = allLines(1).Split(" ")
+        Else
+            myTemplateFields = New String() {}
+        End If
 
         ' One Try covers all five labels, so the first missing token leaves that label and every
         ' later one unchanged.
@@ -220,6 +224,7 @@ Public Class Form_PrintLabel
         End If
 
         ConfigureLabel()
+        If myPrintBuffer Is Nothing Then Exit Sub
         PrintLabel(sender.text)
     End Sub
 
@@ -263,6 +268,7 @@ Public Class Form_PrintLabel
         If Form1.Button_DebugMode.Checked Then
 
             If MessageBox.Show(myPrintBuffer, "Print Barcode Label?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
+                myPrintBuffer = Nothing
                 Exit Sub
             End If
 
@@ -315,6 +321,7 @@ Public Class Form_PrintLabel
                                   ByVal e As System.EventArgs) Handles ButtonItem5.Click
 
         ConfigureLabel()
+        If myPrintBuffer Is Nothing Then Exit Sub
 
         ' The temp file name is fixed, so each run overwrites the previous file. It is written
         ' before the printer dialog, so it remains even when the dialog is cancelled.
