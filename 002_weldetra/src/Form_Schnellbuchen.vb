@@ -81,6 +81,7 @@ Public Class Form_Schnellbuchen
         ' ShowArtValues or by creating a new article.
         Dim xIdx As Integer = Form1.BindingSource1.Find("Idx", LabelX_Idx.Text)
         If xIdx < 0 Then
+            newRow.Delete()
             MessageBox.Show("Item verschwunden!", "Sorry")
             Exit Sub
         End If
