@@ -7,6 +7,8 @@ Namespace weldetra
 Partial Public Class Form_Transfer
     Inherits System.Windows.Forms.Form
 
+    Private _ErrorFileNotLoaded As Boolean = False
+
 #Region "Methoden"
     Private Sub Form_Transfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -61,13 +63,19 @@ Partial Public Class Form_Transfer
         Me.DGVDataQuellen.DataSource = Me.BindingSourceDataQuellen
 
         ' Clear runs before ReadXml, so a missing or unreadable error file leaves the table empty,
-        ' not holding old rows. The failure is only reported in debug mode.
+        ' not holding old rows. A missing file is only reported in debug mode; an existing file that
+        ' cannot be read is always reported and is not overwritten on close.
         Try
             '--- Daten Error einlesen
             DS1.Tables("ExterneBuchung").Clear()
             DS1.Tables("ExterneBuchung").ReadXml(FileBuchungsError)
         Catch ex As Exception
-            If Form1.Button_DebugMode.Checked Then MessageBox.Show(ex.Message, "Z100 DataSource")
+            If File.Exists(FileBuchungsError) Then
+                _ErrorFileNotLoaded = True
+                MessageBox.Show(ex.Message, "Z100 DataSource")
+            ElseIf Form1.Button_DebugMode.Checked Then
+                MessageBox.Show(ex.Message, "Z100 DataSource")
+            End If
         End Try
 
         ' Bound after the table is filled, so the grid shows the loaded rows.
@@ -88,9 +96,9 @@ Partial Public Class Form_Transfer
     Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         'Daten Error schreiben
         Try
-            ' Overwrites the error file with the current table. If loading failed, the table is
-            ' empty here and so is the written file.
-            DS1.Tables("ExterneBuchung").WriteXml(FileBuchungsError)
+            ' Overwrites the error file with the current table. If an existing file could not be
+            ' loaded, it is left untouched.
+            If Not _ErrorFileNotLoaded Then DS1.Tables("ExterneBuchung").WriteXml(FileBuchungsError)
 
         Catch ex As Exception
             MessageBox.Show("Kann ERR Datendatei nicht schreiben: " & vbCrLf & ex.Message, _
@@ -148,6 +156,7 @@ Partial Public Class Form_Transfer
                 row.EndEdit()
 
             Catch ex As Exception
+                myBs.CancelEdit()
                 If Form1.Button_DebugMode.Checked Then MessageBox.Show(ex.Message, "ReadCSSVFile")
             End Try
         Next

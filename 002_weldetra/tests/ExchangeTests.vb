@@ -98,6 +98,13 @@ Public Class ExchangeTests
                     Dim backup = Directory.GetFiles(App.Folder, "lokal.xml.err*.BAK").Single()
                     Assert.Contains("Abgang;hans;01.02.2024;10:00:00;E1;;R1;2;Kunde A;", IO.File.ReadAllLines(backup))
                     Assert.Contains("Lokal Import CSV", IO.File.ReadAllText(file & ".src"))
+
+                    ' An error file that cannot be read is reported and kept as it is.
+                    IO.File.WriteAllText(file & ".err", "<kaputt")
+                    App.Dialogs.Answer(DialogResult.OK).Expect(Of Form_Transfer)(Sub(t) t.Close())
+                    f.ButtonExterneDaten.PerformClick()
+                    Assert.Equal(0, App.Dialogs.Pending)
+                    Assert.Equal("<kaputt", IO.File.ReadAllText(file & ".err"))
                 End Sub)
     End Sub
 
