@@ -304,9 +304,9 @@ Partial Public Class Form_Transfer
             End If
 
             If gefunden > -1 Then
-                Dim BuchenArt As String = advInput("Typ")
-                Dim artMenge As String = advInput("Menge")
-                Dim UserName As String = advInput("User")
+                Dim BuchenArt As String = advInput("Typ").ToString
+                Dim artMenge As String = advInput("Menge").ToString
+                Dim UserName As String = advInput("User").ToString
                 ' The location passed to the booking calls comes from the Vorgang column.
                 ' InputLagerort from StorageLocation is only shown in single-step mode.
                 Dim LagerOrt As String = ParseValueDRV(advInput, "Vorgang")
