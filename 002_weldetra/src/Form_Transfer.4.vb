@@ -181,6 +181,7 @@ Partial Public Class Form_Transfer
                             RowView("StorageLocation") = SourceRowView("StorageLocation")
                             RowView.EndEdit()
 
+                            Try
                             Dim DatumText As String = SourceRowView.Item("Datum")
                             Dim Zeit As String = SourceRowView.Item("Zeit")
 
@@ -190,6 +191,9 @@ Partial Public Class Form_Transfer
                             ' rather than the current ones. The old quantity is logged as "0" and
                             ' the new one as the booked StockQty.
                             HistoryID.UpdateHistorie("add", RowView.Item("Idx").ToString, RowView.Item("ArtNr").ToString, ParseValueDRV(RowView, "ArtText"), "0", RowView.Item("StockQty").ToString, "", "")
+                            Catch histEx As Exception
+                                MessageBox.Show(histEx.Message, "**ERROR** " & Me.BT_DataAdd.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                            End Try
 
                             ' Removing the booked source row shrinks the list and keeps the loop
                             ' moving. If the row stayed, the same index would be booked again.
