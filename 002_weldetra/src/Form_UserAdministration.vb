@@ -263,7 +263,9 @@ Public Class Form_UserAdministration
             fp_User_pw_input.ComboBoxRole.Enabled = False
         End If
 
-        fp_User_pw_input.ShowDialog()
+        If fp_User_pw_input.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
 
         If Not String.IsNullOrEmpty(fp_User_pw_input.TextBoxPw1.Text) Then
             myDRV("Password") = fp_User_pw_input.TextBoxPw1.Text

@@ -154,10 +154,16 @@ Public Class UserTests
                     App.Dialogs.Expect(Of Form_UserAdministration)(
                         Sub(u) u.BeginInvoke(New Action(
                             Sub()
+                                u.BT_UserSettings.PerformClick()
                                 seen = Rows(u)
                                 canAdd = u.BindingNavigatorAddNewItem.Enabled
                                 u.BT_Exit.PerformClick()
                             End Sub)))
+                    ' A new password typed and then cancelled is not taken.
+                    App.Dialogs.Expect(Of Form_Password)(Sub(p)
+                                                             p.TextBoxPw1.Text = "zz"
+                                                             p.ButtonEsc.PerformClick()
+                                                         End Sub)
                     App.Dialogs.Answer(DialogResult.No).Answer(DialogResult.OK)
                     f.BT_Userverwaltung.PerformClick()
                     Assert.Equal(0, App.Dialogs.Pending)
