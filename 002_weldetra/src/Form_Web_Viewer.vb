@@ -90,7 +90,7 @@ Public Class Form_Web_Viewer
 
         Call SaveXMLDatabase(XMLinfo, DTx, False)
 
-        DT.Dispose()
+        DT = Nothing
         DTx.Dispose()
         DSX.Dispose()
 
