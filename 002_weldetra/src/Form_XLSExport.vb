@@ -89,11 +89,17 @@ Public Class Form_XLSExport
 
         Dim vFile As StreamWriter
         ' A value of 0 selects the StreamWriter default, UTF-8 without a byte order mark.
-        If Form1._EncodingValue = 0 Then
-            vFile = New StreamWriter(FDia.FileName)
-        Else
-            vFile = New StreamWriter(FDia.FileName, False, System.Text.Encoding.GetEncoding(Form1._EncodingValue))
-        End If
+        Try
+            If Form1._EncodingValue = 0 Then
+                vFile = New StreamWriter(FDia.FileName)
+            Else
+                vFile = New StreamWriter(FDia.FileName, False, System.Text.Encoding.GetEncoding(Form1._EncodingValue))
+            End If
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "XLS CSV Export", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Dim i As Integer
         ' VB array bounds are inclusive, so this holds Rows.Count + 1 slots; only indices 0 to i -
         ' 1 are filled and used.
@@ -125,15 +131,19 @@ Public Class Form_XLSExport
         For Each drv As DataRowView In Form1.BindingSource1
             For x As Integer = 0 To i - 1
                 Dim xv As String = ParseValueDRV(drv, sExport_Fld(x))
-                ' Only the CR+LF pair is matched; a lone LF or CR passes through unchanged. With
-                ' "Ignorieren" checked, the value is written as is.
-                If xv.IndexOf(vbCrLf) >= 0 Then
+                ' A lone LF or CR counts as a line break too. With "Ignorieren" checked, the value is
+                ' written as is, unless it holds the delimiter or a quote: such values are quoted.
+                Dim xQuote As Boolean = False
+                If xv.IndexOfAny(New Char() {ControlChars.Cr, ControlChars.Lf}) >= 0 Then
                     If RadioButtonReplace.Checked = True Then
-                        xv = xv.Replace(vbCrLf, " ")
+                        xv = xv.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ")
                     End If
                     If RadioButtonHochkomma.Checked = True Then
-                        xv = """" & xv & """"
+                        xQuote = True
                     End If
+                End If
+                If xQuote OrElse xv.IndexOfAny(New Char() {xDelimiter, """"c}) >= 0 Then
+                    xv = """" & xv.Replace("""", """""") & """"
                 End If
                 zeile = zeile & xv & xDelimiter
             Next
