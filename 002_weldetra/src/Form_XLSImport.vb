@@ -413,7 +413,7 @@ Public Class Form_XLSImport
         Dim xDelimiter As Char
         If myOFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Me.TBImportFile.Text = myOFD.FileName
-            MyInitialDir = myOFD.FileName
+            MyInitialDir = IO.Path.GetDirectoryName(myOFD.FileName)
 
             ' The three boxes are radio-style, so only one of them applies. If none is checked the
             ' delimiter stays Chr(0).
