@@ -432,10 +432,10 @@ Module Module1
 
     Public Sub SaveXMLDatabase(ByVal name1 As String, ByVal myD1 As DataTable, ByVal myVerbose As Boolean)
         '@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@
+        Dim w As System.Xml.XmlTextWriter = Nothing
 
         Try
 
-            Dim w As System.Xml.XmlTextWriter
             ' 0 selects UTF-16 (UnicodeEncoding, little-endian with byte order mark); any other
             ' value is taken as a code page number, and an unknown one throws and is reported
             ' below.
@@ -477,6 +477,7 @@ Module Module1
             End If
         Catch ex As Exception
             ' Any failure, in writing or encrypting, is only shown; the caller gets no result.
+            If w IsNot Nothing Then w.Close()
             MessageBox.Show(ex.Message, "Save XML", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -506,8 +507,9 @@ Module Module1
             Exit Sub
         End Try
 
-        ' These four lists are emptied before filling, so the file replaces their contents.
+        ' These five lists are emptied before filling, so the file replaces their contents.
         Form1.GBListWaregroups.Clear()
+        Form1.GBListSupplier.Clear()
         Form1.GBListLocations.Clear()
         Form1.GBListTextTemplates.Clear()
         Form1.GBListAccountingTemplates.Clear()
@@ -678,6 +680,7 @@ Module Module1
                 Catch ex As Exception
                     MessageBox.Show("Datenproblem im LOG File: Datum im Datensatz kann nicht erkannt werden." & vbNewLine & vbNewLine _
                                     & ex.Message, Form1.Text & " LOG File ABORT Exit 17362", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    sr.Close()
                     Return False
                 End Try
 
@@ -694,6 +697,7 @@ Module Module1
             Loop
         Catch ex As Exception
             MessageBox.Show("Diese Version kann Ihre Historie LOG File nicht lesen: Datei zerstört oder fehlerhafte Daten! " & vbNewLine & ex.Message, Form1.Text & " LOG File Data Error 17363", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            sr.Close()
             Return False
         End Try
         sr.Close()
@@ -790,7 +794,7 @@ Module Module1
 
         ad1 = Form1.BindingSource1.Current
         ' Each sum has its own Try, so a failure in one still lets the other be set; a swallowed
-        ' exception leaves that sum unchanged.
+        ' exception empties that sum.
         Try
             '@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@
             'Lagerwert in EK von PR1 berechnen
@@ -805,6 +809,7 @@ Module Module1
                 ad1.Item("SumPR1") = DBNull.Value
             End If
         Catch ex As Exception
+            ad1.Item("SumPR1") = DBNull.Value
         End Try
 
         Try
@@ -820,7 +825,7 @@ Module Module1
                 ad1.Item("SumPR2") = DBNull.Value
             End If
         Catch ex As Exception
-
+            ad1.Item("SumPR2") = DBNull.Value
         End Try
         ad1.EndEdit()
     End Sub
@@ -1018,9 +1023,9 @@ HM1:
     Public Function CutString(ByVal myString As String, ByVal CharStart As Char, ByVal CharEnd As Char) As String
         Dim myI As Integer, myL As Integer
         myI = myString.IndexOf(CharStart)
-        myL = myString.LastIndexOf(")"c)
+        myL = myString.LastIndexOf(CharEnd)
 
-        Return myString.Substring(myI + 1, myL - myI)
+        Return myString.Substring(myI + 1, myL - myI - 1)
     End Function
 
     ''' <summary>
@@ -1036,7 +1041,7 @@ HM1:
     End Function
 
     Public Function IsValidAlphaNumericString(ByVal strAlphanum As String) As Boolean
-        Dim RgxUrl As New Regex("/d+")
+        Dim RgxUrl As New Regex("\d+")
         Return RgxUrl.IsMatch(strAlphanum.Trim())
     End Function
 

@@ -49,11 +49,15 @@ Public Class ListsTests
                                                            d.ButtonX_Close.PerformClick()
                                                        End Sub)
                     f.BT_Lagerorte.PerformClick()
+                    Form1.GBListSupplier.Clear()
+                    Form1.GBListSupplier.Add("Würth")
 
                     f.BT_Save.PerformClick()
                     Form1.GBListLocations.Clear()
                     ReadConfFile(file & ".conf")
                     Assert.Equal({"Gerüst 3"}, Form1.GBListLocations.Cast(Of String)().ToArray())
+                    ' Read again, the suppliers replace the list as the other lists do.
+                    Assert.Equal({"Würth"}, Form1.GBListSupplier.Cast(Of String)().ToArray())
                 End Sub)
     End Sub
 End Class

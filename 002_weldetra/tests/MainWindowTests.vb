@@ -289,6 +289,12 @@ Public Class MainWindowTests
                     Assert.Equal(15D, CDec(Row("A100")("SumPR2")))
                     Assert.Equal(8D, CDec(Row("A200")("SumPR1")))
                     Assert.Equal(DBNull.Value, Row("A300")("SumPR1"))
+                    ' A price cleared: its sum is emptied, not left at the old value.
+                    Row("A200")("PR1") = DBNull.Value
+                    f.BT_Recalc.PerformClick()
+                    Assert.Equal(DBNull.Value, Row("A200")("SumPR1"))
+                    Row("A200")("PR1") = 4D
+                    f.BT_Recalc.PerformClick()
 
                     Dim shown As String() = Nothing
                     App.Dialogs.Expect(Of Form_Lagerwert)(Sub(d)
