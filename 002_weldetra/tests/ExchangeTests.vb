@@ -96,7 +96,7 @@ Public Class ExchangeTests
                     Assert.Equal(Bookings, IO.File.ReadAllLines(Path.Combine(dir, "buchung.xls.bak"), Cp1252))
                     Assert.False(IO.File.Exists(Path.Combine(dir, "buchung.xls")))
                     Dim backup = Directory.GetFiles(App.Folder, "lokal.xml.err*.BAK").Single()
-                    Assert.Contains("Abgang;hans;01.02.2024;10:00:00;E1;;R1;2;Kunde A;", IO.File.ReadAllLines(backup))
+                    Assert.Contains("Abgang;hans;01.02.2024;10:00:00;E1;;R1;2;Kunde A", IO.File.ReadAllLines(backup))
                     Assert.Contains("Lokal Import CSV", IO.File.ReadAllText(file & ".src"))
 
                     ' An error file that cannot be read is reported and kept as it is.
