@@ -21,12 +21,12 @@ Public Class clsUnc
        
         WNetGetConnection(available, NetShareName, NetShareLen)
 
-        ' Copying stops before the first blank, so the space padding is not returned.
-        While Not (f = NetShareLen - 1 Or NetShareName.Substring(f + 1, 1) = " ")
+        ' Copying stops at the terminating null, and the trailing space padding is not returned.
+        While f < NetShareName.Length AndAlso NetShareName.Chars(f) <> ChrW(0)
             uncPath = uncPath & NetShareName.Substring(f, 1)
             f += 1
         End While
-        Return uncPath
+        Return uncPath.TrimEnd(" "c)
     End Function
 End Class
 End Namespace
