@@ -510,7 +510,7 @@ Public Class FormBuchen
         ' Show Dialog 
         AWG.ShowDialog()
 
-        If AWG.ListBoxAdv1.SelectedIndex >= 0 Then
+        If AWG.DialogResult = DialogResult.OK AndAlso AWG.ListBoxAdv1.SelectedIndex >= 0 Then
             ' The chosen template is appended to the existing text, not replacing it.
             TextBoxX_Vorgang.Text &= AWG.ListBoxAdv1.SelectedItem
         End If
@@ -543,7 +543,7 @@ Public Class FormBuchen
         ' Show Dialog 
         AWG.ShowDialog()
 
-        If AWG.ListBoxAdv1.SelectedIndex >= 0 Then
+        If AWG.DialogResult = DialogResult.OK AndAlso AWG.ListBoxAdv1.SelectedIndex >= 0 Then
             ' Appends, as for Vorgang.
             TextBoxX_IdKst.Text &= AWG.ListBoxAdv1.SelectedItem
         End If
