@@ -286,6 +286,7 @@ Public Class Form1
         End If
 
         form_Pw.ShowDialog()
+        If form_Pw.DialogResult <> DialogResult.OK Then Exit Sub
 
         If Not String.IsNullOrEmpty(form_Pw.TextBoxPw1.Text) Then
             ' Ohne Eingabe = gleichbleibend,

@@ -147,6 +147,12 @@ Public Class UserListTests
                                              p.ButtonOk.PerformClick()
                                          End Sub)
         f.ToolStripButton3.PerformClick()
+        ' A password typed and then cancelled is not taken.
+        dialogs.Expect(Of Form_Password)(Sub(p)
+                                             p.TextBoxPw1.Text = "zz"
+                                             p.ButtonEsc.PerformClick()
+                                         End Sub)
+        f.ToolStripButton3.PerformClick()
         Assert.Equal({"Read Write|superuser|s1", "Read Write|carl|c2"}, Users(f))
         SaveAndClose(f)
 
