@@ -1,4 +1,4 @@
-' New article and article details (issue: Form2): "Datensatz anlegen" asks for the number and the
+' New article and article details: "Datensatz anlegen" asks for the number and the
 ' opening stock, then Form2 takes the fields; "Details" edits another article.
 Public Class ArticleTests
     Private Shared Function Row(artNr As String) As DataRow

@@ -1,4 +1,4 @@
-' Bookings (issue 12): stock out, stock in, stocktake and quick booking as Form1's buttons start
+' Bookings: stock out, stock in, stocktake and quick booking as Form1's buttons start
 ' them, and the rules they rest on.
 Public Class BookingTests
 

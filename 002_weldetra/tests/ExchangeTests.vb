@@ -1,4 +1,4 @@
-' Data exchange (issue 14): CSV ("XLS") export and import, XML export, external data (Form_Transfer
+' Data exchange: CSV ("XLS") export and import, XML export, external data (Form_Transfer
 ' with its wizard, local and on an FTP server the test starts on loopback), the web viewer upload.
 Public Class ExchangeTests
     Private Shared ReadOnly Cp1252 As Text.Encoding = Text.Encoding.GetEncoding(1252)

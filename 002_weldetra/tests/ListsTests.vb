@@ -1,4 +1,4 @@
-' Lists (issue 9): Form_Add_Wg edits the program's lists from the "Listen" menu, and the .conf file
+' Lists: Form_Add_Wg edits the program's lists from the "Listen" menu, and the .conf file
 ' written on saving keeps them.
 Public Class ListsTests
 

@@ -1,4 +1,4 @@
-' The main window's jobs (issue 11): each group clicks Form1's own buttons and menu items and
+' The main window's jobs: each group clicks Form1's own buttons and menu items and
 ' answers the dialogs they open.
 Public Class MainWindowTests
 

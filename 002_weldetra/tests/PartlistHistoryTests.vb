@@ -1,5 +1,5 @@
-' Part lists (issue: Form_Partlist and part-list bookings) and the history window (issue:
-' Form_History and its four sub-dialogs), through Form1's own buttons.
+' Part lists (Form_Partlist and part-list bookings) and the history window (Form_History and
+' its four sub-dialogs), through Form1's own buttons.
 Imports System.Linq
 
 Public Class PartlistHistoryTests

@@ -1,4 +1,4 @@
-' Printing (issue 15): the table print through Form1's PrintDocument1 and its handlers (barcode
+' Printing: the table print through Form1's PrintDocument1 and its handlers (barcode
 ' labels are disabled in demo mode: StartTests). Mono's print preview, too, needs an
 ' installed printer: the CUPS queue of the README (.ci/run sets it up).
 Imports System.Drawing

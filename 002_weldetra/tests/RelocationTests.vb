@@ -1,4 +1,4 @@
-' Relocation (issue: Form_Change_Lagerort): "Umlagerung" moves the current article, or all marked
+' Relocation: "Umlagerung" moves the current article, or all marked
 ' rows after the question, to the location entered in Form_Change_Lagerort.
 Public Class RelocationTests
     Private Shared Function Location(artNr As String) As Object

@@ -1,4 +1,4 @@
-' Settings, configuration, info and service items (issue 13): Form_Einstellungen with
+' Settings, configuration, info and service items: Form_Einstellungen with
 ' Class_WorkWithConfigFiles, Module1.ServiceClearFile, and the info and modules views, each opened
 ' from Form1's own menu item (the lock-file view is in UserTests).
 Public Class SettingsTests

@@ -1,4 +1,4 @@
-' SQL mode (issue 16): the SQL jobs of weldetra against the SQL Server stand-in (stubs/SqlServer),
+' SQL mode: the SQL jobs of weldetra against the SQL Server stand-in (stubs/SqlServer),
 ' which each test starts on a free loopback port with the schema of 002_weldetra/sql/create-tables.sql
 ' and the connection file the program reads (Form1.gbConnectionFileName).
 Imports System.Data.SqlClient

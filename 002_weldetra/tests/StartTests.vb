@@ -1,4 +1,4 @@
-' The start (issue: weldetra builds and starts): Form1's Shown with login skip and demo mode, a data
+' The start: Form1's Shown with login skip and demo mode, a data
 ' file opened through Class_Open, saved with its .log and .conf.
 Public Class StartTests
     <Fact>

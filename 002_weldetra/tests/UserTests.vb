@@ -1,4 +1,4 @@
-' Users, passwords, lock files and encryption (issue 17): the .usr login in Class_Open, the user
+' Users, passwords, lock files and encryption: the .usr login in Class_Open, the user
 ' administration (Form_UserAdministration), the .~ lock file and the .AES encryption switch.
 Public Class UserTests
     Private Shared ReadOnly UserName As String = Environment.UserName
