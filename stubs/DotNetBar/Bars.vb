@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Bars and tab hosts: Bar is a Windows Forms MenuStrip holding the items
+' uses (weldetra/src). Bars and tab hosts: Bar is a Windows Forms MenuStrip holding the items
 ' (ButtonItem, LabelItem, ...), BindingNavigatorEx a Bar that moves a BindingSource, and
 ' SuperTabControl a panel with a strip of SuperTabItems that shows one SuperTabControlPanel at a time.
 

@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Controls: each derives from the nearest Windows Forms control; the
+' uses (weldetra/src). Controls: each derives from the nearest Windows Forms control; the
 ' styling properties are kept and otherwise ignored. All accept Color.Transparent as BackColor.
 
 Namespace DevComponents.DotNetBar

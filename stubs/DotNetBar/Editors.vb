@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Editors: DateTimeInput is a Windows Forms DateTimePicker whose
+' uses (weldetra/src). Editors: DateTimeInput is a Windows Forms DateTimePicker whose
 ' MonthCalendar raises DateSelected when a date is picked; the settings of the buttons inside
 ' editors, and ComboItem, the entry of a combo box.
 

@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Enumerations: only the values the program names are declared; values
+' uses (weldetra/src). Enumerations: only the values the program names are declared; values
 ' the designer code casts from numbers (CType(8, eDotNetBarStyle)) need no name. The styling
 ' enums are stored by the controls and change nothing visible.
 

@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Grid: the DataGridViewX grid and its column types are the Windows Forms
+' uses (weldetra/src). Grid: the DataGridViewX grid and its column types are the Windows Forms
 ' DataGridView ones.
 
 Namespace DevComponents.DotNetBar.Controls

@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Items: the entries of bars, menus and tab strips. Each is a Windows Forms
+' uses (weldetra/src). Items: the entries of bars, menus and tab strips. Each is a Windows Forms
 ' ToolStripMenuItem, so it clicks, checks and opens its SubItems as a drop-down like any menu item.
 
 Namespace DevComponents.DotNetBar

@@ -1,5 +1,5 @@
 ' A small working stand-in for the DevComponents DotNetBar controls, written from the program's
-' uses (002_weldetra/src). Styling: the style objects the designer code fills in are plain stored
+' uses (weldetra/src). Styling: the style objects the designer code fills in are plain stored
 ' properties; the controls paint with ordinary Windows Forms colours.
 
 Namespace DevComponents.DotNetBar

@@ -1,5 +1,5 @@
 ' SQL mode: the SQL jobs of weldetra against the SQL Server stand-in (stubs/SqlServer),
-' which each test starts on a free loopback port with the schema of 002_weldetra/sql/create-tables.sql
+' which each test starts on a free loopback port with the schema of weldetra/sql/create-tables.sql
 ' and the connection file the program reads (Form1.gbConnectionFileName).
 Imports System.Data.SqlClient
 Imports System.Runtime.CompilerServices
@@ -70,7 +70,7 @@ Friend Class SqlStandIn
         Dim exe = FindUp(here.FullName, Path.Combine("stubs", "SqlServer", "bin", here.Parent.Name, here.Name, "SqlServer.exe"))
         If exe Is Nothing Then exe = FindUp(here.FullName, Path.Combine("SqlServer", here.Name, "SqlServer.exe"))
         If exe Is Nothing Then Throw New FileNotFoundException("SqlServer.exe not built (stubs/SqlServer)")
-        Dim schema = Path.Combine("002_weldetra", "sql", "create-tables.sql")
+        Dim schema = Path.Combine("weldetra", "sql", "create-tables.sql")
         schema = If(FindUp(here.FullName, schema), FindUp(Path.GetDirectoryName(source), schema))
 
         Dim db = Path.Combine(App.Folder, "sql_" & Guid.NewGuid().ToString("N") & ".db")
