@@ -181,18 +181,18 @@ Public Class Class_WorkWithConfigFiles
                     Case "COLUMN"
 
                         Try
-                            strArray = T2.Split(CChar(":"))
+                            strArray = T2.Split(":"c)
                             ' Example "COLUMN: 03:Artnr:Header:True:100" gives T2 "
                             ' 03:Artnr:Header:True:100", then index 3, name Artnr, header
                             ' "Header", visible True, width 100. A header text containing ':'
                             ' moves the later fields.
-                            strArray(0) = strArray(0).Trim(CChar(" "))
-                            strArray(1) = strArray(1).Trim(CChar(" "))
+                            strArray(0) = strArray(0).Trim(" "c)
+                            strArray(1) = strArray(1).Trim(" "c)
                             ' An unknown column name or a missing or non-numeric field throws. The
                             ' empty Catch then drops the rest of this line, but fields already
                             ' assigned keep their values.
                             Form1.DataGridViewX1.Columns.Item(strArray(1)).DisplayIndex = CInt(strArray(0))
-                            Form1.DataGridViewX1.Columns.Item(strArray(1)).HeaderText = strArray(2).Trim(CChar(" "))
+                            Form1.DataGridViewX1.Columns.Item(strArray(1)).HeaderText = strArray(2).Trim(" "c)
                             Form1.DataGridViewX1.Columns.Item(strArray(1)).Visible = CBool(strArray(3))
                             Form1.DataGridViewX1.Columns.Item(strArray(1)).Width = CInt(strArray(4))
                         Catch ex As Exception
@@ -206,9 +206,9 @@ Public Class Class_WorkWithConfigFiles
                     Case "Tabelle"
 
                         Try
-                            strArray = T2.Split(CChar(":"))
-                            strArray(0) = strArray(0).Trim(CChar(" "))
-                            strArray(1) = strArray(1).Trim(CChar(" "))
+                            strArray = T2.Split(":"c)
+                            strArray(0) = strArray(0).Trim(" "c)
+                            strArray(1) = strArray(1).Trim(" "c)
                             Form1.DataGridViewX1.Columns.Item(strArray(0)).Visible = CBool(strArray(1))
                         Catch ex As Exception
 
@@ -217,112 +217,112 @@ Public Class Class_WorkWithConfigFiles
                     Case "Spalte"
 
                         Try
-                            strArray = T2.Split(CChar("="))
-                            strArray(0) = strArray(0).Trim(CChar(" "))
-                            strArray(1) = strArray(1).Trim(CChar(" "))
+                            strArray = T2.Split("="c)
+                            strArray(0) = strArray(0).Trim(" "c)
+                            strArray(1) = strArray(1).Trim(" "c)
                             Form1.DataGridViewX1.Columns.Item(strArray(0)).HeaderText = strArray(1).ToString
                         Catch ex As Exception
 
                         End Try
 
                     Case "PrintingColumns"
-                        Form1._PrintingColumns = T2.Trim(CChar(" "))
+                        Form1._PrintingColumns = T2.Trim(" "c)
 
                     Case "PrintingHistoryColumns"
-                        Form1._PrintingHistoryColumns = T2.Trim(CChar(" "))
+                        Form1._PrintingHistoryColumns = T2.Trim(" "c)
 
                     Case "DispatchButtonVisible"
                         ' Boolean.Parse accepts only "True" or "False" in any case, while CBool
                         ' also takes numbers ("0" is False). Neither is inside a Try here, so a
                         ' malformed value throws out of this method.
-                        Form1.ButtonAbgang.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.ButtonAbgang.Visible = Boolean.Parse(T2.Trim(" "c))
 
                     Case "ApproachButtonVisible"
-                        Form1.ButtonZugang.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.ButtonZugang.Visible = Boolean.Parse(T2.Trim(" "c))
 
                     Case "InventoryButtonVisible"
-                        Form1.ButtonInventur.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.ButtonInventur.Visible = Boolean.Parse(T2.Trim(" "c))
                     Case "ExternalButtonVisible"
-                        Form1.ButtonExterneDaten.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.ButtonExterneDaten.Visible = Boolean.Parse(T2.Trim(" "c))
                     Case "RelocationButtonVisible"
-                        Form1.ButtonUmlagerung.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.ButtonUmlagerung.Visible = Boolean.Parse(T2.Trim(" "c))
 
                     Case "InventurDiff"
-                        gbInventurDiff = CBool(T2.Trim(CChar(" ")))
+                        gbInventurDiff = CBool(T2.Trim(" "c))
                     Case "MenuStockValue"
-                        Form1.BT_Lagerwert.Visible = CBool(T2.Trim(CChar(" ")))
+                        Form1.BT_Lagerwert.Visible = CBool(T2.Trim(" "c))
                     Case "MenuMinStockLevel"
-                        Form1.BT_BstCheck.Visible = CBool(T2.Trim(CChar(" ")))
+                        Form1.BT_BstCheck.Visible = CBool(T2.Trim(" "c))
 
                     Case "SearchAutoDetails"
-                        SearchAutoDetails = CBool(T2.Trim(CChar(" ")))
+                        SearchAutoDetails = CBool(T2.Trim(" "c))
                     Case "SimpleChangeStorageLocation"
-                        Form1.BT_ChangeLagerort.Enabled = CBool(T2.Trim(CChar(" ")))
+                        Form1.BT_ChangeLagerort.Enabled = CBool(T2.Trim(" "c))
                     Case "TableReadOnly"
-                        SetReadOnlyModeTableDGV(CBool(T2.Trim(CChar(" "))), Form1.DataGridViewX1, Form1.LabelTableRW)
+                        SetReadOnlyModeTableDGV(CBool(T2.Trim(" "c)), Form1.DataGridViewX1, Form1.LabelTableRW)
 
                     Case "AutoQuantity"
-                        FlagAutoMenge = CBool(T2.Trim(CChar(" ")))
+                        FlagAutoMenge = CBool(T2.Trim(" "c))
                     Case "AutoQuantityValue"
                         Try
                             ' Decimal.Parse follows the current culture. Convert.ToInt16 rounds to
                             ' even (2.5 gives 2, 3.5 gives 4) and throws above 32767, which lands
                             ' in the Catch and sets 0.
-                            ValueAutoMenge = Convert.ToInt16(Decimal.Parse(T2.Trim(CChar(" "))))
+                            ValueAutoMenge = Convert.ToInt16(Decimal.Parse(T2.Trim(" "c)))
                         Catch ex As Exception
                             MessageBox.Show(ex.Message, "Falscher Wert Automatic Menge", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             ValueAutoMenge = 0
                         End Try
 
                     Case "Button1"
-                        Form1.ButtonAbgang.Text = T2.Trim(CChar(" "))
+                        Form1.ButtonAbgang.Text = T2.Trim(" "c)
                     Case "Button2"
-                        Form1.ButtonZugang.Text = T2.Trim(CChar(" "))
+                        Form1.ButtonZugang.Text = T2.Trim(" "c)
                     Case "Button3"
-                        Form1.ButtonInventur.Text = T2.Trim(CChar(" "))
+                        Form1.ButtonInventur.Text = T2.Trim(" "c)
                     Case "Button4"
-                        Form1.ButtonUmlagerung.Text = T2.Trim(CChar(" "))
+                        Form1.ButtonUmlagerung.Text = T2.Trim(" "c)
 
                     Case "DoubleArtNrAllowed"
-                        FlagDoubleArtNo = CBool(T2.Trim(CChar(" ")))
+                        FlagDoubleArtNo = CBool(T2.Trim(" "c))
 
                     Case "AutomaticMBM"
-                        StartAutomaticMbm = CBool(T2.Trim(CChar(" ")))
+                        StartAutomaticMbm = CBool(T2.Trim(" "c))
 
                     Case "ShowGroupboxCalc"
-                        FlagShowGroupboxCalc = CBool(T2.Trim(CChar(" ")))
+                        FlagShowGroupboxCalc = CBool(T2.Trim(" "c))
 
                     Case "SearchAutoSuggest"
-                        SearchAutoSuggest = CBool(T2.Trim(CChar(" ")))
+                        SearchAutoSuggest = CBool(T2.Trim(" "c))
                     Case "AccountingAddonInput"
-                        AccountingInputField2Used = CBool(T2.Trim(CChar(" ")))
+                        AccountingInputField2Used = CBool(T2.Trim(" "c))
                     Case "AccountingInputText1"
-                        AccountingInputField1 = T2.Trim(CChar(" "))
+                        AccountingInputField1 = T2.Trim(" "c)
                     Case "AccountingInputText2"
-                        AccountingInputField2 = T2.Trim(CChar(" "))
+                        AccountingInputField2 = T2.Trim(" "c)
                     Case "AccountingExternalButtonVisible"
-                        Form1.BT_ExternalProcess.Visible = Boolean.Parse(T2.Trim(CChar(" ")))
+                        Form1.BT_ExternalProcess.Visible = Boolean.Parse(T2.Trim(" "c))
                     Case "AccountingExternalButtonText"
-                        Form1.BT_ExternalProcess.Text = T2.Trim(CChar(" "))
+                        Form1.BT_ExternalProcess.Text = T2.Trim(" "c)
                     Case "AccountingExternalButtonProcess"
-                        ExternalProcess = T2.Trim(CChar(" "))
+                        ExternalProcess = T2.Trim(" "c)
                     Case "PreferedItemAcessIndex"
-                        _PreferdItemAcessIndex = Boolean.Parse(T2.Trim(CChar(" ")))
+                        _PreferdItemAcessIndex = Boolean.Parse(T2.Trim(" "c))
                     Case "LoggingSoftwareStartStop"
-                        FlagLogSoftwareStartStop = CBool(T2.Trim(CChar(" ")))
+                        FlagLogSoftwareStartStop = CBool(T2.Trim(" "c))
                     Case "SubStoragePlacesAccounting"
-                        gbLagerplatzVerwaltung = CBool(T2.Trim(CChar(" ")))
+                        gbLagerplatzVerwaltung = CBool(T2.Trim(" "c))
                     Case "SubStoragePlaceDelimiter"
-                        gbLagerplatzDelimiter = T2.Trim(CChar(" "))
+                        gbLagerplatzDelimiter = T2.Trim(" "c)
 
                     Case "ButtonQuickSearch"
-                        Form1.BT_SearchArtNr.Text = T2.Trim(CChar(" "))
+                        Form1.BT_SearchArtNr.Text = T2.Trim(" "c)
                     Case "ButtonQuickSearch2"
-                        Form1.BT_SearchArtText.Text = T2.Trim(CChar(" "))
+                        Form1.BT_SearchArtText.Text = T2.Trim(" "c)
                     Case "FormDetailsTabPricing"
-                        FlagFormDetailsTabPricing = CBool(T2.Trim(CChar(" ")))
+                        FlagFormDetailsTabPricing = CBool(T2.Trim(" "c))
                     Case "TuneUpActive"
-                        TuneUp = CBool(T2.Trim(CChar(" ")))
+                        TuneUp = CBool(T2.Trim(" "c))
 
                     Case "HistoryMarkerDispatch"
                         ' Markers are saved inside apostrophes and read back with Get_Value, so
@@ -334,52 +334,52 @@ Public Class Class_WorkWithConfigFiles
                         Kennzeichen_Inventur = Get_Value(T2)
 
                     Case "WarningNegativeAsset"
-                        FlagWarningNegativeBestand = CBool(T2.Trim(CChar(" ")))
+                        FlagWarningNegativeBestand = CBool(T2.Trim(" "c))
 
                     Case "AutoSave"
-                        Form1.CheckBox_AutoSave.Checked = CBool(T2.Trim(CChar(" ")))
+                        Form1.CheckBox_AutoSave.Checked = CBool(T2.Trim(" "c))
                         ' This must follow the assignment so the module switch overrides whatever
                         ' the file says.
                         If Not ModulAutoSaveAllowed Then Form1.CheckBox_AutoSave.Checked = False
                     Case "AutoSaveTime"
                         ' The value is in milliseconds, as written from Timer1.Interval. Zero, a
                         ' negative number or non-numeric text throws.
-                        Form1.Timer1.Interval = Integer.Parse(T2.Trim(CChar(" ")))
+                        Form1.Timer1.Interval = Integer.Parse(T2.Trim(" "c))
                     Case "AutoBackup"
-                        Form1.CheckBox_AutoBackup.Checked = CBool(T2.Trim(CChar(" ")))
+                        Form1.CheckBox_AutoBackup.Checked = CBool(T2.Trim(" "c))
                         If Not ModulAutoSaveAllowed Then Form1.CheckBox_AutoBackup.Checked = False
 
                     Case "DecimalCurrency"
-                        Decimal_Currency = T2.Trim(CChar(" "))
+                        Decimal_Currency = T2.Trim(" "c)
                         ' The format string goes straight into the cell style of PR1, PR2 and
                         ' SumPR1, so those columns change at once, not only the stored value.
-                        Form1.DataGridViewX1.Columns.Item("PR1").DefaultCellStyle.Format = T2.Trim(CChar(" "))
-                        Form1.DataGridViewX1.Columns.Item("PR2").DefaultCellStyle.Format = T2.Trim(CChar(" "))
-                        Form1.DataGridViewX1.Columns.Item("SumPR1").DefaultCellStyle.Format = T2.Trim(CChar(" "))
+                        Form1.DataGridViewX1.Columns.Item("PR1").DefaultCellStyle.Format = T2.Trim(" "c)
+                        Form1.DataGridViewX1.Columns.Item("PR2").DefaultCellStyle.Format = T2.Trim(" "c)
+                        Form1.DataGridViewX1.Columns.Item("SumPR1").DefaultCellStyle.Format = T2.Trim(" "c)
 
                     Case "DecimalQty"
-                        _Decimal_Qty = T2.Trim(CChar(" "))
-                        Form1.DataGridViewX1.Columns.Item("StockQty").DefaultCellStyle.Format = T2.Trim(CChar(" "))
-                        Form1.DataGridViewX1.Columns.Item("MinStockQty").DefaultCellStyle.Format = T2.Trim(CChar(" "))
+                        _Decimal_Qty = T2.Trim(" "c)
+                        Form1.DataGridViewX1.Columns.Item("StockQty").DefaultCellStyle.Format = T2.Trim(" "c)
+                        Form1.DataGridViewX1.Columns.Item("MinStockQty").DefaultCellStyle.Format = T2.Trim(" "c)
 
                     Case "EncodingPage"
-                        _EncodingValue = Integer.Parse(T2.Trim(CChar(" ")))
+                        _EncodingValue = Integer.Parse(T2.Trim(" "c))
 
                     Case "ScaleUnits"
-                        GBListEinheiten = T2.Trim(CChar(" "))
+                        GBListEinheiten = T2.Trim(" "c)
 
                     'templates
                     Case "BarcodeTemplateFileArtItem"
-                        Form1._BCTemplateFileArtItem = T2.Trim(CChar(" "))
+                        Form1._BCTemplateFileArtItem = T2.Trim(" "c)
                     Case "BarcodeTemplateFileLocation"
-                        Form1._BCTemplateFileLocation = T2.Trim(CChar(" "))
+                        Form1._BCTemplateFileLocation = T2.Trim(" "c)
 
                     Case "LastBookingReporting"
-                        _LastBooking_Reporting = Boolean.Parse(T2.Trim(CChar(" ")))
+                        _LastBooking_Reporting = Boolean.Parse(T2.Trim(" "c))
                     Case "LastBookingFileName"
-                        _LastBooking_FileName = T2.Trim(CChar(" "))
+                        _LastBooking_FileName = T2.Trim(" "c)
                     Case "LastBookingHeaderLine"
-                        _LastBooking_Headerline = Boolean.Parse(T2.Trim(CChar(" ")))
+                        _LastBooking_Headerline = Boolean.Parse(T2.Trim(" "c))
 
 
                     ' Unknown keys are ignored, so a file with extra or foreign entries still
@@ -414,7 +414,7 @@ Public Class Class_WorkWithConfigFiles
             ' Returns the text between the first and last apostrophe, so "'a'b'" gives "a'b". With
             ' no apostrophe or only one, the length is negative, Substring throws, and "" is
             ' returned.
-            Return (s1.Substring((s1.IndexOf(CChar("'")) + 1), ((s1.LastIndexOf(CChar("'")) - s1.IndexOf(CChar("'"))) - 1)))
+            Return (s1.Substring((s1.IndexOf("'"c) + 1), ((s1.LastIndexOf("'"c) - s1.IndexOf("'"c)) - 1)))
         Catch ex As Exception
             Return ("")
         End Try

@@ -356,7 +356,7 @@ Partial Public Class Form1
         Dim InputOne As New Form_InputBoxStandard
         InputOne.TextBoxX1.Text = newArtNr
         InputOne.Form_Start("PELLERIX-Lite: Neuen Datensatz eingeben", DataGridViewX1.Columns("ArtNr").HeaderText, False)
-        newArtNr = CStr(InputOne.TextBoxX1.Text)
+        newArtNr = InputOne.TextBoxX1.Text
 
         If String.IsNullOrEmpty(newArtNr) Then
             If Not String.IsNullOrEmpty(PriorFilter) Then BindingSource1.Filter = PriorFilter

@@ -115,7 +115,7 @@ Partial Public Class Form1
         If cdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The colour is stored as its ARGB integer in text form, e.g. opaque red is "-65536";
             ' EndEdit commits it to the row.
-            CType(BindingSource1.Current, System.Data.DataRowView)("Color1") = CStr(cdlg.Color.ToArgb.ToString)
+            CType(BindingSource1.Current, System.Data.DataRowView)("Color1") = cdlg.Color.ToArgb.ToString
             BindingSource1.EndEdit()
 
             ' The cell is coloured at once only while the marker column is shown.

@@ -168,9 +168,8 @@ Partial Public Class Form_Einstellungen
         Me.TBButtonUmlagerung.Text = Form1.ButtonUmlagerung.Text
 
         Me.CBAutoMenge.Checked = Form1.FlagAutoMenge
-        ' CType to Integer rounds a fractional value to the nearest even integer, e.g. 2.5 becomes
-        ' 2. A value outside the control's Minimum and Maximum throws ArgumentOutOfRangeException.
-        Me.NumericUpDownAutoMenge.Value = CType(Form1.ValueAutoMenge, Integer)
+        ' A value outside the control's Minimum and Maximum throws ArgumentOutOfRangeException.
+        Me.NumericUpDownAutoMenge.Value = Form1.ValueAutoMenge
 
         Me.CheckBoxAutoMbm.Checked = Form1.StartAutomaticMbm
 

@@ -9,16 +9,12 @@ Public Class Form_InputBoxStandard
     ''' Blocks until the dialog closes; the entered value stays in TextBoxX1.Text.
     ''' </summary>
     Sub Form_Start(ByVal mytitle As String, ByVal myLabel As String, ByVal myPW As Boolean)
-        Dim True_ As Boolean = True
         Text = mytitle
         LabelX1.Text = myLabel
         Select Case myPW
             Case True
-                Select Case myPW
-                    Case True_
-                        CheckBox_ShowPasswordInput.Visible = True
-                        TextBoxX1.PasswordChar = ("*")
-                End Select
+                CheckBox_ShowPasswordInput.Visible = True
+                TextBoxX1.PasswordChar = ("*")
             Case False
                 CheckBox_ShowPasswordInput.Visible = False
                 TextBoxX1.PasswordChar = ""
@@ -50,15 +46,10 @@ Public Class Form_InputBoxStandard
     End Sub
 
     Private Sub CheckBoxX1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_ShowPasswordInput.CheckedChanged
-        Dim True_ As Boolean = True
-
         ' Checked shows plain text; unchecked masks with "*".
         Select Case CheckBox_ShowPasswordInput.Checked
             Case True
-                Select Case CheckBox_ShowPasswordInput.Checked
-                    Case True_
-                        TextBoxX1.PasswordChar = ("")
-                End Select
+                TextBoxX1.PasswordChar = ("")
             Case False
                 TextBoxX1.PasswordChar = ("*")
         End Select

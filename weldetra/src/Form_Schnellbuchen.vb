@@ -258,7 +258,7 @@ Public Class Form_Schnellbuchen
     Private Sub TB_Menge_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Menge.KeyPress
         ' Control characters pass the filter, so Enter still reaches the Select below. Both comma
         ' and period are allowed as decimal marks.
-        If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = CChar(",") Or e.KeyChar = CChar(".")) Then
+        If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = ","c Or e.KeyChar = "."c) Then
             e.Handled = True
         End If
         Select Case e.KeyChar
@@ -288,11 +288,9 @@ Public Class Form_Schnellbuchen
     End Sub
 
     Private Sub CheckBox_Automenge_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBox_Automenge.CheckedChanged
-        ' This is the same as an If on Checked: when checked, the preset quantity is copied; when
-        ' unchecked, the field is cleared.
-        Dim xCase As Boolean = True
+        ' When checked, the preset quantity is copied; when unchecked, the field is cleared.
         Select Case CheckBox_Automenge.Checked
-            Case xCase
+            Case True
                 TB_Menge.Text = TextBoxX_Automenge.Text
             Case Else
                 TB_Menge.Text = ""

@@ -22,7 +22,7 @@ Public Class Form_XLSExport
     End Sub
 
     Private Sub Form_XLSExport_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        For Each xCol As DataGridViewColumn In CType(Form1.DataGridViewX1.Columns, DataGridViewColumnCollection)
+        For Each xCol As DataGridViewColumn In Form1.DataGridViewX1.Columns
             Me.dgvKonfig.Rows.Add(False, xCol.HeaderText, xCol.Name)
         Next
         Me.dgvKonfig.AutoResizeColumns()

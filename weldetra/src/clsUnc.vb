@@ -12,7 +12,7 @@ Public Class clsUnc
 
     Friend Shared Function fnGetUncPath(ByVal strDriveLetter As String) As String
         Dim uncPath As String = ""
-        Dim NetShareName As String = New String(CType(" ", Char), 260)
+        Dim NetShareName As String = New String(" "c, 260)
         Dim NetShareLen As Integer = 260
         Dim f As Integer = 0
         ' Only the first character is used, so "H" and "H:\dir" query the same drive; an empty
