@@ -11,7 +11,7 @@ Public Class Class_History
     ''' Datum.
     ''' </summary>
     Private HistoryDateTime As DateTime
-    Private TZ As Char = Chr(9)
+    Private TZ As Char = ControlChars.Tab
 
     Sub New(ByVal myUser As String, ByVal BuchungDateTime As DateTime)
         HistoryDateTime = BuchungDateTime

@@ -72,7 +72,7 @@ Public Class Class_Userlist
     Public Function Check_UserPassword(ByVal myUSRFile As String, ByVal xUser As String, ByVal xPw As String) As Boolean
         Me.UserList_Read(myUSRFile)
         For Each xline As String In Me.CurrentUserList
-            Dim mystrParts() As String = xline.Split(Chr(9))
+            Dim mystrParts() As String = xline.Split(ControlChars.Tab)
             Select Case mystrParts.Length
                 Case 1  'only a role
                     Continue For
@@ -96,7 +96,7 @@ Public Class Class_Userlist
     Public Function GetRole_UserPassword(ByVal myUSRFile As String, ByVal xUser As String, ByVal xPw As String) As String
         Me.UserList_Read(myUSRFile)
         For Each xline As String In Me.CurrentUserList
-            Dim mystrParts() As String = xline.Split(Chr(9))
+            Dim mystrParts() As String = xline.Split(ControlChars.Tab)
             Select Case mystrParts.Length
                 Case 1  'only a role
                     Continue For

@@ -362,7 +362,7 @@ Public Class FormBuchen
 
             ' Errors are swallowed, so a busy clipboard fails without a message.
             Clipboard.SetDataObject(myVorgangText)
-            MessageBox.Show("Copy to Clipboard: " & Chr(13) & Chr(10) & myVorgangText, "Copy Text", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Copy to Clipboard: " & vbCrLf & myVorgangText, "Copy Text", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
 
         End Try
@@ -382,7 +382,7 @@ Public Class FormBuchen
         Select Case e.KeyChar
             ' Enter moves focus to the OK button instead of submitting, so the booking needs a
             ' second Enter or a click.
-            Case Chr(13)
+            Case ControlChars.Cr
                 Button_OKExit.Focus()
         End Select
     End Sub
@@ -441,7 +441,7 @@ Public Class FormBuchen
                 Dim f1 As DialogResult
                 ' Menge markieren
                 TextBoxX_Menge.BackColor = Color.Red
-                f1 = MessageBox.Show("Dispatch undercut minimum asset" & Chr(13) & Chr(10) & "Continue?", Form1.BT_BstCheck.Text & ": " & Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                f1 = MessageBox.Show("Dispatch undercut minimum asset" & vbCrLf & "Continue?", Form1.BT_BstCheck.Text & ": " & Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 TextBoxX_Menge.BackColor = SaveBackColor
                 If f1 = DialogResult.No Then
                     Return True
@@ -479,7 +479,7 @@ Public Class FormBuchen
         Try
             Process.Start(CMD1)
         Catch ex As Exception
-            MessageBox.Show(ex.Message & Chr(13) & Chr(10) & CMD1, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message & vbCrLf & CMD1, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -116,10 +116,8 @@ Partial Public Class Form_Einstellungen
                     ' equals s. If nothing matches it returns Nothing and IndexOf gives -1, so
                     ' that name is skipped and later names are still checked.
                     i = Me.ListViewEx_Printing.Items.IndexOf(Me.ListViewEx_Printing.FindItemWithText(s, False, 0, False))
-                    ' Under VB conversion rules, 1 becomes True here, and 0 becomes False in the
-                    ' other assignments in this method.
                     If i >= 0 Then
-                        Me.ListViewEx_Printing.Items(i).Checked = 1
+                        Me.ListViewEx_Printing.Items(i).Checked = True
                     End If
                 End If
             Next
@@ -159,7 +157,7 @@ Partial Public Class Form_Einstellungen
         ' While Form1.LabelLanViewer is visible, the read-only option keeps its current state but
         ' cannot be changed.
         If Form1.LabelLanViewer.Visible Then
-            Me.CBTableReadOnly.Enabled = 0
+            Me.CBTableReadOnly.Enabled = False
         End If
 
         Me.TBButtonAbgang.Text = Form1.ButtonAbgang.Text
@@ -227,11 +225,11 @@ Partial Public Class Form_Einstellungen
         ' Only these five values select an encoding option. Any other value leaves every encoding
         ' box unchecked.
         Select Case Form1._EncodingValue
-            Case 0 : Me.CB_Enc00.Checked = 1
-            Case 932 : Me.CB_Enc932.Checked = 1
-            Case 936 : Me.CB_Enc936.Checked = 1
-            Case 1251 : Me.CB_Enc1251.Checked = 1
-            Case 1252 : Me.CB_Enc1252.Checked = 1
+            Case 0 : Me.CB_Enc00.Checked = True
+            Case 932 : Me.CB_Enc932.Checked = True
+            Case 936 : Me.CB_Enc936.Checked = True
+            Case 1251 : Me.CB_Enc1251.Checked = True
+            Case 1252 : Me.CB_Enc1252.Checked = True
         End Select
 
         Me.RichTextBox_Einheit.Text = Form1.GBListEinheiten
@@ -243,11 +241,11 @@ Partial Public Class Form_Einstellungen
 
         ' CheckBoxX1 and CheckBoxX2 act as a pair, and exactly one of them is checked.
         If Form1._PreferdItemAcessIndex Then
-            Me.CheckBoxX1.Checked = 1
-            Me.CheckBoxX2.Checked = 0
+            Me.CheckBoxX1.Checked = True
+            Me.CheckBoxX2.Checked = False
         Else
-            Me.CheckBoxX1.Checked = 0
-            Me.CheckBoxX2.Checked = 1
+            Me.CheckBoxX1.Checked = False
+            Me.CheckBoxX2.Checked = True
         End If
 
 

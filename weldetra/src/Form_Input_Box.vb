@@ -109,7 +109,7 @@ Public Class Form_Input_Box
     ''' </summary>
     Private Sub TextBoxX1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX1.KeyPress
         Select Case e.KeyChar
-            Case Chr(13)
+            Case ControlChars.Cr
                 BT_OK.PerformClick()
         End Select
     End Sub

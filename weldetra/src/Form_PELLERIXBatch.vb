@@ -29,7 +29,7 @@ Public Class Form_PELLERIXBatch
         Try
             ' The ini path is wrapped in double quotes so that spaces in the user data folder
             ' don't split it into several arguments.
-            System.Diagnostics.Process.Start(wwsbatch, Chr(34) & IniFileName & Chr(34))
+            System.Diagnostics.Process.Start(wwsbatch, ControlChars.Quote & IniFileName & ControlChars.Quote)
 
         Catch ex As Exception
 

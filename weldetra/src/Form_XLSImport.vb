@@ -542,7 +542,7 @@ Public Class Form_XLSImport
         ' A file holding only the header line also passes this test and imports zero articles.
         If BindingSourceImport.Count > 0 Then
             mydialog = MessageBox.Show("Daten Import nun starten?" & vbNewLine & "Achtung: Der Vorgang kann nicht rückgängig gemacht werden! Import bitte nicht unterbrechen und bis zum Ende warten. Der Datenimport kann einige Zeit dauern.", sender.text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If mydialog = vbNo Then
+            If mydialog = DialogResult.No Then
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
