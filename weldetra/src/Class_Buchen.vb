@@ -9,12 +9,12 @@ Public Class Class_Buchen
                 CurrentAdv.Item("StorageLocation") = DBNull.Value
             End If
 
-            Dim _temp2 As String = ParseValueDRV(CurrentAdv, "ArtNr")
-            Dim _Count = _temp2.IndexOf(Form1.gbLagerplatzDelimiter)
-            If _Count > 0 Then
-                _temp2 = _temp2.Substring(0, _Count)
-                _temp2 = _temp2 & Form1.gbLagerplatzDelimiter & LagerortNeu
-                CurrentAdv.Item("ArtNr") = _temp2
+            Dim artikelNr As String = ParseValueDRV(CurrentAdv, "ArtNr")
+            Dim delimiterPos = artikelNr.IndexOf(Form1.gbLagerplatzDelimiter)
+            If delimiterPos > 0 Then
+                artikelNr = artikelNr.Substring(0, delimiterPos)
+                artikelNr = artikelNr & Form1.gbLagerplatzDelimiter & LagerortNeu
+                CurrentAdv.Item("ArtNr") = artikelNr
             End If
 
             CurrentAdv.EndEdit()
@@ -26,7 +26,7 @@ Public Class Class_Buchen
 
             Dim myActivityLog As New Class_History(myUser, DateTime1)
 
-            myActivityLog.UpdateHistorie("umlagerung", CInt(ParseValueDRV(CurrentAdv, "Idx")), _temp2, ParseValueDRV(CurrentAdv, "ArtText"), "", ParseValueDRV(CurrentAdv, "StockQty"), LagerortNeu, "")
+            myActivityLog.UpdateHistorie("umlagerung", CInt(ParseValueDRV(CurrentAdv, "Idx")), artikelNr, ParseValueDRV(CurrentAdv, "ArtText"), "", ParseValueDRV(CurrentAdv, "StockQty"), LagerortNeu, "")
 
         Catch ex As Exception
             MessageBox.Show("Funktion nicht möglich: " & vbCrLf & ex.Message, "Umlagerung", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -156,7 +156,7 @@ Public Class Class_WorkWithConfigFiles
         End Try
 
         Dim Zeile As String, T1 As String, T2 As String
-        Dim Flag As Short
+        Dim colonPos As Short
         Dim strArray() As String
 
         Try
@@ -166,15 +166,15 @@ Public Class Class_WorkWithConfigFiles
             Zeile = IniInFile.ReadLine()
             ' The first colon splits key from value, so values may contain colons of their own,
             ' such as drive letters in file paths. Only COLUMN lines split their value again.
-            Flag = CShort(Zeile.IndexOf(":"))
+            colonPos = CShort(Zeile.IndexOf(":"))
 
             ' Section headers like "[01 Table]" and blank lines have no colon (IndexOf gives -1)
             ' and are skipped, as is a line starting with a colon.
-            If Flag > 0 Then
-                T1 = Zeile.Substring(0, Flag)
+            If colonPos > 0 Then
+                T1 = Zeile.Substring(0, colonPos)
                 ' The value keeps the space written after "Key:", hence the Trim(" ") on every
                 ' value. Trim removes only spaces, not tabs.
-                T2 = Zeile.Substring(Flag + 1)
+                T2 = Zeile.Substring(colonPos + 1)
 
                 ' Keys are matched case-sensitively. If a key appears twice, the later line wins.
                 Select Case T1

@@ -546,9 +546,9 @@ Partial Public Class Form1
                 ' replaced by the new location. For example, with delimiter "/", "A100/R1" moved
                 ' to R2 becomes "A100/R2". No delimiter, or one at position 0, leaves it
                 ' unchanged.
-                Dim myLagerplatzDelimiter = myArtNR.IndexOf(gbLagerplatzDelimiter)
-                If myLagerplatzDelimiter > 0 Then
-                    myArtNR = myArtNR.Substring(0, CInt(myLagerplatzDelimiter))
+                Dim delimiterPos = myArtNR.IndexOf(gbLagerplatzDelimiter)
+                If delimiterPos > 0 Then
+                    myArtNR = myArtNR.Substring(0, delimiterPos)
                     myArtNR = myArtNR & gbLagerplatzDelimiter & newlagerort
                     myUpdateDRV("ArtNr") = myArtNR
                 End If

@@ -407,14 +407,14 @@ Partial Public Class Form1
             ' Marker cells are only colored when both the Color1 and Marker1 columns are visible.
             oldTableVisibleStateMarker = DataGridViewX1.Columns("Color1").Visible
             For Each dgvr As DataGridViewRow In DataGridViewX1.Rows
-                Dim cindex As Integer
+                Dim argb As Integer
                 If (oldTableVisibleStateMarker = True) And (DataGridViewX1.Columns("Marker1").Visible = True) Then
                     Try
                         ' Color1 holds a packed ARGB integer. For example, -65536 (&HFFFF0000)
                         ' gives opaque red. If the value cannot be converted, the Catch resets the
                         ' cell to an empty color, so it inherits the grid style.
-                        cindex = dgvr.Cells("Color1").Value
-                        dgvr.Cells("Marker1").Style.BackColor = Color.FromArgb(cindex)
+                        argb = dgvr.Cells("Color1").Value
+                        dgvr.Cells("Marker1").Style.BackColor = Color.FromArgb(argb)
                     Catch ex As Exception
                         dgvr.Cells("Marker1").Style.BackColor = Nothing
                     End Try

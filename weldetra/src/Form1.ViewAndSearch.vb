@@ -27,8 +27,8 @@ Partial Public Class Form1
     Private Sub ButtonExterneDaten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExterneDaten.Click
         'Free Select 
 
-        Dim TEST As New Form_Transfer
-        TEST.ShowDialog()
+        Dim transferForm As New Form_Transfer
+        transferForm.ShowDialog()
 
     End Sub
 
@@ -698,10 +698,10 @@ Partial Public Class Form1
         ' BindingSource1.Count counts only the filtered rows, so an empty filter result blocks the
         ' export.
         If BindingSource1.Count > 0 Then
-            Dim TEST As New Form_XLSExport
+            Dim exportForm As New Form_XLSExport
 
-            TEST.Text = BT_XLSExport.Text
-            TEST.ShowDialog()
+            exportForm.Text = BT_XLSExport.Text
+            exportForm.ShowDialog()
         End If
     End Sub
 

@@ -75,7 +75,7 @@ Public Class Form_HistoryTopList
         Me.Cursor = Cursors.WaitCursor
         Dim s As String
         Dim vd, vd1 As DataRowView
-        Dim fifa_artikelBinding As New BindingSource
+        Dim artikelBinding As New BindingSource
         Dim fd As DataRowView
         Dim value, tumsatz As Decimal
         Dim idx, pos1, pos As Integer
@@ -155,11 +155,11 @@ Public Class Form_HistoryTopList
                 ' The article lookup is rebuilt for each new article and searched by Idx. If no
                 ' match is found, the history text is kept and both prices stay 0, so every value
                 ' sum for that article remains 0.
-                fifa_artikelBinding.DataSource = New DataView(Form1.DS1.Tables("artikelsatz"))
-                pos1 = fifa_artikelBinding.Find("Idx", idx)
+                artikelBinding.DataSource = New DataView(Form1.DS1.Tables("artikelsatz"))
+                pos1 = artikelBinding.Find("Idx", idx)
                 If pos1 >= 0 Then
-                    fifa_artikelBinding.Position = pos1
-                    fd = fifa_artikelBinding.Current
+                    artikelBinding.Position = pos1
+                    fd = artikelBinding.Current
                     ' The current article text replaces the text from the history entry.
                     vd("ArtText") = fd("ArtText")
                     vd("PR1") = fd("PR1")

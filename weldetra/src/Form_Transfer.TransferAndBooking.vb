@@ -253,7 +253,7 @@ Partial Public Class Form_Transfer
 
         Dim gefunden As Integer
         Dim advInput As System.Data.DataRowView
-        Dim advArtDave As System.Data.DataRowView
+        Dim advArtikel As System.Data.DataRowView
 
         Dim xDatumZeit As String = ""
 
@@ -311,52 +311,52 @@ Partial Public Class Form_Transfer
                 ' InputLagerort from StorageLocation is only shown in single-step mode.
                 Dim LagerOrt As String = ParseValueDRV(advInput, "Vorgang")
                 Form1.BindingSource1.Position = gefunden
-                advArtDave = Form1.BindingSource1.Current
+                advArtikel = Form1.BindingSource1.Current
                 ' Guards against Find returning a row whose ArtNr differs from the input. Such a
                 ' record is set to Ignore and stays in the list.
-                If InputArtNr <> ParseValueDRV(advArtDave, "ArtNr") Then
+                If InputArtNr <> ParseValueDRV(advArtikel, "ArtNr") Then
                     MessageBox.Show("#40128 ERROR. Art Item Not Equal:" & vbCrLf & InputArtNr & vbTab & _DateTime1 _
-                                    & vbCrLf & ParseValueDRV(advArtDave, "ArtNr"), BT_Buchen.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    & vbCrLf & ParseValueDRV(advArtikel, "ArtNr"), BT_Buchen.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     BuchenArt = "Ignore"
                 End If
 
                 If CB_DataSingleStep.Checked Then
                     MessageBox.Show(BuchenArt & ": " & InputArtNr & vbCrLf & InputLagerort, _
-                                    "Idx: " & CStr(advArtDave("Idx")), MessageBoxButtons.OK, _
+                                    "Idx: " & CStr(advArtikel("Idx")), MessageBoxButtons.OK, _
                                     MessageBoxIcon.Information)
                 End If
 
-                Dim boolBuchfehler As Boolean = False
+                Dim gebucht As Boolean = False
                 ' Booking types are matched against the current combo box texts, not fixed
                 ' strings. The Typ column must therefore use the same language as the selected
                 ' radio button.
                 Select Case BuchenArt
                     Case ComboBox_Abgang.Text
-                        If BuchenKlasse.AbgangBuchen(advArtDave, artMenge, UserName, _DateTime1, LagerOrt, "") Then
-                            boolBuchfehler = True
+                        If BuchenKlasse.AbgangBuchen(advArtikel, artMenge, UserName, _DateTime1, LagerOrt, "") Then
+                            gebucht = True
                             ' Part lists are booked only after the main booking returned True, and
                             ' only when the part list module is enabled.
                             If Form1.BT_Partlist.Enabled = True Then
                                 Dim xBuchen_Form As New FormBuchen
-                                xBuchen_Form.BuchenPartlist(advArtDave, artMenge, "Abgang", UserName, _DateTime1, LagerOrt, "")
+                                xBuchen_Form.BuchenPartlist(advArtikel, artMenge, "Abgang", UserName, _DateTime1, LagerOrt, "")
                             End If
                         End If
 
 
                     Case ComboBox_Zugang.Text
-                        If BuchenKlasse.ZugangBuchen(advArtDave, artMenge, UserName, _DateTime1, LagerOrt, "") Then
-                            boolBuchfehler = True
+                        If BuchenKlasse.ZugangBuchen(advArtikel, artMenge, UserName, _DateTime1, LagerOrt, "") Then
+                            gebucht = True
                             If Form1.BT_Partlist.Enabled = True Then
                                 Dim xBuchen_Form As New FormBuchen
-                                xBuchen_Form.BuchenPartlist(advArtDave, artMenge, "Zugang", UserName, _DateTime1, LagerOrt, "")
+                                xBuchen_Form.BuchenPartlist(advArtikel, artMenge, "Zugang", UserName, _DateTime1, LagerOrt, "")
                             End If
                         End If
 
                     Case ComboBox_Inventur.Text
                         ' Stocktake records always get the prefix "INVENTUR Lagerort" before the
                         ' location text.
-                        If BuchenKlasse.InventurBuchen(advArtDave, artMenge, UserName, _DateTime1, "INVENTUR Lagerort " & LagerOrt) Then
-                            boolBuchfehler = True
+                        If BuchenKlasse.InventurBuchen(advArtikel, artMenge, UserName, _DateTime1, "INVENTUR Lagerort " & LagerOrt) Then
+                            gebucht = True
                         End If
 
                     Case ComboBox_Umlagerung.Text
@@ -368,7 +368,7 @@ Partial Public Class Form_Transfer
                             If Form1.gbLagerplatzVerwaltung Then
                                 Dim xUmlagerungTempPosition As Integer = Form1.BindingSource1.Position
                                 Dim xSuchergebnis As Integer = SuchArtNrundLagerort2(InputArtNr, LagerOrt)
-                                ' If no row exists for the target location, boolBuchfehler stays
+                                ' If no row exists for the target location, gebucht stays
                                 ' False and the record remains unbooked.
                                 If xSuchergebnis > -1 Then
                                     Dim LagerplatzBuchenKlasse As New LagerplatzBuchen
@@ -380,11 +380,11 @@ Partial Public Class Form_Transfer
                                     LagerplatzBuchen.advVon = Form1.BindingSource1.Item(xUmlagerungTempPosition)
                                     LagerplatzBuchen.advZu = Form1.BindingSource1.Item(xSuchergebnis)
                                     LagerplatzBuchenKlasse.BuchenUmlagerung(UserName, _DateTime1, artMenge)
-                                    boolBuchfehler = True
+                                    gebucht = True
                                 End If
                             Else
-                                If BuchenKlasse.UmlagerungBuchen(advArtDave, UserName, _DateTime1, LagerOrt) Then
-                                    boolBuchfehler = True
+                                If BuchenKlasse.UmlagerungBuchen(advArtikel, UserName, _DateTime1, LagerOrt) Then
+                                    gebucht = True
                                 End If
 
                                 ' Runs whether or not the relocation booking returned True.
@@ -395,17 +395,17 @@ Partial Public Class Form_Transfer
                         End If
 
                     Case "Ignore"
-                        boolBuchfehler = False
+                        gebucht = False
 
                     Case Else
                         MessageBox.Show("Buchungskennzeichen unbekannt. Satz nicht verarbeitet!", "Unbekanntes Buchungskennzeichen", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        boolBuchfehler = False
+                        gebucht = False
                 End Select
 
                 ' True here means the booking call returned True. Only such rows are removed;
                 ' every other row stays in the list for correction and triggers the summary
                 ' message at the end.
-                If boolBuchfehler = True Then
+                If gebucht = True Then
                     ' if no Error remove the succecessfully book row
                     BindingSourceExternData.Remove(BindingSourceExternData.Item(inx))
                     CountRows = BindingSourceExternData.Count
@@ -521,9 +521,9 @@ Partial Public Class Form_Transfer
     End Sub
 
     Private Sub ButtonItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
-        Dim xAit As DataRowView = BindingSourceDataQuellen.AddNew
+        Dim newSource As DataRowView = BindingSourceDataQuellen.AddNew
         ' New sources start active, so the next transfer picks them up.
-        xAit("Aktiv") = True
+        newSource("Aktiv") = True
     End Sub
 
     Private Sub ButtonItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click

@@ -124,7 +124,7 @@ Public Class Form_Web_Viewer
     End Sub
 
     Private Sub DataGridViewX1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellContentClick
-        Dim spx As String
+        Dim webAddress As String
         Dim DRV As DataRowView
         Select Case e.ColumnIndex
             Case 4  ' FTP UpDate
@@ -149,12 +149,12 @@ Public Class Form_Web_Viewer
 
             Case 6  ' Web Viewer
                 DRV = BS_WebViewer.Current
-                spx = ParseValueDRV(DRV, "FTP_WebServer")                      ' AnsiString
+                webAddress = ParseValueDRV(DRV, "FTP_WebServer")                      ' AnsiString
                 Try
-                    System.Diagnostics.Process.Start(spx)                 'Web Adresse (as AnsiString)
+                    System.Diagnostics.Process.Start(webAddress)                 'Web Adresse (as AnsiString)
                 Catch ex As System.ComponentModel.Win32Exception
                     ' Mono 6 finds xdg-open for a URL but does not run it, so it is started here.
-                    System.Diagnostics.Process.Start("xdg-open", spx)
+                    System.Diagnostics.Process.Start("xdg-open", webAddress)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message & " #160914.1209 ERROR", "Web Viewer Browser Call", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try

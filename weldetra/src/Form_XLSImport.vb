@@ -339,8 +339,8 @@ Public Class Form_XLSImport
             Return False
         End Try
 
-        Dim pathArray As String()
-        Dim xxx As Boolean
+        Dim lineFields As String()
+        Dim isFirstLine As Boolean
         Dim MyRow As DataRow
         Dim myHeaderColumnCount As Integer
 
@@ -350,25 +350,25 @@ Public Class Form_XLSImport
         DT1.Clear()
         DT1.Columns.Clear()
 
-        xxx = True
+        isFirstLine = True
 
         For Each line As String In System.IO.File.ReadAllLines(myFile, System.Text.Encoding.GetEncoding(1252))
-            pathArray = line.Split(xDelimiter)
+            lineFields = line.Split(xDelimiter)
 
             ' The first line fixes the column count. For example, a 5-field header gives columns 0
             ' to 4.
-            If xxx = True Then
-                myHeaderColumnCount = pathArray.Length - 1
+            If isFirstLine = True Then
+                myHeaderColumnCount = lineFields.Length - 1
                 For i As Integer = 0 To myHeaderColumnCount
                     DT1.Columns.Add()
                 Next
-                xxx = False
+                isFirstLine = False
             End If
 
             Dim index As Integer = 0
             MyRow = DT1.NewRow()
 
-            For Each cellValue As String In pathArray
+            For Each cellValue As String In lineFields
                 Try
 
                     ' Cells beyond the header's column count throw and are dropped without a
@@ -459,7 +459,7 @@ Public Class Form_XLSImport
             If CheckBoxX_TrennKomma.Checked = True Then xDelimiter = ","
 
 
-            Dim xxx As Boolean = True
+            Dim isFirstLine As Boolean = True
             Dim myERRORStatus As Boolean = False
 
             DT1.Clear()
@@ -479,7 +479,7 @@ Public Class Form_XLSImport
                         ' The first record fixes the number of columns. Later records with more
                         ' fields make Rows.Add throw, while records with fewer fields are
                         ' accepted.
-                        If xxx = True Then
+                        If isFirstLine = True Then
                             Dim iCount As Integer = sRow.Length
 
                             '' Anzahl der Spalten festlegen
@@ -487,7 +487,7 @@ Public Class Form_XLSImport
                             For i As Integer = 0 To iCount - 1
                                 DT1.Columns.Add()
                             Next
-                            xxx = False
+                            isFirstLine = False
 
                             MsgBox("Found Columns: " & iCount.ToString)
                         End If

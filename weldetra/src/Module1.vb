@@ -896,19 +896,19 @@ Module Module1
     Sub SaveArticleToTXT(ByVal bd1 As BindingSource, ByVal FileName As String, ByVal myDelimiter As Char)
 
         Dim sw1 As new System.IO.StreamWriter(FileName ,false,System.Text.Encoding.getEncoding(1252)) 'Replace existing Text File
-        Dim Nummer, Bez2, Menge, Preis, txtRow As String
+        Dim Nummer, Bez2, Menge, Lagerort, txtRow As String
         '@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@
 
-        For Each xstr As DataRowView In bd1
+        For Each drv As DataRowView In bd1
             ' The fourth field is StorageLocation. Code page 1252 is used and values are not
             ' quoted, so a delimiter inside a value shifts the fields.
-            Nummer = ParseValueDRV(xstr, "ArtNr")
-            Bez2 = ParseValueDRV(xstr, "ArtText")
-            Menge = ParseValueDRV(xstr, "StockQty")
-            Preis = ParseValueDRV(xstr, "StorageLocation")
+            Nummer = ParseValueDRV(drv, "ArtNr")
+            Bez2 = ParseValueDRV(drv, "ArtText")
+            Menge = ParseValueDRV(drv, "StockQty")
+            Lagerort = ParseValueDRV(drv, "StorageLocation")
             txtRow = Nummer.ToString & myDelimiter & _
             Bez2 & myDelimiter & _
-            Menge & myDelimiter & Preis
+            Menge & myDelimiter & Lagerort
             sw1.WriteLine(txtRow)
         Next
         sw1.Close()
@@ -1041,8 +1041,8 @@ HM1:
     End Function
 
     Public Function IsValidAlphaNumericString(ByVal strAlphanum As String) As Boolean
-        Dim RgxUrl As New Regex("\d+")
-        Return RgxUrl.IsMatch(strAlphanum.Trim())
+        Dim digitsRegex As New Regex("\d+")
+        Return digitsRegex.IsMatch(strAlphanum.Trim())
     End Function
 
     Public Function StringToByteArray(ByRef str As String) As Byte()
@@ -1076,12 +1076,12 @@ HM1:
         ''' source step leaves the source reduced and logged.
         ''' </summary>
         Public Sub BuchenUmlagerung(ByVal myUser As String, ByVal myDateTime1 As DateTime, ByVal myMenge As String)
-            Dim cC20 As Class_SQL100
+            Dim mySQL As Class_SQL100
             Dim VonStock, MomStock As Decimal
             Dim Loc1, Loc2 As String
-            Dim clsX1 As Class_History
+            Dim myHistory As Class_History
             Dim myHist1 As String
-            cC20 = New Class_SQL100
+            mySQL = New Class_SQL100
 
             '##########################################################################
             'Bestand vonArtikel abziehen
@@ -1114,16 +1114,16 @@ HM1:
 
             '##########################################################################
             If Form1.OpenMode = Form1.OpenModeSQL Then
-                cC20.SQLUpdateItem_BestandSUM1SUM2(ParseValueDRV(advVon, "Idx"), VonStock, advVon)
+                mySQL.SQLUpdateItem_BestandSUM1SUM2(ParseValueDRV(advVon, "Idx"), VonStock, advVon)
             Else
                 'Do Nothing
             End If
 
 
-            clsX1 = New Class_History(myUser, myDateTime1)
+            myHistory = New Class_History(myUser, myDateTime1)
             myHist1 = "Umlagerung -" & myMenge & " (" & VonStock.ToString & ")"
             ' Idx goes through CInt, so it must fit in Int32 even though the column is Int64.
-            clsX1.UpdateHistorieNew(CInt(CStr(advVon.Item("Idx"))), CStr(advVon.Item("ArtNr")), ParseValueDRV(advVon, "ArtText"), myHist1, "To: " & CStr(advZu.Item("ArtNr")) & " [" & Loc1 & "]")
+            myHistory.UpdateHistorieNew(CInt(CStr(advVon.Item("Idx"))), CStr(advVon.Item("ArtNr")), ParseValueDRV(advVon, "ArtText"), myHist1, "To: " & CStr(advZu.Item("ArtNr")) & " [" & Loc1 & "]")
             '##########################################################################
             'Bestand von ArtikelZu hinzufuegen
             Try
@@ -1138,14 +1138,14 @@ HM1:
             Call CalculateLagerWertAdv(advZu)
 
             If Form1.OpenMode = Form1.OpenModeSQL Then
-                cC20.SQLUpdateItem_BestandSUM1SUM2(ParseValueDRV(advZu, "Idx"), MomStock, advZu)
+                mySQL.SQLUpdateItem_BestandSUM1SUM2(ParseValueDRV(advZu, "Idx"), MomStock, advZu)
             Else
                 'Do Nothing
             End If
 
 
             myHist1 = "Umlagerung +" & myMenge & " (" & MomStock.ToString & ")"
-            clsX1.UpdateHistorieNew(CInt(CStr(advZu.Item("Idx"))), CStr(advZu.Item("ArtNr")), ParseValueDRV(advZu, "ArtText"), myHist1, "From: " & CStr(advVon.Item("ArtNr")) & " [" & Loc2 & "]")
+            myHistory.UpdateHistorieNew(CInt(CStr(advZu.Item("Idx"))), CStr(advZu.Item("ArtNr")), ParseValueDRV(advZu, "ArtText"), myHist1, "From: " & CStr(advVon.Item("ArtNr")) & " [" & Loc2 & "]")
 
         End Sub
 
