@@ -85,15 +85,11 @@ Partial Public Class Form1
     Private Sub BT_ChangeWg_Click(sender As System.Object, e As System.EventArgs) Handles BT_ChangeWg.Click
         If BindingSource1.Count <= 0 Then Exit Sub
 
-        Dim s As String = "Ändern " & BT_ChangeWg.Text
-
         ' Makes sure at least the current row counts as selected before the change.
         If DataGridViewX1.SelectedRows.Count <= 0 Then
             'wenn keine Zeile selektiert ist:
             DataGridViewX1.CurrentRow.Selected = True
         End If
-        Dim n As Int32 = DataGridViewX1.SelectedRows.Count
-
         Using f As New Form_SelectWg
         f.Text = "Neue Warengruppe auswählen:"
 
@@ -653,7 +649,7 @@ Partial Public Class Form1
         ' A cancelled InputBox returns an empty string: nothing is switched on.
         If String.IsNullOrEmpty(myPW) Then Exit Sub
         'neue SecurityList-Datei anlegen:
-        IO.File.WriteAllText(LabelItem_DataFile.Text & ".AES", Date.Now.ToString & vbTab & TextBoxUser.Text & vbTab & Environment.MachineName.ToString)
+        IO.File.WriteAllText(LabelItem_DataFile.Text & ".AES", Date.Now.ToString & vbTab & TextBoxUser.Text & vbTab & Environment.MachineName)
         _AESPassword = myPW
 
         ' In XML mode the data, log and config files are all rewritten after the switch. For an

@@ -463,7 +463,6 @@ Partial Public Class Form1
 
     Private Sub Start_Umlagerung()
         Dim BuchungForm As Form_Change_Lagerort
-        Dim newlagerort As String
         Dim myDRV As DataRowView
 
         If BindingSource1.Count > 0 Then
@@ -489,7 +488,6 @@ Partial Public Class Form1
             BuchungForm.Umlagerung_ADV = myDRV
             BuchungForm.ShowDialog()
             If BuchungForm.DialogResult = Windows.Forms.DialogResult.OK Then
-                newlagerort = CStr(BuchungForm.TB_Lagerort1.Text)
                 Dim myBuchungClass As New Class_Buchen
                 myBuchungClass.UmlagerungBuchen(myDRV, TextBoxUser.Text, Date.Now, BuchungForm.TB_Lagerort1.Text)
             End If

@@ -289,7 +289,7 @@ Partial Public Class Form1
         SoftwarePfad = Application.StartupPath
 
         'WÄHRUNGSSYMBOL
-        LabelItem_Symbol.Text += " " & CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol.ToString()
+        LabelItem_Symbol.Text += " " & CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol
 
         'OPTIONEN -> DISPLAY
         ButtonItem10.Checked = My.Settings.ShowPanelInfoText
@@ -460,8 +460,7 @@ Partial Public Class Form1
             If (FlagLogSoftwareStartStop = True) And (LabelRWExclusive.Visible = True) Then
                 ' log software stop
 
-                Dim myLogfilename As String = TextBoxUser.Text
-                Dim myHistorieSW = New Class_History(myLogfilename, DateTime.Now)
+                Dim myHistorieSW = New Class_History(TextBoxUser.Text, DateTime.Now)
                 myHistorieSW.UpdateHistorie("stop_sw", -1, "", "", "", "", LBVersion.Text, "")
             End If
 
@@ -568,17 +567,15 @@ Partial Public Class Form1
         'alle artikel mit o. ohne lagerort zeigen 
 
         Dim tempArtNr As String = ""
-        Dim tempArtNrLagerort As String = ""
         tempArtNr = ""
         ' Needs a current row: with an empty or fully filtered list, Current is Nothing and this
         ' line throws.
         tempArtNr = CType(BindingSource1.Current, DataRowView)("ArtNr").ToString()
-        tempArtNrLagerort = gbLagerplatzDelimiter
 
         '#####################################################################################################################
         tempArtNr = StripArtNummer(tempArtNr)
         '#####################################################################################################################
-        SetFilter("ArtNr like '" & tempArtNr.Replace("'", "''") & "' OR ArtNr Like '" & tempArtNr.Replace("'", "''") & tempArtNrLagerort & "%'")
+        SetFilter("ArtNr like '" & tempArtNr.Replace("'", "''") & "' OR ArtNr Like '" & tempArtNr.Replace("'", "''") & gbLagerplatzDelimiter & "%'")
 
     End Sub
 

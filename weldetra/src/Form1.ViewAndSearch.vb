@@ -464,8 +464,6 @@ Partial Public Class Form1
 
     Private Sub BT_Backup_Click_1(sender As Object, e As EventArgs) Handles BT_Backup.Click
         Dim _Filename As String = LabelItem_DataFile.Text
-        Dim _saveMode As Integer = OpenMode
-        Dim _SQL100 As Integer = OpenModeSQL
 
         ' Answering No stops before anything is written.
         If MessageBox.Show("Backup Datei erstellen? Evtl vorhandene Backup Datei wird dabei überschrieben.", sender.text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then

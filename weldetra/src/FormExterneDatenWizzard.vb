@@ -17,11 +17,9 @@ Public Class FormExterneDatenWizzard
 
     Public Function ConvertToUNC(ByVal filePath As String) As String
         Dim fInfo As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(filePath)
-        Dim strNewFilePath As String = ""
         ' This keeps everything after the first colon and prefixes the machine name. For example,
         ' "C:\Daten\a.txt" on machine PC1 becomes "\\PC1\Daten\a.txt".
-        strNewFilePath = "\\" + My.Computer.Name + fInfo.FullName.Substring(fInfo.FullName.IndexOf(":") + 1)
-        Return strNewFilePath
+        Return "\\" + My.Computer.Name + fInfo.FullName.Substring(fInfo.FullName.IndexOf(":") + 1)
     End Function
 
     Private Sub ButtonX_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX_Exit.Click

@@ -227,7 +227,7 @@ Public Class Form_HistoryTopList
 
     End Sub
     Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
-        Dim ctr, ss, i As Integer
+        Dim ctr, i As Integer
         Dim stot As Decimal = 0
         Dim sel As Decimal = 0
         Dim strBuilder = New System.Text.StringBuilder()
@@ -239,8 +239,7 @@ Public Class Form_HistoryTopList
             If DataGridViewX1.AreAllCellsSelected(True) Then
                 MessageBox.Show("All cells are selected", "Selected Cells")
             Else
-                ss = ctr - 1
-                For i = 0 To ss
+                For i = 0 To ctr - 1
                     Try
                         ' Cells that cannot be converted to Decimal are skipped, but they still
                         ' count in "Selected". Text that parses as a number, such as a numeric

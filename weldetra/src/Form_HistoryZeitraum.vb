@@ -207,7 +207,6 @@ Public Class Form_HistoryZeitraum
     Private Sub DateTimeInput1_MonthCalendar_DateSelected(sender As Object, e As System.Windows.Forms.DateRangeEventArgs) Handles DateTimeInput1.MonthCalendar.DateSelected
 
 
-        Dim yyyy As String = Date.Today.Year.ToString
         ' The picked day is written in the same fixed dd.MM.yyyy text as the month options,
         ' without its own time of day.
         Dim d1 As String = Me.DateTimeInput1.Value.ToString("dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture) & " " & "00:00"

@@ -277,8 +277,6 @@ Public Class Form_PrintLabel
 
     Private Sub PrintLabel(ByVal myHeader As String)
 
-        Dim Bc As String = TextBoxX_FileData.Text
-
         Try
             If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' -- Send ZPL to the printer and produce a label.

@@ -299,12 +299,10 @@ Partial Public Class Form_Transfer
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
             MsgBox(openFileDialog1.FileName)
 
-            Dim S As String = openFileDialog1.FileName
-
             Try
                 ' Rows from the chosen file are read into the external data under the source name
                 ' "Single USB Transfer".
-                Call ReadCSVFile(S, Me.BindingSourceExternData, "Single USB Transfer")
+                Call ReadCSVFile(openFileDialog1.FileName, Me.BindingSourceExternData, "Single USB Transfer")
 
             Catch Ex As Exception
                 Call MessageBox.Show("Lokale Datei kann nicht importiert werden!" & ControlChars.NewLine & ControlChars.NewLine & Ex.Message, "Single USB Transfer", MessageBoxButtons.OK, MessageBoxIcon.Warning)

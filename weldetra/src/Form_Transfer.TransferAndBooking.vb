@@ -6,7 +6,7 @@ Partial Public Class Form_Transfer
 
 
     Private Sub DGVDataQuellen_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGVDataQuellen.DataError
-        If DGVDataQuellen.Columns(e.ColumnIndex).Name.ToString = "ColArt" Then
+        If DGVDataQuellen.Columns(e.ColumnIndex).Name = "ColArt" Then
             MessageBox.Show("Die Tabelle Datenquellen enthält fehlerhafte oder veraltete Transferarten!" & vbCrLf & FileDatenQuellen & vbCrLf & vbCrLf & _
                             "Transferart wird auf UNBEKANNT gesetzt. Bitte tragen Sie die gewünschte Transferart ein!", _
                              "DataError Tabelle Datenquellen", _

@@ -89,7 +89,6 @@ Public Class Form_UserAdministration
 
     Private Sub Open_File(ByVal myUSRFile As String)
         Dim tmpString As String
-        Dim tmpUserTxt As String
         Dim myDRV As DataRowView
 
         Dim myArray() As String
@@ -163,9 +162,7 @@ Public Class Form_UserAdministration
             Exit Sub
         End If
 
-        tmpUserTxt = Me.TextBoxCurUser.Text
-
-        If tmpUserTxt = "superuser" Then
+        If Me.TextBoxCurUser.Text = "superuser" Then
             Me.BS_UserList.Filter = ""
         Else
             Dim filterUser As New System.Text.StringBuilder

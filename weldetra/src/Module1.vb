@@ -447,11 +447,10 @@ Module Module1
             End If
             w.Formatting = Formatting.Indented
             w.Indentation = 2
-            Dim xdoc As System.Xml.XmlTextWriter = w
-            xdoc.WriteStartDocument()
-            xdoc.WriteComment("Base PELLERIX-Lite.EXE Rev _" & Class1.t_Version & "_" & "DE ")
+            w.WriteStartDocument()
+            w.WriteComment("Base PELLERIX-Lite.EXE Rev _" & Class1.t_Version & "_" & "DE ")
 
-            myD1.WriteXml(xdoc) 'Save Into XML
+            myD1.WriteXml(w) 'Save Into XML
             w.WriteEndDocument()
             w.Flush()
             w.Close()
@@ -722,7 +721,7 @@ Module Module1
 
     Private Sub SaveLog_CSV(ByVal myFile As String)
         Dim sw1 As System.IO.StreamWriter 'Writer for TXT files
-        Dim txtRow, mystring As String, strDelimiter As String = vbTab
+        Dim txtRow As String, strDelimiter As String = vbTab
 
         '#############################################################
         Form1.BindingSourceLog.RemoveFilter()
@@ -969,7 +968,7 @@ HM1:
     Public Sub CreateLockFile(ByVal myDataFile As String)
         Dim myLockFile As String = myDataFile & ".~"
 
-        Dim ComputerName1 As String = System.Environment.MachineName.ToString()
+        Dim ComputerName1 As String = System.Environment.MachineName
         Dim strHostName As String = System.Net.Dns.GetHostName()
         Dim strIPAddress As String = System.Net.Dns.GetHostEntry(strHostName).AddressList(0).ToString()
 
