@@ -324,20 +324,19 @@ Partial Public Class Form1
         Quelle = ParseValueDRV(dr, "Picture1")
 
         'werden nun Bilder mit Verzeichnis übergeben
+        ' The picture shown so far is released once it is replaced or cleared.
+        Dim oldImage As System.Drawing.Image = PictureBox1.Image
         Try
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
             ' Pictures are looked up under DataPfad\Bilder; a missing or empty name throws and the
             ' picture box is cleared and disabled.
-            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = System.Drawing.Image.FromFile(DataPfad + "\Bilder\" + Quelle)
-            If oldImage IsNot Nothing Then oldImage.Dispose()
             PictureBox1.Enabled = True
         Catch ex As Exception
-            Dim oldPicture As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
-            If oldPicture IsNot Nothing Then oldPicture.Dispose()
             PictureBox1.Enabled = False
         End Try
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         GroupPanel_ArtItem.Text = "#: " + ParseValueDRV(dr, "ArtNr")
         TB_ArtT1.Text = ParseValueDRV(dr, "ArtText")

@@ -70,12 +70,8 @@ Partial Public Class Form_Transfer
             DS1.Tables("ExterneBuchung").Clear()
             DS1.Tables("ExterneBuchung").ReadXml(FileBuchungsError)
         Catch ex As Exception
-            If File.Exists(FileBuchungsError) Then
-                _ErrorFileNotLoaded = True
-                MessageBox.Show(ex.Message, "Z100 DataSource")
-            ElseIf Form1.Button_DebugMode.Checked Then
-                MessageBox.Show(ex.Message, "Z100 DataSource")
-            End If
+            _ErrorFileNotLoaded = File.Exists(FileBuchungsError)
+            If _ErrorFileNotLoaded OrElse Form1.Button_DebugMode.Checked Then MessageBox.Show(ex.Message, "Z100 DataSource")
         End Try
 
         ' Bound after the table is filled, so the grid shows the loaded rows.
