@@ -5,8 +5,8 @@ Public Class FormBuchen
 
     Dim PartlistPath As String = Form1.DataPfad & "\Partlist\"
     ''' <summary>
-    ''' Set only by the Enter handlers of Vorgang and Menge, so the number pad never writes to
-    ''' IdKst. It stays Nothing until one of those boxes has had focus.
+    ''' Set to Menge by Load and then by the Enter handlers of Vorgang and Menge, so the number
+    ''' pad never writes to IdKst.
     ''' </summary>
     Dim TextBoxActiv As TextBox  ' aktive TextBox Nummernblock
 
@@ -58,6 +58,7 @@ Public Class FormBuchen
         ' Accounting Addon Input
         TextBoxX_Vorgang.Enabled = Form1.AccountingInputField2Used
         TextBoxX_IdKst.Enabled = Form1.AccountingInputField2Used
+        TextBoxActiv = TextBoxX_Menge
 
     End Sub
 
@@ -373,11 +374,13 @@ Public Class FormBuchen
     '---------------------------------------------------------------------------------------------------------------
     Private Sub TextBoxX_Menge_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX_Menge.KeyPress
         ' Accepts anything Char.IsNumber accepts, control keys such as Backspace and Enter, and
-        ' both comma and period. Pasted text and number-pad input are not filtered.
+        ' both comma and period as the decimal mark of the current culture, which the booking
+        ' parses. Pasted text and number-pad input are not filtered.
         If Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = "," Or e.KeyChar = "." Then
         Else
             e.Handled = True
         End If
+        If e.KeyChar = "," Or e.KeyChar = "." Then e.KeyChar = CChar(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
 
         Select Case e.KeyChar
             ' Enter moves focus to the OK button instead of submitting, so the booking needs a

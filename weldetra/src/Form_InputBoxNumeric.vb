@@ -60,11 +60,13 @@ Public Class Form_InputBoxNumeric
     End Sub
 
     Private Sub TextBoxX1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX1.KeyPress
-        ' Control keys pass so Backspace and Enter still work. Comma and period both pass, any
-        ' number of times, so the text is not always a parseable number.
+        ' Control keys pass so Backspace and Enter still work. Comma and period both pass, as the
+        ' decimal mark of the current culture, any number of times, so the text is not always a
+        ' parseable number.
         If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = ","c Or e.KeyChar = "."c) Then
             e.Handled = True
         End If
+        If e.KeyChar = ","c Or e.KeyChar = "."c Then e.KeyChar = CChar(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         ' Enter is a control key, so the filter above lets it through. Routing it through
         ' PerformClick keeps the OK result and closing in one handler.
         Select Case e.KeyChar

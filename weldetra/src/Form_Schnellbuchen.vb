@@ -257,10 +257,11 @@ Public Class Form_Schnellbuchen
 
     Private Sub TB_Menge_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Menge.KeyPress
         ' Control characters pass the filter, so Enter still reaches the Select below. Both comma
-        ' and period are allowed as decimal marks.
+        ' and period are allowed as decimal marks and typed as that of the current culture.
         If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = ","c Or e.KeyChar = "."c) Then
             e.Handled = True
         End If
+        If e.KeyChar = ","c Or e.KeyChar = "."c Then e.KeyChar = CChar(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Select Case e.KeyChar
             Case Chr(Keys.Enter)
                 BT_OK.PerformClick()

@@ -71,6 +71,36 @@ Public Class BookingTests
                     Assert.Equal(New Object() {12D, 24D, 60D}, {row("StockQty"), row("SumPR1"), row("SumPR2")})
                     h = History()
                     Assert.Equal(New Object() {"+5 (12)", f.TextBoxUser.Text, "LS-2", "K1"}, {h("Aktion"), h("AppUser"), h("Vorgang"), h("Id_Kst")})
+
+                    ' Without the accounting fields and with the automatic quantity no box has had focus:
+                    ' the number pad writes the quantity.
+                    Form1.AccountingInputField2Used = False
+                    Form1.FlagAutoMenge = True
+                    Try
+                        App.Dialogs.Expect(Of FormBuchen)(Sub(b)
+                                                              b.ButtonNrClr.PerformClick()
+                                                              b.ButtonNr2.PerformClick()
+                                                              b.BeginInvoke(New Action(AddressOf b.Button_OKExit.PerformClick))
+                                                          End Sub)
+                        f.ButtonAbgang.PerformClick()
+                    Finally
+                        Form1.AccountingInputField2Used = True
+                        Form1.FlagAutoMenge = False
+                    End Try
+                    Assert.Equal(10D, row("StockQty"))
+
+                    ' A comma or period typed where the culture has the other is the decimal mark too.
+                    Dim otherMark = If(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator = ".", ",", ".")
+                    App.Dialogs.Expect(Of FormBuchen)(Sub(b)
+                                                          For Each c In "2" & otherMark & "5"
+                                                              ' WM_CHAR, as a key typed into the box
+                                                              Dim m = Message.Create(b.TextBoxX_Menge.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)
+                                                              GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b.TextBoxX_Menge, {m})
+                                                          Next
+                                                          b.BeginInvoke(New Action(AddressOf b.Button_OKExit.PerformClick))
+                                                      End Sub)
+                    f.ButtonAbgang.PerformClick()
+                    Assert.Equal(7.5D, row("StockQty"))
                     Assert.Empty(App.Dialogs.Messages)
                 End Sub)
     End Sub
