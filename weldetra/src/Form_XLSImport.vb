@@ -61,6 +61,7 @@ Public Class Form_XLSImport
         Dim Idx023 As Integer = -1
         Dim Idx024 As Integer = -1
         Dim Idx025 As Integer = -1
+        Dim Idx026 As Integer = -1
         Dim Idx027 As Integer = -1
         Dim Idx028 As Integer = -1
         Dim Idx029 As Integer = -1
@@ -139,6 +140,7 @@ Public Class Form_XLSImport
                 Case "num2"
                     Idx025 = i
                 Case "num3"
+                    Idx026 = i
                 Case "checkf1"
                     Idx027 = i
                 Case "checkf2"
@@ -253,6 +255,7 @@ Public Class Form_XLSImport
             PutValueAdv2Adv(mvDRV, Idx023, newItemNR_DRV, "DT3")
             PutValueAdv2Adv(mvDRV, Idx024, newItemNR_DRV, "NUM1")
             PutValueAdv2Adv(mvDRV, Idx025, newItemNR_DRV, "NUM2")
+            PutValueAdv2Adv(mvDRV, Idx026, newItemNR_DRV, "NUM3")
             PutValueAdv2Adv(mvDRV, Idx027, newItemNR_DRV, "CheckF1")
             PutValueAdv2Adv(mvDRV, Idx028, newItemNR_DRV, "CheckF2")
             PutValueAdv2Adv(mvDRV, Idx029, newItemNR_DRV, "CheckF3")

@@ -27,7 +27,8 @@ Public Class ExchangeTests
                     Assert.Equal({"CSV Artikelexport gespeichert in " & vbCrLf & csv}, App.Dialogs.Messages.Skip(seen))
                     Assert.Equal({"ArtNr;ArtText;StockQty;StorageLocation", "C1;Schraube Ä;5", "C2;Mutter;7", "C3;Scheibe;9"}, IO.File.ReadAllLines(csv, Cp1252))
 
-                    ' Form_XLSImport into an empty data file: pick, import, with history.
+                    ' Form_XLSImport into an empty data file: pick, import, with history. A NUM3 column is added.
+                    IO.File.WriteAllLines(csv, IO.File.ReadAllLines(csv, Cp1252).Select(Function(l, i) l & If(i = 0, ";NUM3", ";;" & i)), Cp1252)
                     App.Open("leer.xml")
                     seen = App.Dialogs.Messages.Count
                     App.Dialogs.Expect(Of Form_XLSImport)(Sub(x)
@@ -43,11 +44,11 @@ Public Class ExchangeTests
                     App.Dialogs.Answer(DialogResult.OK)
                     f.BT_XLSImport.PerformClick()
 
-                    Assert.Equal("Found Columns: 4", App.Dialogs.Messages(seen))
+                    Assert.Equal("Found Columns: 5", App.Dialogs.Messages(seen))
                     Assert.Equal("Art Import OK! 3 Items", App.Dialogs.Messages.Last())
                     Assert.Equal(seen + 3, App.Dialogs.Messages.Count)
-                    Assert.Equal({"C1|Schraube Ä|5", "C2|Mutter|7", "C3|Scheibe|9"},
-                                 Form1.DT_Artikel.Rows.Cast(Of DataRow).Select(Function(r) r("ArtNr") & "|" & r("ArtText") & "|" & r("StockQty")))
+                    Assert.Equal({"C1|Schraube Ä|5|1", "C2|Mutter|7|2", "C3|Scheibe|9|3"},
+                                 Form1.DT_Artikel.Rows.Cast(Of DataRow).Select(Function(r) r("ArtNr") & "|" & r("ArtText") & "|" & r("StockQty") & "|" & r("NUM3")))
                     Assert.Equal({"C1 Imported (5)", "C2 Imported (7)", "C3 Imported (9)"},
                                  Form1.DT_LogFile.Rows.Cast(Of DataRow).Select(Function(r) r("Artikel") & " " & r("Aktion")))
                 End Sub)
