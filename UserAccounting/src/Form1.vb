@@ -194,7 +194,7 @@ Public Class Form1
             ToolStripButtonDel.Enabled = False
         End If
 
-        If Not myUserList.Check_UserPassword(ToolStripStatusLabelFile.Text, TextBoxCurUser.Text, TextBoxCurPw.Text) Then
+        If Not myUserList.Check_UserPassword(myFile, TextBoxCurUser.Text, TextBoxCurPw.Text) Then
             Panel1.Enabled = False
             DataGridView1.DataSource = Nothing
             MsgBox("User / PW stimmen nicht. Exit!")
