@@ -88,7 +88,9 @@ Module AE_Secure
 
         Dim sKey As Rijndael = Rijndael.Create()
         sKey.IV = ASCIIEncoding.ASCII.GetBytes("qwert".PadRight(16, "x"c))
-        sKey.Key = ASCIIEncoding.ASCII.GetBytes(key.PadRight(16, "x"c))
+        ' Rijndael takes a key of 16, 24 or 32 bytes: pad to the next of these sizes, cut a longer key to 32.
+        Dim keySize As Integer = If(key.Length <= 16, 16, If(key.Length <= 24, 24, 32))
+        sKey.Key = ASCIIEncoding.ASCII.GetBytes(key.PadRight(keySize, "x"c).Substring(0, keySize))
         sKey.Padding = PaddingMode.Zeros
 
         System.IO.File.Delete(file__1)
